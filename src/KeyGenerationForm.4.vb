@@ -1,0 +1,248 @@
+Imports System.Security.Cryptography
+Imports System.Text
+
+Partial Public Class KeyGenerationForm
+    Inherits System.Windows.Forms.Form
+
+    Private Sub OnInputKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+        Try
+            ' KeyDown fires before the key reaches the box, so this tests the input text as it was
+            ' before this keystroke.
+            If TextComparer.Run(ServiceHolder055.Invoke(InputBox), "", ResourceTable.ReadInt32(6476) <> 0) = ResourceTable.ReadInt32(6480) Then
+                EnabledSetter.Invoke(KeyBox, ResourceTable.ReadInt32(6484) <> 0)
+            Else
+                EnabledSetter.Invoke(KeyBox, ResourceTable.ReadInt32(6488) <> 0)
+            End If
+        Catch ex As Exception
+            ErrorReporter.Report(ex, Me, sender, e)
+            ' Bare Throw rethrows after reporting and keeps the original stack trace; every
+            ' handler here does the same.
+            Throw
+        End Try
+    End Sub
+    Private Sub OnInputLoad(ByVal sender As Object, ByVal e As System.EventArgs)
+        Try
+            EnabledSetter.Invoke(KeyBox, ResourceTable.ReadInt32(6492) <> 0)
+        Catch ex As Exception
+            ErrorReporter.Report(ex, Me, sender, e)
+            Throw
+        End Try
+    End Sub
+    Private Sub OnPasswordKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+        Try
+            ' Only the else branch touches StartButton, so the first branch leaves it in whatever
+            ' state it already had.
+            If TextComparer.Run(ServiceHolder055.Invoke(KeyBox), "", ResourceTable.ReadInt32(6496) <> 0) = ResourceTable.ReadInt32(6500) Then
+                EnabledSetter.Invoke(PasswordBox, ResourceTable.ReadInt32(6504) <> 0)
+            Else
+                EnabledSetter.Invoke(PasswordBox, ResourceTable.ReadInt32(6508) <> 0)
+                EnabledSetter.Invoke(StartButton, ResourceTable.ReadInt32(6512) <> 0)
+            End If
+        Catch ex As Exception
+            ErrorReporter.Report(ex, Me, sender, e)
+            Throw
+        End Try
+    End Sub
+    Private Sub OnSubmitClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        Try
+            ' A matching key text ends the click here, with no prompt and no change to
+            ' PasswordBox.
+            If Helpers.IsMatchPattern(ServiceHolder055.Invoke(KeyBox)) Then
+                Return
+            End If
+            Dim answer As MsgBoxResult = ServiceHolder060.Run(StringTable.ReadString(8132), CType(ResourceTable.ReadInt32(6516), MsgBoxStyle), StringTable.ReadString(8203))
+            EnabledSetter.Invoke(PasswordBox, ResourceTable.ReadInt32(6520) <> 0)
+            TextBoxChecker.Invoke(KeyBox)
+        Catch ex As Exception
+            ErrorReporter.Report(ex, Me, sender, e)
+            Throw
+        End Try
+    End Sub
+    Private Sub OnPasswordChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        Try
+            EnabledSetter.Invoke(PasswordBox, ResourceTable.ReadInt32(6524) <> 0)
+        Catch ex As Exception
+            ErrorReporter.Report(ex, Me, sender, e)
+            Throw
+        End Try
+    End Sub
+    Private Sub OnModeChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        Try
+            ' Or evaluates both sides, so DeltaResolver is called twice on every change.
+            If DeltaResolver.Invoke(AlgorithmCombo) = ResourceTable.ReadInt32(6528) Or DeltaResolver.Invoke(AlgorithmCombo) = ResourceTable.ReadInt32(6532) Then
+                EnabledSetter.Invoke(EncodingCombo, ResourceTable.ReadInt32(6536) <> 0)
+                EnabledSetter.Invoke(FormatCombo, ResourceTable.ReadInt32(6540) <> 0)
+            Else
+                EnabledSetter.Invoke(FormatCombo, ResourceTable.ReadInt32(6544) <> 0)
+                EnabledSetter.Invoke(EncodingCombo, ResourceTable.ReadInt32(6548) <> 0)
+            End If
+        Catch ex As Exception
+            ErrorReporter.Report(ex, Me, sender, e)
+            Throw
+        End Try
+    End Sub
+    Private Sub OnPasswordLengthChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        Try
+            ' This only ever enables BrowseButton once the length passes the threshold; shortening
+            ' the text never disables it here.
+            If KernelChannel.Invoke(ServiceHolder055.Invoke(PasswordBox)) > ResourceTable.ReadInt32(6552) Then
+                EnabledSetter.Invoke(BrowseButton, ResourceTable.ReadInt32(6556) <> 0)
+            End If
+        Catch ex As Exception
+            ErrorReporter.Report(ex, Me, sender, e)
+            Throw
+        End Try
+    End Sub
+    Public Function CountChar(ByVal text As String, ByVal target As Char) As Integer
+        Dim count As Integer, position As Integer, ch As Char
+        Try
+            count = ResourceTable.ReadInt32(6560)
+            ' Nothing for text throws here and is reported with the locals; an empty string
+            ' returns the starting count unchanged.
+            For Each ch In text
+                If ch = target Then
+                    count += ResourceTable.ReadInt32(6568)
+                End If
+            Next ch
+            Return count
+        Catch ex As Exception
+            ErrorReporter.ReportLocals(ex, Me, text, target, count, position, ch)
+            Throw
+        End Try
+    End Function
+
+    Private Sub OnLoadClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim lengthText As String, err As Exception
+        Try
+            Try
+                ' Too short a value stops here, before PasswordBox is cleared or refilled.
+                If KernelChannel.Invoke(ServiceHolder055.Invoke(DelayBox)) <= ResourceTable.ReadInt32(6576) Then
+                    ServiceHolder060.Run(StringTable.ReadString(8236), CType(ResourceTable.ReadInt32(6580), MsgBoxStyle), StringTable.ReadString(8335))
+                    TextBoxChecker.Invoke(DelayBox)
+                    Return
+                End If
+                lengthText = ServiceHolder055.Invoke(DelayBox)
+                EnabledSetter.Invoke(PasswordBox, ResourceTable.ReadInt32(6584) <> 0)
+                TextBoxChecker.Invoke(PasswordBox)
+                SingletonHolder562.Invoke(PasswordBox, ServiceHolder014.Invoke(GenerateRandomString(MetricSink.Run(lengthText))))
+                ServiceHolder131.Invoke(PasswordBox)
+                UpdateStrength()
+            Catch err
+                ServiceHolder133.Run(err)
+                Dim answer As MsgBoxResult = ServiceHolder060.Run(SingletonHolder47.Invoke(err), CType(ResourceTable.ReadInt32(6588), MsgBoxStyle), Nothing)
+                SingletonHolder922.Run()
+            End Try
+        Catch ex As Exception
+            ErrorReporter.ReportHandler(ex, Me, sender, e, lengthText, err)
+            Throw
+        End Try
+    End Sub
+
+    Private Function GenerateRandomString(ByVal length As Integer) As String
+        Dim buffer As Byte(), chars As Char(), charsStr As String, rng As RNGCryptoServiceProvider, result As String, sb As StringBuilder, b As Byte
+        Try
+            charsStr = StringTable.ReadString(8346)
+            chars = ServiceHolder099.Invoke(charsStr)
+            rng = ServiceHolder042.Run()
+            ' The array bound is an upper index, so the buffer holds length - ReadInt32(6592) +
+            ' ReadInt32(6596) bytes, one output character each; a bound of -1 gives an empty
+            ' string.
+            buffer = New Byte(length - ResourceTable.ReadInt32(6592) + ResourceTable.ReadInt32(6596) - 1) {}
+            SingletonHolder192.Invoke(rng, buffer)
+            sb = SingletonHolder482.Run()
+            For Each b In buffer
+                ' Each random byte picks a character by remainder; an empty character set makes
+                ' Mod throw DivideByZeroException.
+                ServiceHolder069.Invoke(sb, chars(b Mod chars.Length))
+            Next b
+            Return StringBuilderToString.Invoke(sb)
+        Catch ex As Exception
+            ErrorReporter.ReportFunction(ex, Me, length, buffer, chars, charsStr, rng, result, sb, b)
+            Throw
+        End Try
+    End Function
+
+    Private Sub OnRefreshKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+        Try
+            ' Running on KeyDown, this rates the text as it was before the pressed key.
+            UpdateStrength()
+        Catch ex As Exception
+            ErrorReporter.Report(ex, Me, sender, e)
+            Throw
+        End Try
+    End Sub
+
+#Region "Identify Strong Password"
+    Public Sub UpdateStrength()
+        ' strength starts at 0 on every call and only grows, so the label reflects this call's
+        ' checks alone.
+        Dim password As String, strength As Integer
+        Try
+            password = ServiceHolder055.Invoke(PasswordBox)
+            If KernelChannel.Invoke(password) > ResourceTable.ReadInt32(6608) Then
+                strength += ResourceTable.ReadInt32(6612)
+            End If
+            ' And evaluates both pattern checks, and both must match to add this score.
+            If FjordMast.Run(password, StringTable.ReadString(8443)) And FjordMast.Run(password, StringTable.ReadString(8454)) Then
+                strength += ResourceTable.ReadInt32(6616)
+            End If
+            If FjordMast.Run(password, StringTable.ReadString(8465)) Then
+                strength += ResourceTable.ReadInt32(6620)
+            End If
+            If FjordMast.Run(password, StringTable.ReadString(8472)) Then
+                strength += ResourceTable.ReadInt32(6624)
+            End If
+            If KernelChannel.Invoke(password) >= ResourceTable.ReadInt32(6628) Then
+                strength += ResourceTable.ReadInt32(6632)
+            End If
+            If KernelChannel.Invoke(password) > ResourceTable.ReadInt32(6636) Then
+                strength += ResourceTable.ReadInt32(6640)
+            End If
+            ServiceHolder115.Invoke(StrengthLabel, ResourceTable.ReadInt32(6644) * strength)
+            ' strength indexes _keyTypeNames directly, so the array must have an entry for every
+            ' reachable total or this throws.
+            CaptionSetter.Invoke(StrengthLabel, _keyTypeNames(strength))
+            MetricCache.Invoke(StrengthLabel, CType(ResourceTable.ReadInt32(6648), ContentAlignment))
+            JadeReed.Invoke(StrengthLabel, StrengthColor(strength))
+        Catch ex As Exception
+            ErrorReporter.Report(ex, Me, password, strength)
+            Throw
+        End Try
+    End Sub
+    Private Function StrengthColor(ByVal level As Integer) As Color
+        Dim result As Color
+        Try
+            Select Case level
+                ' Levels 0 and 1 share one colour.
+                Case 0 : Return LabelHolder.Run()
+                Case 1 : Return LabelHolder.Run()
+                Case 2 : Return HarborStone.Run()
+                Case 3 : Return ColorHolder.Run()
+                Case 4 : Return TimerHolder.Run()
+                Case 5 : Return OptionMonitor.Run()
+                Case 6 : Return CacheHolder.Run()
+                ' Levels outside 0 to 6 return the default Color, which is Color.Empty.
+                Case Else : Return result
+            End Select
+        Catch ex As Exception
+            ErrorReporter.Report(ex, Me, level, result)
+            Throw
+        End Try
+    End Function
+#End Region 'End Identify Strong Password
+
+
+    Private Sub OnDigitKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+        Try
+            ' Keys equal to the table value skip this, which leaves Handled as it was; for the
+            ' rest, Handled set to True drops the character before it reaches the box.
+            If SingletonHolder90.Invoke(e) <> ResourceTable.ReadInt32(6652) Then
+                HandledSetter.Invoke(e, If(ServiceHolder120.Run(SingletonHolder90.Invoke(e)) Or TextComparer.Run(AccumulatorHolder.Run(SingletonHolder90.Invoke(e)), StringTable.ReadString(3819), ResourceTable.ReadInt32(6656) <> 0) = ResourceTable.ReadInt32(6660), 1, 0) = ResourceTable.ReadInt32(6664))
+            End If
+        Catch ex As Exception
+            ErrorReporter.Report(ex, Me, sender, e)
+            Throw
+        End Try
+    End Sub
+
+End Class

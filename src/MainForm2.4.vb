@@ -1,0 +1,305 @@
+Partial Public Class MainForm2
+    Inherits Form
+
+    Friend WithEvents TrayIcon As NotifyIcon
+
+
+    ''' <summary>
+    ''' Handlers without the closing loop open their form next to any child forms already open.
+    ''' </summary>
+    Private Sub OpenSearchForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Dim childForm As Form = New KeyListForm2()
+        IrisField.Invoke(childForm, Me)
+        SingletonHolder812.Invoke(childForm)
+
+    End Sub
+
+
+    Private Sub OpenOptionsForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Dim childForm As Form = New KeyManagerForm2()
+        IrisField.Invoke(childForm, Me)
+        SingletonHolder812.Invoke(childForm)
+
+    End Sub
+
+
+    Private Sub OpenAboutForm2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Dim childForm As Form = New PgpMainForm()
+        IrisField.Invoke(childForm, Me)
+        SingletonHolder812.Invoke(childForm)
+
+    End Sub
+
+
+    Private Sub CloseChildrenAndOpenMainForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        ' The loop asks SingletonHolder1092.Invoke(Me) again on every pass and stops only when it
+        ' returns Nothing. Each SingletonHolder442 call must therefore change what the next call
+        ' returns, or this loop never ends.
+        While SingletonHolder1092.Invoke(Me) IsNot Nothing
+            SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
+        End While
+        ' The new form is created only after the loop has ended, so it is never among the forms
+        ' passed to SingletonHolder442. Moving this line above the loop would hand the new form to
+        ' that loop as well.
+        Dim childForm As Form = New KeyListForm()
+        IrisField.Invoke(childForm, Me)
+        SingletonHolder812.Invoke(childForm)
+        ' Unlike the other close-and-open handlers, this one also passes MenuButton to
+        ' RouteHolder, with a flag taken from ResourceTable entry 11824.
+        RouteHolder.Invoke(MenuButton, ResourceTable.ReadInt32(11824) <> 0)
+
+    End Sub
+
+
+    Private Sub CloseChildrenAndOpenReportForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        While SingletonHolder1092.Invoke(Me) IsNot Nothing
+            SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
+        End While
+        Dim childForm As Form = New PgpForm()
+        IrisField.Invoke(childForm, Me)
+        SingletonHolder812.Invoke(childForm)
+
+    End Sub
+
+
+    Private Sub CloseChildrenAndOpenLogForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        While SingletonHolder1092.Invoke(Me) IsNot Nothing
+            SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
+        End While
+        Dim childForm As Form = New PgpToolForm()
+        IrisField.Invoke(childForm, Me)
+        SingletonHolder812.Invoke(childForm)
+
+    End Sub
+
+
+    Private Sub CloseChildrenAndOpenSettingsForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        While SingletonHolder1092.Invoke(Me) IsNot Nothing
+            SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
+        End While
+        Dim childForm As Form = New PgpEncryptForm()
+        IrisField.Invoke(childForm, Me)
+        SingletonHolder812.Invoke(childForm)
+
+    End Sub
+
+
+    Private Sub CloseChildrenAndOpenHelpForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        While SingletonHolder1092.Invoke(Me) IsNot Nothing
+            SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
+        End While
+        Dim childForm As Form = New EncryptionForm2()
+        IrisField.Invoke(childForm, Me)
+        SingletonHolder812.Invoke(childForm)
+
+    End Sub
+
+
+    Private Sub CloseChildrenAndOpenUsersForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        While SingletonHolder1092.Invoke(Me) IsNot Nothing
+            SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
+        End While
+        Dim childForm As Form = New EncryptionForm()
+        IrisField.Invoke(childForm, Me)
+        SingletonHolder812.Invoke(childForm)
+
+    End Sub
+
+
+    Private Sub CloseChildrenAndOpenExportForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        While SingletonHolder1092.Invoke(Me) IsNot Nothing
+            SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
+        End While
+        Dim childForm As Form = New PgpFileForm()
+        IrisField.Invoke(childForm, Me)
+        SingletonHolder812.Invoke(childForm)
+
+    End Sub
+
+
+    Private Sub CloseWindow(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        ServiceHolder122.Invoke(Me)
+
+    End Sub
+
+
+    Private Sub CloseChildrenAndOpenImportForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        While SingletonHolder1092.Invoke(Me) IsNot Nothing
+            SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
+        End While
+        Dim childForm As Form = New BackupForm()
+        IrisField.Invoke(childForm, Me)
+        SingletonHolder812.Invoke(childForm)
+
+    End Sub
+
+
+    Private Sub StartExternalProgram(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Dim objStartInfo As ProcessStartInfo
+
+        ' StringTable entry 23519 is both the value checked here and the value given to FjordPier
+        ' below. Change both together, or the check and the start will refer to different values.
+        If ServiceHolder026.Run(StringTable.ReadString(23519)) Then
+
+            objStartInfo = KilnWing.Run()
+            FjordPier.Invoke(objStartInfo, StringTable.ReadString(23519))
+            SingletonHolder822.Invoke(objStartInfo, CType(ResourceTable.ReadInt32(11828), ProcessWindowStyle))
+            Dim P As Process = LedgerChannel.Run(objStartInfo)
+
+        Else
+            ' When the check fails, a message is shown and no process is started.
+            ServiceHolder060.Run(StringTable.ReadString(23536), CType(ResourceTable.ReadInt32(11832), MsgBoxStyle), StringTable.ReadString(23617))
+            Exit Sub
+        End If
+
+    End Sub
+
+
+    Private Sub CloseChildrenAndOpenPrintForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        While SingletonHolder1092.Invoke(Me) IsNot Nothing
+            SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
+        End While
+        Dim childForm As Form = New ComputerInfoForm()
+        IrisField.Invoke(childForm, Me)
+        SingletonHolder812.Invoke(childForm)
+
+    End Sub
+
+
+    Private Sub CloseChildrenAndOpenBackupForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        While SingletonHolder1092.Invoke(Me) IsNot Nothing
+            SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
+        End While
+        Dim childForm As Form = New DeactivationForm()
+        IrisField.Invoke(childForm, Me)
+        SingletonHolder812.Invoke(childForm)
+
+    End Sub
+
+
+    Private Sub OpenDashboardForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Dim childForm As Form = New DashboardForm()
+        IrisField.Invoke(childForm, Me)
+        SingletonHolder812.Invoke(childForm)
+
+    End Sub
+
+
+    Private Sub ToggleTrayMode(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Try
+            ' The form and tray icon change only when the CInt of SingletonHolder342.Invoke(Me)
+            ' equals ResourceTable entry 11836. Any other value leaves both unchanged.
+            If CInt(SingletonHolder342.Invoke(Me)) = ResourceTable.ReadInt32(11836) Then
+                ShowSetter.Invoke(Me, ResourceTable.ReadInt32(11840) <> 0)
+                ExporterHolder.Invoke(TrayIcon, ResourceTable.ReadInt32(11844) <> 0)
+                BalloonTipHolder.Invoke(TrayIcon, ResourceTable.ReadInt32(11848), StringTable.ReadString(18230), StringTable.ReadString(23642), CType(ResourceTable.ReadInt32(11852), ToolTipIcon))
+            End If
+        Catch ex As System.Exception
+            ServiceHolder060.Run(SingletonHolder47.Invoke(ex), CType(ResourceTable.ReadInt32(11856), MsgBoxStyle), Nothing)
+        End Try
+
+    End Sub
+
+
+    ''' <summary>
+    ''' MinimizeToTray and RestoreFromTray run the same three steps in the same order, each with its
+    ''' own ResourceTable entries. Keep each pair of entries consistent when editing either handler.
+    ''' </summary>
+    Private Sub MinimizeToTray(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+
+        Try
+            ShowSetter.Invoke(Me, ResourceTable.ReadInt32(11860) <> 0)
+            SliderHolder.Invoke(Me, CType(ResourceTable.ReadInt32(11864), FormWindowState))
+            ExporterHolder.Invoke(TrayIcon, ResourceTable.ReadInt32(11868) <> 0)
+        Catch ex As System.Exception
+            Dim answer As MsgBoxResult = ServiceHolder060.Run(SingletonHolder47.Invoke(ex), CType(ResourceTable.ReadInt32(11872), MsgBoxStyle), Nothing)
+        End Try
+
+    End Sub
+
+
+    Private Sub ShutdownApplication(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        SingletonHolder09.Run()
+
+    End Sub
+
+
+    Private Sub RestoreFromTray(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Try
+            ShowSetter.Invoke(Me, ResourceTable.ReadInt32(11876) <> 0)
+            SliderHolder.Invoke(Me, CType(ResourceTable.ReadInt32(11880), FormWindowState))
+            ExporterHolder.Invoke(TrayIcon, ResourceTable.ReadInt32(11884) <> 0)
+        Catch ex As System.Exception
+            Dim answer As MsgBoxResult = ServiceHolder060.Run(SingletonHolder47.Invoke(ex), CType(ResourceTable.ReadInt32(11888), MsgBoxStyle), Nothing)
+        End Try
+
+    End Sub
+
+
+    Private Sub OpenWelcomeForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Dim childForm As Form = New FileListerForm()
+        IrisField.Invoke(childForm, Me)
+        SingletonHolder812.Invoke(childForm)
+
+    End Sub
+
+
+    Private Sub OpenUserDataFolder(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        ' The path is built before the Try. An exception from ServiceHolder036 or
+        ' EmberMast.Concatenate is therefore not caught by the handler below.
+        Dim folderPath As String = EmberMast.Concatenate(ServiceHolder036.Run(CType(ResourceTable.ReadInt32(11892), Environment.SpecialFolder)), StringTable.ReadString(21480))
+
+        Try
+            ' The folder is opened only when ServiceHolder026.Run accepts the path. Otherwise the
+            ' message from entry 23688 is shown and nothing is started.
+            If ServiceHolder026.Run(folderPath) Then
+                Dim P As Process = SingletonHolder79.Run(folderPath, StringTable.ReadString(23677))
+            Else
+                Dim answer As DialogResult = IrisStone.Run(StringTable.ReadString(23688), "", CType(ResourceTable.ReadInt32(11896), MessageBoxButtons))
+            End If
+        Catch ex As System.Exception
+            IrisStone.Run(SingletonHolder47.Invoke(ex), "", CType(ResourceTable.ReadInt32(11900), MessageBoxButtons))
+        End Try
+
+    End Sub
+
+
+    ''' <summary>
+    ''' Any event wired to this handler has no effect.
+    ''' </summary>
+    Private Sub NoOpHandler(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+
+    Private Sub OpenStatusForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        Dim childForm As Form = New StatusForm()
+        IrisField.Invoke(childForm, Me)
+        SingletonHolder812.Invoke(childForm)
+
+    End Sub
+
+
+End Class

@@ -1,0 +1,4 @@
+''' <summary>
+''' Any method taking (Object, ErrorDetailsEventArgs) can be bound, as with standard event handlers.
+''' </summary>
+Friend Delegate Sub StateChangedHandler2(ByVal sender As Object, ByVal e As ErrorDetailsEventArgs)
