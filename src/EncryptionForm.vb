@@ -68,14 +68,14 @@ Public Class EncryptionForm
                     Helpers.ConfirmOverwrite(Me.txtEncryptedOutputFile, "Please select the output file.")
 
                 If checksPassed Then
-                    pgpKeyStore = KeyStore.OpenFile(System.IO.Path.Combine(Helpers.LogFilePath, KeyStoreFileName), Helpers.ComputeSha256Hash(Trim(Me.KeyStorePathTextBox.Text)))
+                    pgpKeyStore = New KeyStore(System.IO.Path.Combine(Helpers.LogFilePath, KeyStoreFileName), Helpers.ComputeSha256Hash(Trim(Me.KeyStorePathTextBox.Text)))
 
                     ' create a PGPLib instance and use it for encryption
                     pgp = New PGPLib()
-                    AddHandler pgp.Log, AddressOf Helpers.WriteLogEntry
+                    AddHandler pgp.LogEvent, AddressOf Helpers.WriteLogEntry
 
                     ' ENCRYPT with PGP 2.6 compatible format ?
-                    pgp.PGP2xCompatibility = Me.Pgp2CompatibleCheckBox.Checked
+                    pgp.Pgp2Compatible = Me.Pgp2CompatibleCheckBox.Checked
                     pgpKeyStore.AutoSave = False
                     pgp.Comment = Helpers.SaveDialogTitle
 

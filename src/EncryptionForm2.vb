@@ -132,15 +132,15 @@ Partial Public Class EncryptionForm2
             '
             ' Load the KeyStore
             '
-            theKS = DidiSoft.Pgp.KeyStore.OpenFile(Helpers.LogFilePath & StringTable.ReadString(7394), Helpers.ComputeSha256Hash(keyStorePW))
+            theKS = New DidiSoft.Pgp.KeyStore(Helpers.LogFilePath & StringTable.ReadString(7394), Helpers.ComputeSha256Hash(keyStorePW))
 
             'Initialize the Pgp Library object
             aPgp = New DidiSoft.Pgp.PGPLib()
 
             'Prepare necessary events handles for the logging
-            AddHandler aPgp.OnLogEvent, AddressOf Helpers.WriteLogEntry
+            AddHandler aPgp.LogEvent, AddressOf Helpers.WriteLogEntry
 
-            aPgp.IncludeFileName = Pgp2CompatibleCheck.Checked
+            aPgp.Pgp2Compatible = Pgp2CompatibleCheck.Checked
 
             encryptedFile = txtEncryptedFile.Text
             dataFile = txtDataEncryptionFile.Text

@@ -30,7 +30,7 @@ Partial Public Class FileProcessor
                                 If IsCancelled Then Exit Try
                                 ' Progress is raised only when j lands exactly on the computed
                                 ' index.
-                                If CInt(j) = CInt(DeltaSink.Run(ToolbarHolder.Invoke(_sourceFile) / (ResourceTable.ReadDouble(2220) * i) * prct)) Then
+                                If CInt(j) = CInt(DeltaSink.Execute(ToolbarHolder.Invoke(_sourceFile) / (ResourceTable.ReadDouble(2220) * i) * prct)) Then
                                     ' CByte throws OverflowException past 255. That ends the run
                                     ' through the Catch block.
                                     prct = CByte(prct + ResourceTable.ReadInt32(2228))
@@ -47,7 +47,7 @@ Partial Public Class FileProcessor
                                 _buffer(CInt(j)) = CByte(ResourceTable.ReadInt32(2256))
                                 Do While IsPaused : Pacer.Run() : Loop
                                 If IsCancelled Then Exit Try
-                                If CInt(j) = CInt(DeltaSink.Run(ToolbarHolder.Invoke(_sourceFile) / (ResourceTable.ReadDouble(2260) * i) * prct)) Then
+                                If CInt(j) = CInt(DeltaSink.Execute(ToolbarHolder.Invoke(_sourceFile) / (ResourceTable.ReadDouble(2260) * i) * prct)) Then
                                     prct = CByte(prct + ResourceTable.ReadInt32(2268))
                                     If _progressHandler IsNot Nothing Then : ProgressNotifier.Invoke(_progressHandler, prct) : End If
                                 End If

@@ -1,5 +1,10 @@
 Partial Public Class FileProcessor
 
+    Public Event ProgressChanged As ProgressListener
+    Public Event WipeCompleted As OutputStream
+    Public Event WipeFailed As ErrorContext
+    Public Event WipeCancelled As InputReader
+
     ''' <summary>
     ''' Runs every overwrite pass over the file at strSelectedMsgFilePath and then deletes it.
     ''' Each pass is one turn of the Do loop and is picked by how far bytNextByte is from its
@@ -22,7 +27,7 @@ Partial Public Class FileProcessor
 
             ' Raises the starting progress value before any pass has written anything.
             RaiseEvent ProgressChanged(CByte(ResourceTable.ReadInt32(2880)))
-            Pacer.Execute()
+            Pacer.Run()
 
             Dim bytNextByte As Byte = CByte(ResourceTable.ReadInt32(2884))
             Do
@@ -53,7 +58,7 @@ Partial Public Class FileProcessor
                             ' Waits here while paused and yields through Pacer on every spin.
                             ' Cancel is checked only after the pause ends.
                             While IsPaused
-                                Pacer.Execute()
+                                Pacer.Run()
                             End While
                             If IsCancelled Then Exit Try
                             ' Progress goes up once, when the position reaches a mark set by
@@ -79,7 +84,7 @@ Partial Public Class FileProcessor
                         While lngPosition <= lngLastIndex
                             _buffer(lngPosition) = CByte(ResourceTable.ReadInt32(2956))
                             While IsPaused
-                                Pacer.Execute()
+                                Pacer.Run()
                             End While
                             If IsCancelled Then Exit Try
                             If CInt(lngPosition) = CInt(DeltaSink.Execute(ToolbarHolder.Invoke(_sourceFile) / (ResourceTable.ReadDouble(2960) * bytNextByte) * intgAction)) Then
@@ -111,7 +116,7 @@ Partial Public Class FileProcessor
                                     bytPatternIndex = CByte(ResourceTable.ReadInt32(3020))
                             End Select
                             While IsPaused
-                                Pacer.Execute()
+                                Pacer.Run()
                             End While
                             If IsCancelled Then Exit Try
                             If CInt(lngPosition) = CInt(DeltaSink.Execute(ToolbarHolder.Invoke(_sourceFile) / (ResourceTable.ReadDouble(3024) * bytNextByte) * intgAction)) Then
@@ -148,7 +153,7 @@ Partial Public Class FileProcessor
                                     bytPatternIndex = CByte(ResourceTable.ReadInt32(3100))
                             End Select
                             While IsPaused
-                                Pacer.Execute()
+                                Pacer.Run()
                             End While
                             If IsCancelled Then Exit Try
                             If CInt(lngPosition) = CInt(DeltaSink.Execute(ToolbarHolder.Invoke(_sourceFile) / (ResourceTable.ReadDouble(3104) * bytNextByte) * intgAction)) Then
@@ -182,7 +187,7 @@ Partial Public Class FileProcessor
                                     bytPatternIndex = CByte(ResourceTable.ReadInt32(3180))
                             End Select
                             While IsPaused
-                                Pacer.Execute()
+                                Pacer.Run()
                             End While
                             If IsCancelled Then Exit Try
                             If CInt(lngPosition) = CInt(DeltaSink.Execute(ToolbarHolder.Invoke(_sourceFile) / (ResourceTable.ReadDouble(3184) * bytNextByte) * intgAction)) Then
@@ -208,7 +213,7 @@ Partial Public Class FileProcessor
                             ' after this one step it forward.
                             _buffer(lngPosition) = bytFillByte
                             While IsPaused
-                                Pacer.Execute()
+                                Pacer.Run()
                             End While
                             If IsCancelled Then Exit Try
                             If CInt(lngPosition) = CInt(DeltaSink.Execute(ToolbarHolder.Invoke(_sourceFile) / (ResourceTable.ReadDouble(3236) * bytNextByte) * intgAction)) Then
@@ -218,7 +223,7 @@ Partial Public Class FileProcessor
                             lngPosition = lngPosition + ResourceTable.ReadInt32(3248)
                         End While
                         lngPosition = ResourceTable.ReadInt32(3252)
-                        Pacer.Execute()
+                        Pacer.Run()
                         WriteBytesToFile(strSelectedMsgFilePath, _buffer)
                         _buffer = New Byte(CInt(ToolbarHolder.Invoke(_sourceFile) - ResourceTable.ReadInt32(3256)) + ResourceTable.ReadInt32(3260) - 1) {}
                         ' Reports progress from the pass number alone, not from the position
@@ -235,7 +240,7 @@ Partial Public Class FileProcessor
                         While lngPosition <= lngLastIndex
                             _buffer(lngPosition) = bytFillByte
                             While IsPaused
-                                Pacer.Execute()
+                                Pacer.Run()
                             End While
                             If IsCancelled Then Exit Try
                             If CInt(lngPosition) = CInt(DeltaSink.Execute(ToolbarHolder.Invoke(_sourceFile) / (ResourceTable.ReadDouble(3284) * bytNextByte) * intgAction)) Then
@@ -255,7 +260,7 @@ Partial Public Class FileProcessor
                         While lngPosition <= lngLastIndex
                             _buffer(lngPosition) = bytFillByte
                             While IsPaused
-                                Pacer.Execute()
+                                Pacer.Run()
                             End While
                             If IsCancelled Then Exit Try
                             If CInt(lngPosition) = CInt(DeltaSink.Execute(ToolbarHolder.Invoke(_sourceFile) / (ResourceTable.ReadDouble(3324) * bytNextByte) * intgAction)) Then
@@ -311,7 +316,7 @@ Partial Public Class FileProcessor
                                     bytPatternIndex = CByte(ResourceTable.ReadInt32(3428))
                             End Select
                             While IsPaused
-                                Pacer.Execute()
+                                Pacer.Run()
                             End While
                             If IsCancelled Then Exit Try
                             If CInt(lngPosition) = CInt(DeltaSink.Execute(ToolbarHolder.Invoke(_sourceFile) / (ResourceTable.ReadDouble(3432) * bytNextByte) * intgAction)) Then
@@ -341,7 +346,7 @@ Partial Public Class FileProcessor
                                     bytPatternIndex = CByte(ResourceTable.ReadInt32(3496))
                             End Select
                             While IsPaused
-                                Pacer.Execute()
+                                Pacer.Run()
                             End While
                             If IsCancelled Then Exit Try
                             If CInt(lngPosition) = CInt(DeltaSink.Execute(ToolbarHolder.Invoke(_sourceFile) / (ResourceTable.ReadDouble(3500) * bytNextByte) * intgAction)) Then
@@ -371,7 +376,7 @@ Partial Public Class FileProcessor
                                     bytPatternIndex = CByte(ResourceTable.ReadInt32(3564))
                             End Select
                             While IsPaused
-                                Pacer.Execute()
+                                Pacer.Run()
                             End While
                             If IsCancelled Then Exit Try
                             If CInt(lngPosition) = CInt(DeltaSink.Execute(ToolbarHolder.Invoke(_sourceFile) / (ResourceTable.ReadDouble(3568) * bytNextByte) * intgAction)) Then
@@ -407,7 +412,7 @@ Partial Public Class FileProcessor
             ' Deletes the file. This runs only after every pass finished with no cancel and no
             ' exception.
             GatewayResolver.Invoke(ConverterHolder.Invoke(My.Computer), strSelectedMsgFilePath)
-            Pacer.Execute()
+            Pacer.Run()
             RaiseEvent WipeCompleted()
         Catch ex As Exception
             RaiseEvent WipeFailed()
@@ -417,7 +422,7 @@ Partial Public Class FileProcessor
         ' only when the flag is set.
         If IsCancelled Then
             RaiseEvent WipeCancelled()
-            Pacer.Execute()
+            Pacer.Run()
         End If
     End Sub
 

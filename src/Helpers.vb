@@ -22,7 +22,7 @@ Module Helpers
     Public PathBuilder As New ExportKeysForm
     Public FileFilterBuilder As New KeyManagerForm2
     Public StringBuilderHelper As New ChangePassPhraseForm
-    Public EncodingHelper As New ChangePassphraseForm
+    Public EncodingHelper As New ChangePrivateKeyPassphraseForm
     Public SaveDialogTitle As String = StringTable.ReadString(3419)
     Public OpenDialogTitle As String = StringTable.ReadString(3516)
     Public AppDataFolder As String = Application.CommonAppDataPath

@@ -9,6 +9,9 @@ Public Partial Class KeyDetailsForm
 
     Private currentKeyStore As KeyStore
     Private keyPairs As New List(Of KeyPairInformation)
+    ' Save settings for the key store; Load clears both, as this window only reads the store.
+    Public AutoSave As Boolean
+    Public BackupOnSave As Boolean
     Public Sub New()
         InitializeComponent
     End Sub
@@ -53,7 +56,7 @@ Public Partial Class KeyDetailsForm
 
         lblAlgorithm.Text = userKey.Algorithm
         lblKeySize.Text = CStr(userKey.KeySize)
-        lblCreated.Text = userKey.CreateDate.ToString
+        lblCreated.Text = userKey.CreationTime.ToString
         lblTrust.Text = userKey.Trust.ToString
 
         ' prefered cipher algorithms
@@ -87,7 +90,7 @@ Public Partial Class KeyDetailsForm
             lblExpired.Text = "N/A (The key has no expiration date)"
         Else
             ' the expiration date is the creation date plus the valid days
-            Dim dtExpires As DateTime = userKey.CreateDate.AddDays(userKey.ExpireDays)
+            Dim dtExpires As DateTime = userKey.CreationTime.AddDays(userKey.ExpireDays)
 
             ' show the expire date of the key
             If dtExpires.Ticks < DateTime.Now.Ticks Then

@@ -23,7 +23,7 @@ Public Class KeyExportForm
         Try
             store = New KeyStore(Path.Combine(Helpers.LogFilePath, LOCAL_KEY_STORE), Helpers.ComputeSha256Hash(Trim(Me.ExportPasswordBox.Text)))
             store.AsciiVersionHeader = Helpers.SaveDialogTitle
-            store.AsciiComment = Me.CommentBox.Text
+            store.AsciiCommentHeader = Me.CommentBox.Text
             asciiArmored = True
             If Me.PgpBlockCheckBox.Checked Then
                 Application.DoEvents()

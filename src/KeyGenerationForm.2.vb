@@ -31,7 +31,7 @@ Partial Public Class KeyGenerationForm
         Return result
     End Function
 
-    Private Sub InitializeControlStates(sender As Object, e As EventArgs)
+    Private Sub InitializeControlStates(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Controls must be created before any property below is set.
         Me.InitializeComponent()
         Me.ArchiveCheck.Checked = (ResourceTable.ReadInt32(6028) <> 0)
@@ -41,14 +41,14 @@ Partial Public Class KeyGenerationForm
         Me.FormatCombo.SelectedIndex = ResourceTable.ReadInt32(6040)
         Me.FormatCombo.Enabled = (ResourceTable.ReadInt32(6044) <> 0)
         Me.KeyBox.Enabled = (ResourceTable.ReadInt32(6048) <> 0)
-        TextBoxChecker.Apply(Me.InputBox)
+        TextBoxChecker.Invoke(Me.InputBox)
         Me.PasswordBox.Enabled = (ResourceTable.ReadInt32(6052) <> 0)
         Me.BrowseButton.Enabled = (ResourceTable.ReadInt32(6056) <> 0)
         Me.StartButton.Enabled = (ResourceTable.ReadInt32(6060) <> 0)
         Me.DelayBox.Text = CStr(ResourceTable.ReadInt32(6064))
     End Sub
 
-    Private Sub UpdateStatusText(sender As Object, e As EventArgs)
+    Private Sub UpdateStatusText(sender As Object, e As EventArgs) Handles ArchiveCheck.CheckedChanged
         If Me.ArchiveCheck.Checked Then
             Me.PasswordBox.PasswordChar = ChrW(ResourceTable.ReadInt32(6068))
         Else
@@ -56,7 +56,7 @@ Partial Public Class KeyGenerationForm
         End If
     End Sub
 
-    Private Sub OnProgressTick(sender As Object, e As EventArgs)
+    Private Sub OnProgressTick(sender As Object, e As EventArgs) Handles PollTimer.Tick
         ' The step must land exactly on the target value below; otherwise the stop branch is
         ' skipped and Value eventually exceeds Maximum and throws.
         Me.ImportProgress.Value = Me.ImportProgress.Value + ResourceTable.ReadInt32(6076)

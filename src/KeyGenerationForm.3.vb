@@ -1,7 +1,7 @@
 Partial Class KeyGenerationForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub GenerateButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub GenerateButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BrowseButton.Click
         Dim promptDialog As KeyPromptDialog
         Dim keyStoreReady As Boolean
         Dim password As String, userId As String
@@ -25,7 +25,7 @@ Partial Class KeyGenerationForm
         Try
             promptDialog = New KeyPromptDialog(CType(ResourceTable.ReadInt32(6088), KeyPromptMode), StringTable.ReadString(1778))
 
-            promptDialog.PromptText = promptDialog.PromptText & Helpers.ConfirmMessage
+            promptDialog.Message = promptDialog.Message & Helpers.ConfirmMessage
 
             ' A False result only shows a message. Whether to go on is decided by the Result check
             ' below.

@@ -4,7 +4,7 @@ Imports System.Text
 Partial Public Class KeyGenerationForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub OnInputKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub OnInputKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles InputBox.KeyDown
         Try
             ' KeyDown fires before the key reaches the box, so this tests the input text as it was
             ' before this keystroke.
@@ -20,7 +20,7 @@ Partial Public Class KeyGenerationForm
             Throw
         End Try
     End Sub
-    Private Sub OnInputLoad(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnInputLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             EnabledSetter.Invoke(KeyBox, ResourceTable.ReadInt32(6492) <> 0)
         Catch ex As Exception
@@ -28,7 +28,7 @@ Partial Public Class KeyGenerationForm
             Throw
         End Try
     End Sub
-    Private Sub OnPasswordKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub OnPasswordKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles KeyBox.KeyDown
         Try
             ' Only the else branch touches StartButton, so the first branch leaves it in whatever
             ' state it already had.
@@ -66,7 +66,7 @@ Partial Public Class KeyGenerationForm
             Throw
         End Try
     End Sub
-    Private Sub OnModeChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnModeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles AlgorithmCombo.SelectedIndexChanged
         Try
             ' Or evaluates both sides, so DeltaResolver is called twice on every change.
             If DeltaResolver.Invoke(AlgorithmCombo) = ResourceTable.ReadInt32(6528) Or DeltaResolver.Invoke(AlgorithmCombo) = ResourceTable.ReadInt32(6532) Then
@@ -81,7 +81,7 @@ Partial Public Class KeyGenerationForm
             Throw
         End Try
     End Sub
-    Private Sub OnPasswordLengthChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnPasswordLengthChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PasswordBox.TextChanged
         Try
             ' This only ever enables BrowseButton once the length passes the threshold; shortening
             ' the text never disables it here.
@@ -111,7 +111,7 @@ Partial Public Class KeyGenerationForm
         End Try
     End Function
 
-    Private Sub OnLoadClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnLoadClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles StartButton.Click
         Dim lengthText As String, err As Exception
         Try
             Try
@@ -128,9 +128,9 @@ Partial Public Class KeyGenerationForm
                 ServiceHolder131.Invoke(PasswordBox)
                 UpdateStrength()
             Catch err
-                ServiceHolder133.Run(err)
+                ServiceHolder133.Invoke(err)
                 Dim answer As MsgBoxResult = ServiceHolder060.Run(SingletonHolder47.Invoke(err), CType(ResourceTable.ReadInt32(6588), MsgBoxStyle), Nothing)
-                SingletonHolder922.Run()
+                SingletonHolder922.Invoke()
             End Try
         Catch ex As Exception
             ErrorReporter.ReportHandler(ex, Me, sender, e, lengthText, err)
@@ -162,7 +162,7 @@ Partial Public Class KeyGenerationForm
         End Try
     End Function
 
-    Private Sub OnRefreshKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub OnRefreshKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles PasswordBox.KeyDown
         Try
             ' Running on KeyDown, this rates the text as it was before the pressed key.
             UpdateStrength()
@@ -232,7 +232,7 @@ Partial Public Class KeyGenerationForm
 #End Region 'End Identify Strong Password
 
 
-    Private Sub OnDigitKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub OnDigitKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DelayBox.KeyPress
         Try
             ' Keys equal to the table value skip this, which leaves Handled as it was; for the
             ' rest, Handled set to True drops the character before it reaches the box.

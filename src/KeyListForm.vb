@@ -33,7 +33,7 @@ Partial Public Class KeyListForm
     Private Sub KeyListForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ApplyFormSettings()
 
-        PGP_KeyStore = KeyStore.OpenKeyStore(Path.Combine(Helpers.LogFilePath, LocalKeyStoreName), Helpers.DefaultFilePath)
+        PGP_KeyStore = New KeyStore(Path.Combine(Helpers.LogFilePath, LocalKeyStoreName), Helpers.DefaultFilePath)
         PopulateKeyList()
 
         'load key info file data
@@ -81,8 +81,8 @@ Partial Public Class KeyListForm
             a2.FileName = a2.FileName & My.Resources.hardcodedDate126
             a1.FileName = a1.FileName & My.Resources.hardcodedDate3581
 
-            a2.KeyExpired()
-            a1.KeyExpired()
+            a2.Read()
+            a1.Read()
 
             ' An empty ValidUntil starts a 30-day period, e.g. a load on 1 March stores 31 March.
             If a2.ValidUntil = "" Then
@@ -120,10 +120,21 @@ Partial Public Class KeyListForm
 
     End Sub
 
+    ''' <summary>
+    ''' Deletes every key of the open key store, for a trial period that has run out.
+    ''' </summary>
+    Private Sub RemoveKeysP()
+        For Each key As KeyPairInformation In PGP_KeyStore.GetKeys()
+            PGP_KeyStore.DeleteKey(key.KeyId)
+        Next
+        PGP_KeyStore.Save()
+        PopulateKeyList()
+    End Sub
+
     Public Sub PopulateKeyList()
         KeysListView.Items.Clear()
         LocalKeync.Clear() 'reset keys in list
-        Dim keys() As KeyPairInformation = PGP_KeyStore.GetKeyPairs()
+        Dim keys() As KeyPairInformation = PGP_KeyStore.GetKeys()
         Dim i As Integer
         Dim vat As String
         For i = 0 To keys.Length - 1

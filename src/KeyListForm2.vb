@@ -24,7 +24,7 @@ Public Class KeyListForm2
 
     Private Sub chooseKey_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ApplyWindowLayout()
-        mKeyStore = KeyStore.OpenFile(Path.Combine(Helpers.LogFilePath, "keystore.dat"), Helpers.DefaultFilePath)
+        mKeyStore = New KeyStore(Path.Combine(Helpers.LogFilePath, "keystore.dat"), Helpers.DefaultFilePath)
         LoadKeyPairs()
     End Sub
 

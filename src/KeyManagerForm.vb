@@ -75,7 +75,7 @@ Public Class KeyManagerForm
         Dim i As Integer
         For i = 0 To keys.Length - 1 Step 1
             Dim keyType As String = ""
-            If Not keys(i).PrivateKeyRing Is Nothing Then
+            If Not keys(i).PrivateKey Is Nothing Then
                 keyType = keyType & ""
             End If
             ' This order fixes the SubItems indexes the copy handlers read. Only the first user ID

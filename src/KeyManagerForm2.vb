@@ -34,8 +34,8 @@ Public Class KeyManagerForm2
         KeyStorePasswordBox.Focus()
 
         ' load KeyStore from this file
-        KeyStore.Read(Path.Combine(Helpers.LogFilePath, KEY_STORE_FILE_NAME), Helpers.DefaultFilePath)
-        myKeyStore = KeyStore.Create(Path.Combine(Helpers.LogFilePath, KEY_STORE_FILE_NAME), Helpers.DefaultFilePath)
+        myKeyStore = New KeyStore(Path.Combine(Helpers.LogFilePath, KEY_STORE_FILE_NAME), Helpers.DefaultFilePath)
+        myKeyStore = New KeyStore(Path.Combine(Helpers.LogFilePath, KEY_STORE_FILE_NAME), Helpers.DefaultFilePath)
 
         DeleteButton.Enabled = False
 
@@ -49,14 +49,14 @@ Public Class KeyManagerForm2
         ListKeys.Items.Clear()
         myListOfKeys.Clear()
 
-        Dim listKeyPairs() As KeyPairInformation = myKeyStore.ListKeyPairs()
+        Dim listKeyPairs() As KeyPairInformation = myKeyStore.GetKeys()
 
         For i = 0 To listKeyPairs.Length - 1 Step 1
             Dim purpose As String = "Encryption/Decryption"
-            If Not (listKeyPairs(i).KeyEncryptionAlgorithm Is Nothing) Then
+            If Not (listKeyPairs(i).PrivateKey Is Nothing) Then
                 purpose += ", Digital Signature"
             End If
-            Dim item() As String = {Convert.ToString(listKeyPairs(i).KeyId), listKeyPairs(i).KeyIdHex, listKeyPairs(i).Identities(0), listKeyPairs(i).Algorithm, Convert.ToString(listKeyPairs(i).KeySize), purpose, Convert.ToString(listKeyPairs(i).CreationTime), Convert.ToString(listKeyPairs(i).ExpiryTime)}
+            Dim item() As String = {Convert.ToString(listKeyPairs(i).KeyId), listKeyPairs(i).KeyIdHex, listKeyPairs(i).UserIds(0), listKeyPairs(i).Algorithm, Convert.ToString(listKeyPairs(i).KeySize), purpose, Convert.ToString(listKeyPairs(i).CreationTime), Convert.ToString(listKeyPairs(i).ExpirationTime)}
             Dim row As New System.Windows.Forms.ListViewItem(item, 0)
             ListKeys.Items.Add(row)
             ' simply add this to a List(Of KeyPairInformation)
@@ -81,7 +81,7 @@ Public Class KeyManagerForm2
 
         Try
             ' read KeyStore from this file
-            Dim checkedKeyStore As KeyStore = KeyStore.Read(Path.Combine(Helpers.LogFilePath, KEY_STORE_FILE_NAME), Helpers.ComputeSha256Hash(KeyStorePasswordBox.Text.Trim()))
+            Dim checkedKeyStore As KeyStore = New KeyStore(Path.Combine(Helpers.LogFilePath, KEY_STORE_FILE_NAME), Helpers.ComputeSha256Hash(KeyStorePasswordBox.Text.Trim()))
 
             ' still a question for deleting keys
             Dim result As DialogResult

@@ -248,8 +248,8 @@ Public Class MainForm
             stateFile.Mode = KeyPromptMode.File
             ' The file name is added to whatever Path the constructor set, so this assignment must
             ' come after construction and the Mode change.
-            dateFile.Path = dateFile.Path & "\date.dat"
-            stateFile.Path = stateFile.Path & "\state.dat"
+            dateFile.FileName = dateFile.FileName & "\date.dat"
+            stateFile.FileName = stateFile.FileName & "\state.dat"
             If Not dateFile.Read() Then
                 Dim iResult As MsgBoxResult = MsgBox("Could not read the date file.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation)
             End If
@@ -259,42 +259,42 @@ Public Class MainForm
 
             ' An empty value is treated as the first run: a date 30 days ahead is stored, and the
             ' checks below are skipped.
-            If dateFile.Value = "" Then
-                dateFile.Value = CStr(today.AddDays(30))
-                Dim saved As Boolean = dateFile.Write()
-                Dim iResult As MsgBoxResult = MsgBox(dateFile.Value, MsgBoxStyle.OkOnly + MsgBoxStyle.Information)
+            If dateFile.ValidUntil = "" Then
+                dateFile.ValidUntil = CStr(today.AddDays(30))
+                Dim saved As Boolean = dateFile.Save()
+                Dim iResult As MsgBoxResult = MsgBox(dateFile.ValidUntil, MsgBoxStyle.OkOnly + MsgBoxStyle.Information)
                 Exit Sub
             End If
 
             ' CStr and CDate use the current culture, so the stored text must be read back under
             ' the same culture it was written with. A value that cannot be parsed throws and is
             ' caught below.
-            If Date.Compare(CDate(dateFile.Value), today) = 0 Then
+            If Date.Compare(CDate(dateFile.ValidUntil), today) = 0 Then
                 If stateFile.State <> 0 Then
                     Dim iResult As MsgBoxResult = MsgBox("The stored date has been reached.", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "Date Test")
                     ' Every branch moves the stored date to 30 days from today, whatever the state
                     ' value.
-                    dateFile.Value = CStr(today.AddDays(30))
-                    Dim saved As Boolean = dateFile.Write()
+                    dateFile.ValidUntil = CStr(today.AddDays(30))
+                    Dim saved As Boolean = dateFile.Save()
                 Else
                     Dim iResult As MsgBoxResult = MsgBox("The stored date is today.", MsgBoxStyle.OkOnly + MsgBoxStyle.Information)
-                    dateFile.Value = CStr(today.AddDays(30))
-                    Dim saved As Boolean = dateFile.Write()
+                    dateFile.ValidUntil = CStr(today.AddDays(30))
+                    Dim saved As Boolean = dateFile.Save()
                 End If
-            ElseIf Date.Compare(CDate(dateFile.Value), today) < 0 Then
-                Dim iResult As MsgBoxResult = MsgBox("The stored date has passed: " & dateFile.Value, MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "")
+            ElseIf Date.Compare(CDate(dateFile.ValidUntil), today) < 0 Then
+                Dim iResult As MsgBoxResult = MsgBox("The stored date has passed: " & dateFile.ValidUntil, MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "")
                 If stateFile.State <> 0 Then
                     Dim iResult2 As MsgBoxResult = MsgBox("The stored date has been reached.", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "Date Test")
-                    dateFile.Value = CStr(today.AddDays(30))
-                    Dim saved As Boolean = dateFile.Write()
+                    dateFile.ValidUntil = CStr(today.AddDays(30))
+                    Dim saved As Boolean = dateFile.Save()
                 Else
                     Dim iResult2 As MsgBoxResult = MsgBox("The stored date will be renewed.", MsgBoxStyle.OkOnly + MsgBoxStyle.Information)
-                    dateFile.Value = CStr(today.AddDays(30))
-                    Dim saved As Boolean = dateFile.Write()
+                    dateFile.ValidUntil = CStr(today.AddDays(30))
+                    Dim saved As Boolean = dateFile.Save()
                 End If
             End If
 
-            MsgBox(dateFile.Value, MsgBoxStyle.OkOnly + MsgBoxStyle.Information)
+            MsgBox(dateFile.ValidUntil, MsgBoxStyle.OkOnly + MsgBoxStyle.Information)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical)
         End Try

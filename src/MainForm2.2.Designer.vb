@@ -27,4 +27,13 @@ Partial Class MainForm2
     Friend WithEvents NinthButton As System.Windows.Forms.RibbonButton
     Friend WithEvents EleventhPanel As System.Windows.Forms.RibbonPanel
     Friend WithEvents MenuButton As System.Windows.Forms.RibbonButton
+    Friend WithEvents TwelfthPanel As System.Windows.Forms.RibbonPanel
+    Friend WithEvents ThirteenthPanel As System.Windows.Forms.RibbonPanel
+    Friend WithEvents FourteenthPanel As System.Windows.Forms.RibbonPanel
+    Friend WithEvents FifteenthPanel As System.Windows.Forms.RibbonPanel
+    Friend WithEvents TenthButton As System.Windows.Forms.RibbonButton
+    Friend WithEvents EleventhButton As System.Windows.Forms.RibbonButton
+    Friend WithEvents TwelfthButton As System.Windows.Forms.RibbonButton
+    Friend WithEvents ThirteenthButton As System.Windows.Forms.RibbonButton
+    Friend WithEvents FourteenthButton As System.Windows.Forms.RibbonButton
 End Class

@@ -7,7 +7,7 @@ Partial Public Class MainForm2
     
 #Region "Methods"
     
-    Private Sub DecryptFile(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DecryptFile(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim passphraseForm As KeyStorePassphraseForm = Nothing
         Dim call_form As SettingsPromptForm = Nothing
         Dim promptDialog As KeyPromptDialog = Nothing
@@ -34,7 +34,7 @@ Partial Public Class MainForm2
                 
                 FormTextSetter.Invoke(Me, EmberMast.Concatenate(StringTable.ReadString(21583), displayName))
                 
-                promptDialog.Description = EmberMast.Concatenate(promptDialog.Description, StringTable.ReadString(3581))
+                promptDialog.Message = EmberMast.Concatenate(promptDialog.Message, StringTable.ReadString(3581))
                 
                 If Not promptDialog.HasSettings() Then
                     
@@ -98,7 +98,7 @@ Partial Public Class MainForm2
                 ' The true branch opens the existing store and the else branch creates one. Both
                 ' must derive Helpers.DefaultFilePath the same way, or a store created here won't
                 ' open on the next start.
-                If ServiceHolder026.Invoke(MeterHolder.Invoke(Helpers.LogFilePath, StringTable.ReadString(7394))) Then
+                If ServiceHolder026.Run(MeterHolder.Invoke(Helpers.LogFilePath, StringTable.ReadString(7394))) Then
                     
                     ' DefaultFilePath holds the SHA-256 hash of the passphrase, not a path. It is
                     ' the second argument for every store call below.
@@ -121,7 +121,7 @@ Partial Public Class MainForm2
                         _keyStore = SingletonHolder432.Invoke(MeterHolder.Invoke(Helpers.LogFilePath, StringTable.ReadString(7394)), Helpers.DefaultFilePath)
                     Else
                         
-                        Dim failResult As Microsoft.VisualBasic.MsgBoxResult = ServiceHolder060.Invoke(StringTable.ReadString(22709), CType(ResourceTable.ReadInt32(11456), Microsoft.VisualBasic.MsgBoxStyle), StringTable.ReadString(11851))
+                        Dim failResult As Microsoft.VisualBasic.MsgBoxResult = ServiceHolder060.Run(StringTable.ReadString(22709), CType(ResourceTable.ReadInt32(11456), Microsoft.VisualBasic.MsgBoxStyle), StringTable.ReadString(11851))
                         
                         ApplicationExit.Invoke(ResourceTable.ReadInt32(11460))
                     End If
@@ -135,7 +135,7 @@ Partial Public Class MainForm2
                     
                     _keyStore = SingletonHolder432.Invoke(MeterHolder.Invoke(Helpers.LogFilePath, StringTable.ReadString(7394)), Helpers.DefaultFilePath)
                     
-                    ServiceHolder060.Invoke(createdMessage, CType(ResourceTable.ReadInt32(11464), Microsoft.VisualBasic.MsgBoxStyle), StringTable.ReadString(23195))
+                    ServiceHolder060.Run(createdMessage, CType(ResourceTable.ReadInt32(11464), Microsoft.VisualBasic.MsgBoxStyle), StringTable.ReadString(23195))
                     
                     createdListForm = New KeyListForm()
                     
@@ -170,7 +170,7 @@ Partial Public Class MainForm2
                 
                 ' This is the same check applied to the store path above. When it holds, nothing
                 ' is written to the marker.
-                If ServiceHolder026.Invoke(markerPath) Then
+                If ServiceHolder026.Run(markerPath) Then
                     Return
                 End If
                 
@@ -188,7 +188,7 @@ Partial Public Class MainForm2
                 ServiceHolder133.Invoke(ioCaught)
                 ioError = ioCaught
                 
-                Dim ioResult As Microsoft.VisualBasic.MsgBoxResult = ServiceHolder060.Invoke(StringTable.ReadString(23360), CType(ResourceTable.ReadInt32(11496), Microsoft.VisualBasic.MsgBoxStyle), StringTable.ReadString(23423))
+                Dim ioResult As Microsoft.VisualBasic.MsgBoxResult = ServiceHolder060.Run(StringTable.ReadString(23360), CType(ResourceTable.ReadInt32(11496), Microsoft.VisualBasic.MsgBoxStyle), StringTable.ReadString(23423))
                 
                 SingletonHolder922.Invoke()
             Catch passwordCaught As DidiSoft.Pgp.Exceptions.WrongPasswordException
@@ -196,7 +196,7 @@ Partial Public Class MainForm2
                 ServiceHolder133.Invoke(passwordCaught)
                 passwordError = passwordCaught
                 
-                Dim passwordResult As Microsoft.VisualBasic.MsgBoxResult = ServiceHolder060.Invoke(StringTable.ReadString(23434), CType(ResourceTable.ReadInt32(11500), Microsoft.VisualBasic.MsgBoxStyle), StringTable.ReadString(7213))
+                Dim passwordResult As Microsoft.VisualBasic.MsgBoxResult = ServiceHolder060.Run(StringTable.ReadString(23434), CType(ResourceTable.ReadInt32(11500), Microsoft.VisualBasic.MsgBoxStyle), StringTable.ReadString(7213))
                 
                 SingletonHolder09.Invoke()
                 

@@ -27,4 +27,7 @@ Partial Class MainForm2
     Friend WithEvents QuinaryPanel As System.Windows.Forms.RibbonPanel
     Friend WithEvents NonaryButton As System.Windows.Forms.RibbonButton
     Friend WithEvents SenaryPanel As System.Windows.Forms.RibbonPanel
+    Friend WithEvents TrayContextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents TrayMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TrayMenuItem2 As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -5,7 +5,7 @@ Imports System.Drawing.Printing
 Partial Public Class MainForm2
     Inherits Form
 
-    Private Sub OnRibbonItemClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnRibbonItemClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MainRibbon.ActiveTabChanged
         Try
             If HarborLamp.Invoke(ServiceHolder074.Invoke(MainRibbon)) = StringTable.ReadString(17598) Then
                 ' This loop ends only when SingletonHolder1092 returns Nothing, so
@@ -155,7 +155,7 @@ Partial Public Class MainForm2
     End Function
 
     Private Sub OpenSignForm(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim frm As New ChangePassphraseForm
+        Dim frm As New ChangePrivateKeyPassphraseForm
         frm.MdiParent = Me
         frm.Show()
     End Sub

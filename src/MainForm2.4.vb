@@ -201,7 +201,7 @@ Partial Public Class MainForm2
     End Sub
 
 
-    Private Sub ToggleTrayMode(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToggleTrayMode(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
 
         Try
             ' The form and tray icon change only when the CInt of SingletonHolder342.Invoke(Me)
@@ -222,7 +222,7 @@ Partial Public Class MainForm2
     ''' MinimizeToTray and RestoreFromTray run the same three steps in the same order, each with its
     ''' own ResourceTable entries. Keep each pair of entries consistent when editing either handler.
     ''' </summary>
-    Private Sub MinimizeToTray(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub MinimizeToTray(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TrayIcon.MouseDoubleClick
 
         Try
             ShowSetter.Invoke(Me, ResourceTable.ReadInt32(11860) <> 0)
@@ -235,14 +235,14 @@ Partial Public Class MainForm2
     End Sub
 
 
-    Private Sub ShutdownApplication(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShutdownApplication(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrayMenuItem2.Click
 
-        SingletonHolder09.Run()
+        SingletonHolder09.Invoke()
 
     End Sub
 
 
-    Private Sub RestoreFromTray(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RestoreFromTray(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrayMenuItem1.Click
 
         Try
             ShowSetter.Invoke(Me, ResourceTable.ReadInt32(11876) <> 0)

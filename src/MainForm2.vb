@@ -124,4 +124,14 @@ Partial Public Class MainForm2
         InitializeComponent()
     End Sub
 
+    ''' <summary>
+    ''' Reloads _keyPairs from the open key store; False while no store is open.
+    ''' </summary>
+    Private Function RefreshKeyList() As Boolean
+        _keyPairs.Clear()
+        If _keyStore Is Nothing Then Return False
+        _keyPairs.AddRange(_keyStore.GetKeys())
+        Return True
+    End Function
+
 End Class

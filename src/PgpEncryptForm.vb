@@ -90,11 +90,11 @@ Public Class PgpEncryptForm
             MsgBox(StringTable.ReadString(7041), CType(ResourceTable.ReadInt32(9772), MsgBoxStyle), StringTable.ReadString(1657))
         Else
             Try
-                m_KeyStore = KeyStore.OpenFile(Path.Combine(Helpers.LogFilePath, StringTable.ReadString(7394)), Helpers.ComputeSha256Hash(passPhrase))
+                m_KeyStore = New KeyStore(Path.Combine(Helpers.LogFilePath, StringTable.ReadString(7394)), Helpers.ComputeSha256Hash(passPhrase))
 
                 Dim pgp As New PGPLib()
 
-                AddHandler pgp.OnLogEvent, AddressOf Helpers.WriteLogEntry
+                AddHandler pgp.LogEvent, AddressOf Helpers.WriteLogEntry
 
                 pgp.Pgp2Compatible = PgpCompatibleCheck.Checked
                 pgp.VersionHeader = Helpers.SaveDialogTitle

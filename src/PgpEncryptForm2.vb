@@ -121,9 +121,9 @@ Public Class PgpEncryptForm2
                 AddHandler pgpLib.LogEvent, AddressOf Helpers.WriteLogEntry
 
                 ' Encrypt the string with the specified key using the specified options
-                pgpLib.CompressionMode = Pgp2CompatibleBox.Checked
+                pgpLib.Pgp2Compatible = Pgp2CompatibleBox.Checked
                 pgpLib.Comment = CommentBox.Text
-                pgpLib.Version = Helpers.SaveDialogTitle
+                pgpLib.VersionHeader = Helpers.SaveDialogTitle
                 lboolIsNotCancel = False
                 ApplyAlgorithms(pgpLib)
 

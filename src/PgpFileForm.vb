@@ -67,7 +67,7 @@ Public Class PgpFileForm
         End Try
 
         keyPrompt = New KeyPromptDialog(KeyPromptMode.Decrypt, "Decrypt File")
-        keyPrompt.PromptText = keyPrompt.PromptText & Helpers.ConfirmMessage
+        keyPrompt.Message = keyPrompt.Message & Helpers.ConfirmMessage
         Dim shown As Boolean = keyPrompt.ShowPrompt()
 
         If keyPrompt.Result <> DialogResult.OK Then
@@ -80,9 +80,9 @@ Public Class PgpFileForm
                         Exit Sub
                     End If
                 Else
-                    Dim pgpKeyStore As DidiSoft.Pgp.KeyStore = KeyStore.OpenFile(Path.Combine(Helpers.LogFilePath, KeyStoreFileName), Helpers.ComputeSha256Hash(TextKeyStore.Text))
+                    Dim pgpKeyStore As DidiSoft.Pgp.KeyStore = New KeyStore(Path.Combine(Helpers.LogFilePath, KeyStoreFileName), Helpers.ComputeSha256Hash(TextKeyStore.Text))
                     Dim pgp As PGPLib = New PGPLib
-                    AddHandler pgp.LogNotifier, AddressOf Helpers.WriteLogEntry
+                    AddHandler pgp.LogEvent, AddressOf Helpers.WriteLogEntry
                     pgp.Pgp2Compatible = CheckPgp2Compatible.Checked
 
                     Dim mainWindow As MainForm2 = New MainForm2
@@ -124,7 +124,7 @@ Public Class PgpFileForm
     End Sub
 
     Private Sub OnPromptCancelled(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim ret As DialogResult = MessageBox.Show(Helpers.StreamHelper)
+        Dim ret As DialogResult = Helpers.StreamHelper.ShowDialog()
     End Sub
 
     Private Sub txtDataToEncFile_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDataToEncFile.TextChanged

@@ -43,7 +43,7 @@ Public Partial Class PgpForm
     Private Sub GlobalDataSigningOnLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ApplyFormSettings()
         Dim objPgpLib As PGPLib = New PGPLib()
-        AddHandler objPgpLib.Log, AddressOf Helpers.WriteLogEntry
+        AddHandler objPgpLib.LogEvent, AddressOf Helpers.WriteLogEntry
         For Each c As CypherAlgorithm In [Enum].GetValues(GetType(CypherAlgorithm))
             cmbCypher.Items.Add(c.ToString())
             If objPgpLib.Cypher.Equals(c) Then
@@ -95,7 +95,7 @@ Public Partial Class PgpForm
         Dim encryptedString As String
         prompt = New KeyPromptDialog(KeyPromptMode.Confirm, "Encrypt and sign the data?")
         prompt.Message = prompt.Message & Helpers.ConfirmMessage
-        Dim shown As Boolean = prompt.Execute()
+        Dim shown As Boolean = prompt.ShowPrompt()
         If prompt.Result <> Windows.Forms.DialogResult.OK Then
             MsgBox("The operation was cancelled.", MsgBoxStyle.Information, "Encryption")
         Else
@@ -106,9 +106,9 @@ Public Partial Class PgpForm
                     passwrd = Me.txtStringSigningESPassword.Text
                     recepientKeyId = Me.RecipientKeyText.Text
                     mainForm = New MainForm2()
-                    store = KeyStore.OpenFile(System.IO.Path.Combine(Helpers.LogFilePath, KEY_STORE_FILE_NAME), Helpers.DefaultFilePath)
+                    store = New KeyStore(System.IO.Path.Combine(Helpers.LogFilePath, KEY_STORE_FILE_NAME), Helpers.DefaultFilePath)
                     objPgpLib = New PGPLib()
-                    AddHandler objPgpLib.Log, AddressOf Helpers.WriteLogEntry
+                    AddHandler objPgpLib.LogEvent, AddressOf Helpers.WriteLogEntry
                     objPgpLib.Pgp2Compatible = Me.Pgp2CompatibleCheck.Checked
                     objPgpLib.Comment = Me.CommentText.Text
                     objPgpLib.VersionHeader = Helpers.SaveDialogTitle

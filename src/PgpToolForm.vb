@@ -24,11 +24,11 @@ Public Class PgpToolForm
 
 
     Private Sub SelectEncryptionAlgorithms(ByVal PGPLib As PGPLib)
-        PGPLib.CypherAlgorithm = DirectCast([Enum].Parse(GetType(CypherAlgorithm), CStr(cmbCypher.SelectedItem)), CypherAlgorithm)
+        PGPLib.Cypher = DirectCast([Enum].Parse(GetType(CypherAlgorithm), CStr(cmbCypher.SelectedItem)), CypherAlgorithm)
 
-        PGPLib.HashAlgorithm = DirectCast([Enum].Parse(GetType(HashAlgorithm), CStr(cmbHash.SelectedItem)), HashAlgorithm)
+        PGPLib.Hash = DirectCast([Enum].Parse(GetType(HashAlgorithm), CStr(cmbHash.SelectedItem)), HashAlgorithm)
 
-        PGPLib.CompressionAlgorithm = DirectCast([Enum].Parse(GetType(CompressionAlgorithm), CStr(cmbCompression.SelectedItem)), CompressionAlgorithm)
+        PGPLib.Compression = DirectCast([Enum].Parse(GetType(CompressionAlgorithm), CStr(cmbCompression.SelectedItem)), CompressionAlgorithm)
 
     End Sub
 
@@ -51,12 +51,12 @@ Public Class PgpToolForm
 
         Dim PGPLib As PGPLib = New PGPLib()
         ' Attach the logging event handler
-        AddHandler PGPLib.LogMessage, AddressOf Helpers.WriteLogEntry
+        AddHandler PGPLib.LogEvent, AddressOf Helpers.WriteLogEntry
 
         For Each cypher As CypherAlgorithm In [Enum].GetValues(GetType(CypherAlgorithm))
             Dim _int As Integer = cmbCypher.Items.Add(cypher.ToString())
 
-            If PGPLib.CypherAlgorithm.Equals(cypher) Then
+            If PGPLib.Cypher.Equals(cypher) Then
                 cmbCypher.SelectedIndex = cmbCypher.Items.Count - 1
             End If
         Next
@@ -64,7 +64,7 @@ Public Class PgpToolForm
         For Each hash As HashAlgorithm In [Enum].GetValues(GetType(HashAlgorithm))
             Dim _int As Integer = cmbHash.Items.Add(hash.ToString())
 
-            If PGPLib.HashAlgorithm.Equals(hash) Then
+            If PGPLib.Hash.Equals(hash) Then
                 cmbHash.SelectedIndex = cmbHash.Items.Count - 1
             End If
         Next
@@ -72,7 +72,7 @@ Public Class PgpToolForm
         For Each compression As CompressionAlgorithm In [Enum].GetValues(GetType(CompressionAlgorithm))
             Dim _int As Integer = cmbCompression.Items.Add(compression.ToString())
 
-            If PGPLib.CompressionAlgorithm.Equals(compression) Then
+            If PGPLib.Compression.Equals(compression) Then
                 cmbCompression.SelectedIndex = cmbCompression.Items.Count - 1
             End If
         Next
@@ -96,10 +96,10 @@ Public Class PgpToolForm
                 Dim password As String = txtStringSigningESPassword.Text
                 Dim plainString As String = ""
                 Dim pgp As PGPLib = New PGPLib()
-                AddHandler pgp.LogMessage, AddressOf Helpers.WriteLogEntry
+                AddHandler pgp.LogEvent, AddressOf Helpers.WriteLogEntry
                 pgp.Pgp2Compatible = PGP2Compatible.Checked
                 pgp.Comment = _txtComment.Text
-                pgp.Version = Helpers.SaveDialogTitle
+                pgp.VersionHeader = Helpers.SaveDialogTitle
                 Dim store As KeyStore = New KeyStore(Path.Combine(Helpers.LogFilePath, KEY_STORE_FILE), Helpers.DefaultFilePath)
                 store.AutoSave = False
                 Dim signatureValid As Boolean = pgp.DecryptAndVerifyString(encryptedString, store, password, plainString)

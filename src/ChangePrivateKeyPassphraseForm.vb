@@ -1,4 +1,4 @@
-Partial Public Class ChangePassphraseForm
+Partial Public Class ChangePrivateKeyPassphraseForm
 
 
 #Region " Form Events "
@@ -31,8 +31,8 @@ Partial Public Class ChangePassphraseForm
         Try
             keyPrompt = New KeyPromptDialog(CType(ResourceTable.ReadInt32(19644), KeyPromptMode), StringTable.ReadString(1778))
             keyPrompt.Message = keyPrompt.Message & Helpers.ConfirmMessage
-            keyPrompt.Ask()
-            If keyPrompt.Answer <> ResourceTable.ReadInt32(19648) Then
+            keyPrompt.ShowPrompt()
+            If keyPrompt.Result <> ResourceTable.ReadInt32(19648) Then
                 MsgBox(StringTable.ReadString(7041), CType(ResourceTable.ReadInt32(19652), MsgBoxStyle), StringTable.ReadString(1657))
             ElseIf TextBoxKeyStorePath.Text = "" Then
                 MsgBox(StringTable.ReadString(41487), CType(ResourceTable.ReadInt32(19664), MsgBoxStyle), StringTable.ReadString(41560))

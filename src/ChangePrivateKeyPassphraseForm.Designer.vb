@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class ChangePassphraseForm
+Partial Class ChangePrivateKeyPassphraseForm
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -17,11 +17,12 @@ Partial Class ChangePassphraseForm
     End Sub
 
     'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ChangePassphraseForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ChangePrivateKeyPassphraseForm))
         Me.LabelPrivateKeyUser = New System.Windows.Forms.Label()
         Me.LabelKeyStore = New System.Windows.Forms.Label()
         Me.LabelNewPassword = New System.Windows.Forms.Label()
@@ -301,4 +302,5 @@ Partial Class ChangePassphraseForm
     Friend WithEvents CheckBoxShowNewPassword As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBoxShowKeyStore As System.Windows.Forms.CheckBox
     Friend WithEvents LabelTitle As System.Windows.Forms.Label
+    Friend WithEvents ToolTipInfo As System.Windows.Forms.ToolTip
 End Class
