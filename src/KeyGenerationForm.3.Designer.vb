@@ -112,12 +112,12 @@ Partial Public Class KeyGenerationForm
         '
         Me.GeneralTab.Controls.Add(Me.FilterGroup)
         Me.GeneralTab.Controls.Add(Me.OptionsGroup)
+        Me.GeneralTab.BackColor = System.Drawing.Color.Black
         Me.GeneralTab.Location = New System.Drawing.Point(4, 22)
         Me.GeneralTab.Name = "GeneralTab"
         Me.GeneralTab.Size = New System.Drawing.Size(752, 440)
         Me.GeneralTab.TabIndex = 0
         Me.GeneralTab.Text = "General"
-        Me.GeneralTab.UseVisualStyleBackColor = True
         '
         'FilterGroup
         '
@@ -240,7 +240,6 @@ Partial Public Class KeyGenerationForm
         Me.StartButton.Size = New System.Drawing.Size(140, 25)
         Me.StartButton.TabIndex = 12
         Me.StartButton.Text = "&Generate"
-        Me.StartButton.UseVisualStyleBackColor = True
         '
         'OptionsGroup
         '
@@ -344,7 +343,7 @@ Partial Public Class KeyGenerationForm
         '
         Me.StartDatePicker.Location = New System.Drawing.Point(260, 156)
         Me.StartDatePicker.Name = "StartDatePicker"
-        Me.StartDatePicker.Size = New System.Drawing.Size(200, 20)
+        Me.StartDatePicker.Size = New System.Drawing.Size(240, 20)
         Me.StartDatePicker.TabIndex = 9
         '
         'AdvancedTab
@@ -354,12 +353,12 @@ Partial Public Class KeyGenerationForm
         Me.AdvancedTab.Controls.Add(Me.CaptionLabel)
         Me.AdvancedTab.Controls.Add(Me.FooterLabel)
         Me.AdvancedTab.Controls.AddRange(New System.Windows.Forms.Control() {Me.AutoSaveCheck, Me.ConfirmDeleteCheck, Me.Bzip2CheckBox, Me.NoneCheckBox, Me.AllowDragDropCheck, Me.ShowStatusBarCheck, Me.ShowToolbarCheck, Me.ConfirmExitCheck, Me.ReopenLastFileCheck, Me.RememberWindowCheck, Me.CompactModeCheck, Me.CheckSpellingCheck, Me.ShowLineEndingsCheck, Me.ShowTooltipsCheck, Me.AutoUpdateCheck, Me.ShowHiddenFilesCheck, Me.WordWrapCheck, Me.LineNumbersCheck, Me.EnableSoundCheck, Me.HighlightSyntaxCheck, Me.BackupOnSaveCheck, Me.TrimWhitespaceCheck})
+        Me.AdvancedTab.BackColor = System.Drawing.Color.Black
         Me.AdvancedTab.Location = New System.Drawing.Point(4, 22)
         Me.AdvancedTab.Name = "AdvancedTab"
         Me.AdvancedTab.Size = New System.Drawing.Size(752, 440)
         Me.AdvancedTab.TabIndex = 1
         Me.AdvancedTab.Text = "Advanced"
-        Me.AdvancedTab.UseVisualStyleBackColor = True
         '
         'DescriptionLabel
         '
@@ -613,7 +612,6 @@ Partial Public Class KeyGenerationForm
         Me.BrowseButton.Size = New System.Drawing.Size(132, 27)
         Me.BrowseButton.TabIndex = 4
         Me.BrowseButton.Text = "&Create key"
-        Me.BrowseButton.UseVisualStyleBackColor = True
         '
         'KeyGenerationForm
         '

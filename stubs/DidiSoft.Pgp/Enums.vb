@@ -1,5 +1,6 @@
 ' Stands in for the DidiSoft.Pgp OpenPGP library; the OpenPGP work is handed on to BouncyCastle.
-' Cipher, hash and compression values are the RFC 4880 algorithm ids; KeyAlgorithm and EcCurve
+' Cipher, hash and compression values are the RFC 4880 algorithm ids (cipher 0, plaintext, is left
+' out as it cannot encrypt); KeyAlgorithm (RFC 4880/6637 order) and EcCurve (the RFC 6637 curves)
 ' count from 0 because the forms cast combo box indexes to them.
 Namespace DidiSoft.Pgp
 

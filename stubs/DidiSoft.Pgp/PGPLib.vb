@@ -38,34 +38,45 @@ Namespace DidiSoft.Pgp
 
         Public Sub EncryptFile(dataFile As String, ks As KeyStore, recipientId As String, outputFile As String, asciiArmor As Boolean, integrityCheck As Boolean)
             WriteLog("Encrypting " & dataFile & " for " & recipientId)
-            Using input As Stream = File.OpenRead(dataFile), output As Stream = File.Create(outputFile)
+            Dim output As New MemoryStream()
+            Using input As Stream = File.OpenRead(dataFile)
                 Encrypt(input, Path.GetFileName(dataFile), output, ks, recipientId, Nothing, Nothing, asciiArmor, integrityCheck)
             End Using
+            File.WriteAllBytes(outputFile, output.ToArray())
         End Sub
 
         Public Sub SignAndEncryptFile(dataFile As String, ks As KeyStore, privateKeyId As String, privateKeyPassword As String, recipientId As String, outputFile As String, asciiArmor As Boolean, integrityCheck As Boolean)
             WriteLog("Signing " & dataFile & " with " & privateKeyId & " and encrypting it for " & recipientId)
-            Using input As Stream = File.OpenRead(dataFile), output As Stream = File.Create(outputFile)
+            Dim output As New MemoryStream()
+            Using input As Stream = File.OpenRead(dataFile)
                 Encrypt(input, Path.GetFileName(dataFile), output, ks, recipientId, privateKeyId, privateKeyPassword, asciiArmor, integrityCheck)
             End Using
+            File.WriteAllBytes(outputFile, output.ToArray())
         End Sub
 
-        ' Returns the file name stored in the encrypted data.
+        ' Returns the file name stored in the encrypted data. The output file is written only when
+        ' decryption succeeds.
         Public Function DecryptFile(encryptedFile As String, ks As KeyStore, privateKeyPassword As String, outputFile As String) As String
             WriteLog("Decrypting " & encryptedFile)
             Dim originalName As String = Nothing
-            Using input As Stream = File.OpenRead(encryptedFile), output As Stream = File.Create(outputFile)
+            Dim output As New MemoryStream()
+            Using input As Stream = File.OpenRead(encryptedFile)
                 Decrypt(input, output, ks, privateKeyPassword, originalName)
             End Using
+            File.WriteAllBytes(outputFile, output.ToArray())
             Return originalName
         End Function
 
         ' Returns whether the data carried a signature that verifies with a key of the store.
         Public Function DecryptAndVerifyFile(encryptedFile As String, ks As KeyStore, privateKeyPassword As String, outputFile As String) As Boolean
             WriteLog("Decrypting and verifying " & encryptedFile)
-            Using input As Stream = File.OpenRead(encryptedFile), output As Stream = File.Create(outputFile)
-                Return Decrypt(input, output, ks, privateKeyPassword, Nothing)
+            Dim output As New MemoryStream()
+            Dim verified As Boolean
+            Using input As Stream = File.OpenRead(encryptedFile)
+                verified = Decrypt(input, output, ks, privateKeyPassword, Nothing)
             End Using
+            File.WriteAllBytes(outputFile, output.ToArray())
+            Return verified
         End Function
 
         Public Function EncryptString(plainText As String, ks As KeyStore, recipientId As String) As String
