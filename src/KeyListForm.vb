@@ -127,7 +127,6 @@ Partial Public Class KeyListForm
         For Each key As KeyPairInformation In PGP_KeyStore.GetKeys()
             PGP_KeyStore.DeleteKey(key.KeyId)
         Next
-        PGP_KeyStore.Save()
         PopulateKeyList()
     End Sub
 

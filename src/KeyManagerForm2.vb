@@ -35,7 +35,6 @@ Public Class KeyManagerForm2
 
         ' load KeyStore from this file
         myKeyStore = New KeyStore(Path.Combine(Helpers.LogFilePath, KEY_STORE_FILE_NAME), Helpers.DefaultFilePath)
-        myKeyStore = New KeyStore(Path.Combine(Helpers.LogFilePath, KEY_STORE_FILE_NAME), Helpers.DefaultFilePath)
 
         DeleteButton.Enabled = False
 

@@ -303,6 +303,7 @@ Friend NotInheritable Class IrisStone
     End Function
 End Class
 
+' FourteenthButton's large image is one of the hidden resources, so there is none to give.
 Friend NotInheritable Class SingletonHolder130
     Friend Shared Function GetImage() As Image
         Return Nothing

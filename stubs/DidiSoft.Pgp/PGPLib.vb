@@ -38,45 +38,26 @@ Namespace DidiSoft.Pgp
 
         Public Sub EncryptFile(dataFile As String, ks As KeyStore, recipientId As String, outputFile As String, asciiArmor As Boolean, integrityCheck As Boolean)
             WriteLog("Encrypting " & dataFile & " for " & recipientId)
-            Dim output As New MemoryStream()
-            Using input As Stream = File.OpenRead(dataFile)
-                Encrypt(input, Path.GetFileName(dataFile), output, ks, recipientId, Nothing, Nothing, asciiArmor, integrityCheck)
-            End Using
-            File.WriteAllBytes(outputFile, output.ToArray())
+            EncryptToFile(dataFile, ks, recipientId, Nothing, Nothing, outputFile, asciiArmor, integrityCheck)
         End Sub
 
         Public Sub SignAndEncryptFile(dataFile As String, ks As KeyStore, privateKeyId As String, privateKeyPassword As String, recipientId As String, outputFile As String, asciiArmor As Boolean, integrityCheck As Boolean)
             WriteLog("Signing " & dataFile & " with " & privateKeyId & " and encrypting it for " & recipientId)
-            Dim output As New MemoryStream()
-            Using input As Stream = File.OpenRead(dataFile)
-                Encrypt(input, Path.GetFileName(dataFile), output, ks, recipientId, privateKeyId, privateKeyPassword, asciiArmor, integrityCheck)
-            End Using
-            File.WriteAllBytes(outputFile, output.ToArray())
+            EncryptToFile(dataFile, ks, recipientId, privateKeyId, privateKeyPassword, outputFile, asciiArmor, integrityCheck)
         End Sub
 
-        ' Returns the file name stored in the encrypted data. The output file is written only when
-        ' decryption succeeds.
+        ' Returns the file name stored in the encrypted data.
         Public Function DecryptFile(encryptedFile As String, ks As KeyStore, privateKeyPassword As String, outputFile As String) As String
             WriteLog("Decrypting " & encryptedFile)
             Dim originalName As String = Nothing
-            Dim output As New MemoryStream()
-            Using input As Stream = File.OpenRead(encryptedFile)
-                Decrypt(input, output, ks, privateKeyPassword, originalName)
-            End Using
-            File.WriteAllBytes(outputFile, output.ToArray())
+            DecryptToFile(encryptedFile, ks, privateKeyPassword, outputFile, originalName)
             Return originalName
         End Function
 
         ' Returns whether the data carried a signature that verifies with a key of the store.
         Public Function DecryptAndVerifyFile(encryptedFile As String, ks As KeyStore, privateKeyPassword As String, outputFile As String) As Boolean
             WriteLog("Decrypting and verifying " & encryptedFile)
-            Dim output As New MemoryStream()
-            Dim verified As Boolean
-            Using input As Stream = File.OpenRead(encryptedFile)
-                verified = Decrypt(input, output, ks, privateKeyPassword, Nothing)
-            End Using
-            File.WriteAllBytes(outputFile, output.ToArray())
-            Return verified
+            Return DecryptToFile(encryptedFile, ks, privateKeyPassword, outputFile, Nothing)
         End Function
 
         Public Function EncryptString(plainText As String, ks As KeyStore, recipientId As String) As String
@@ -104,6 +85,25 @@ Namespace DidiSoft.Pgp
         Private Sub WriteLog(message As String)
             RaiseEvent LogEvent(Me, New LogEventArgs("PGPLib", message, "Information"))
         End Sub
+
+        Private Sub EncryptToFile(dataFile As String, ks As KeyStore, recipientId As String, privateKeyId As String, privateKeyPassword As String, outputFile As String, asciiArmor As Boolean, integrityCheck As Boolean)
+            Dim output As New MemoryStream()
+            Using input As Stream = File.OpenRead(dataFile)
+                Encrypt(input, Path.GetFileName(dataFile), output, ks, recipientId, privateKeyId, privateKeyPassword, asciiArmor, integrityCheck)
+            End Using
+            File.WriteAllBytes(outputFile, output.ToArray())
+        End Sub
+
+        ' The output file is written only when decryption succeeds.
+        Private Function DecryptToFile(encryptedFile As String, ks As KeyStore, privateKeyPassword As String, outputFile As String, ByRef fileName As String) As Boolean
+            Dim output As New MemoryStream()
+            Dim verified As Boolean
+            Using input As Stream = File.OpenRead(encryptedFile)
+                verified = Decrypt(input, output, ks, privateKeyPassword, fileName)
+            End Using
+            File.WriteAllBytes(outputFile, output.ToArray())
+            Return verified
+        End Function
 
         Private Function EncryptText(plainText As String, ks As KeyStore, recipientId As String, privateKeyId As String, privateKeyPassword As String) As String
             Dim output As New MemoryStream()

@@ -30,41 +30,19 @@ Namespace System.Windows.Forms
         Large
     End Enum
 
-    ' A list that tells its owner when entries come and go.
+    ' A list that tells its owner when an entry is added, so the entry's control is placed.
     Public NotInheritable Class RibbonCollection(Of T)
         Inherits Collection(Of T)
 
         Private ReadOnly _added As Action(Of T, Integer)
-        Private ReadOnly _removed As Action(Of T)
 
-        Friend Sub New(added As Action(Of T, Integer), removed As Action(Of T))
+        Friend Sub New(added As Action(Of T, Integer))
             _added = added
-            _removed = removed
         End Sub
 
         Protected Overrides Sub InsertItem(index As Integer, item As T)
             MyBase.InsertItem(index, item)
             _added(item, index)
-        End Sub
-
-        Protected Overrides Sub SetItem(index As Integer, item As T)
-            _removed(Me(index))
-            MyBase.SetItem(index, item)
-            _added(item, index)
-        End Sub
-
-        Protected Overrides Sub RemoveItem(index As Integer)
-            Dim item As T = Me(index)
-            MyBase.RemoveItem(index)
-            _removed(item)
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            Dim old As New List(Of T)(Me)
-            MyBase.ClearItems()
-            For Each item As T In old
-                _removed(item)
-            Next
         End Sub
 
         Friend Shared Sub Place(parent As Control, child As Control, index As Integer)
@@ -98,7 +76,7 @@ Namespace System.Windows.Forms
         Public ReadOnly Property Tabs As RibbonCollection(Of RibbonTab)
 
         Public Sub New()
-            Tabs = New RibbonCollection(Of RibbonTab)(AddressOf TabAdded, AddressOf TabRemoved)
+            Tabs = New RibbonCollection(Of RibbonTab)(AddressOf TabAdded)
             _strip.Dock = DockStyle.Top
             _strip.AutoSize = True
             _strip.WrapContents = False
@@ -135,16 +113,6 @@ Namespace System.Windows.Forms
             RibbonCollection(Of RibbonTab).Place(_strip, tab.Header, index)
             _host.Controls.Add(tab.Page)
             If _activeTab Is Nothing Then ShowTab(tab)
-        End Sub
-
-        Private Sub TabRemoved(tab As RibbonTab)
-            tab.Owner = Nothing
-            _strip.Controls.Remove(tab.Header)
-            _host.Controls.Remove(tab.Page)
-            If tab Is _activeTab Then
-                _activeTab = Nothing
-                If Tabs.Count > 0 Then ShowTab(Tabs(0))
-            End If
         End Sub
 
         Public Property Minimized As Boolean
@@ -198,9 +166,7 @@ Namespace System.Windows.Forms
         Public ReadOnly Property Panels As RibbonCollection(Of RibbonPanel)
 
         Public Sub New()
-            Panels = New RibbonCollection(Of RibbonPanel)(
-                Sub(p, i) RibbonCollection(Of RibbonPanel).Place(Page, p.Box, i),
-                Sub(p) Page.Controls.Remove(p.Box))
+            Panels = New RibbonCollection(Of RibbonPanel)(Sub(p, i) RibbonCollection(Of RibbonPanel).Place(Page, p.Box, i))
             Header.Appearance = Appearance.Button
             Header.AutoSize = True
             Page.Dock = DockStyle.Fill
@@ -239,9 +205,7 @@ Namespace System.Windows.Forms
         Public ReadOnly Property Items As RibbonCollection(Of RibbonItem)
 
         Public Sub New()
-            Items = New RibbonCollection(Of RibbonItem)(
-                Sub(item, i) RibbonCollection(Of RibbonItem).Place(_flow, item.View, i),
-                Sub(item) _flow.Controls.Remove(item.View))
+            Items = New RibbonCollection(Of RibbonItem)(Sub(item, i) RibbonCollection(Of RibbonItem).Place(_flow, item.View, i))
             Box.AutoSize = True
             Box.AutoSizeMode = AutoSizeMode.GrowAndShrink
             _flow.AutoSize = True
