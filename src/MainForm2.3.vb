@@ -101,7 +101,7 @@ Partial Public Class MainForm2
         End Try
     End Sub
 
-    Private Sub OpenDecryptForm(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenDecryptForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles SecondaryButton.Click
         ' There is no check for an open window here, so each click opens another one.
         Dim frm As New PgpEncryptForm2
         frm.MdiParent = Me
@@ -112,7 +112,7 @@ Partial Public Class MainForm2
         SingletonHolder1062.Invoke(CompressionComboBox, ResourceTable.ReadInt32(11772) <> 0)
     End Sub
 
-    Private Sub OpenKeyManagerForm(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenKeyManagerForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrimaryButton.Click
         ' Same single-window rule as the ribbon handler, but no window state is set afterwards.
         For Each child As Form In Me.MdiChildren
             If child.GetType() = GetType(KeyGenerationForm) Then
@@ -154,31 +154,31 @@ Partial Public Class MainForm2
         Return result
     End Function
 
-    Private Sub OpenSignForm(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenSignForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles QuaternaryButton.Click
         Dim frm As New ChangePrivateKeyPassphraseForm
         frm.MdiParent = Me
         frm.Show()
     End Sub
 
-    Private Sub OpenVerifyForm(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenVerifyForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles FifthButton.Click
         Dim frm As New KeyImportForm
         frm.MdiParent = Me
         frm.Show()
     End Sub
 
-    Private Sub OpenImportKeyForm(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenImportKeyForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles SixthButton.Click
         Dim frm As New PgpKeyExportForm
         frm.MdiParent = Me
         frm.Show()
     End Sub
 
-    Private Sub OpenExportKeyForm(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenExportKeyForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles SeventhButton.Click
         Dim frm As New KeyExportForm
         frm.MdiParent = Me
         frm.Show()
     End Sub
 
-    Private Sub OpenAboutForm(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenAboutForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles EighthButton.Click
         Dim frm As New ExportKeysForm
         frm.MdiParent = Me
         frm.Show()

@@ -7,7 +7,7 @@ Partial Public Class MainForm2
     ''' <summary>
     ''' Handlers without the closing loop open their form next to any child forms already open.
     ''' </summary>
-    Private Sub OpenSearchForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenSearchForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuButton.Click
 
         Dim childForm As Form = New KeyListForm2()
         IrisField.Invoke(childForm, Me)
@@ -16,7 +16,7 @@ Partial Public Class MainForm2
     End Sub
 
 
-    Private Sub OpenOptionsForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenOptionsForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NinthButton.Click
 
         Dim childForm As Form = New KeyManagerForm2()
         IrisField.Invoke(childForm, Me)
@@ -25,7 +25,7 @@ Partial Public Class MainForm2
     End Sub
 
 
-    Private Sub OpenAboutForm2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenAboutForm2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TertiaryButton.Click
 
         Dim childForm As Form = New PgpMainForm()
         IrisField.Invoke(childForm, Me)
@@ -34,7 +34,7 @@ Partial Public Class MainForm2
     End Sub
 
 
-    Private Sub CloseChildrenAndOpenMainForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CloseChildrenAndOpenMainForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuinaryButton.Click
 
         ' The loop asks SingletonHolder1092.Invoke(Me) again on every pass and stops only when it
         ' returns Nothing. Each SingletonHolder442 call must therefore change what the next call
@@ -55,7 +55,7 @@ Partial Public Class MainForm2
     End Sub
 
 
-    Private Sub CloseChildrenAndOpenReportForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CloseChildrenAndOpenReportForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuaternaryButton2.Click
 
         While SingletonHolder1092.Invoke(Me) IsNot Nothing
             SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
@@ -67,7 +67,7 @@ Partial Public Class MainForm2
     End Sub
 
 
-    Private Sub CloseChildrenAndOpenLogForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CloseChildrenAndOpenLogForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SenaryButton.Click
 
         While SingletonHolder1092.Invoke(Me) IsNot Nothing
             SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
@@ -79,7 +79,7 @@ Partial Public Class MainForm2
     End Sub
 
 
-    Private Sub CloseChildrenAndOpenSettingsForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CloseChildrenAndOpenSettingsForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrimaryButton2.Click
 
         While SingletonHolder1092.Invoke(Me) IsNot Nothing
             SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
@@ -91,7 +91,7 @@ Partial Public Class MainForm2
     End Sub
 
 
-    Private Sub CloseChildrenAndOpenHelpForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CloseChildrenAndOpenHelpForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondaryButton2.Click
 
         While SingletonHolder1092.Invoke(Me) IsNot Nothing
             SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
@@ -103,7 +103,7 @@ Partial Public Class MainForm2
     End Sub
 
 
-    Private Sub CloseChildrenAndOpenUsersForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CloseChildrenAndOpenUsersForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TertiaryButton2.Click
 
         While SingletonHolder1092.Invoke(Me) IsNot Nothing
             SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
@@ -115,7 +115,7 @@ Partial Public Class MainForm2
     End Sub
 
 
-    Private Sub CloseChildrenAndOpenExportForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CloseChildrenAndOpenExportForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeptenaryButton.Click
 
         While SingletonHolder1092.Invoke(Me) IsNot Nothing
             SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
@@ -127,14 +127,14 @@ Partial Public Class MainForm2
     End Sub
 
 
-    Private Sub CloseWindow(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CloseWindow(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContextMenuItem.Click
 
         ServiceHolder122.Invoke(Me)
 
     End Sub
 
 
-    Private Sub CloseChildrenAndOpenImportForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CloseChildrenAndOpenImportForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OctonaryButton.Click
 
         While SingletonHolder1092.Invoke(Me) IsNot Nothing
             SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
@@ -146,7 +146,7 @@ Partial Public Class MainForm2
     End Sub
 
 
-    Private Sub StartExternalProgram(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StartExternalProgram(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TwelfthButton.Click
 
         Dim objStartInfo As ProcessStartInfo
 
@@ -168,7 +168,7 @@ Partial Public Class MainForm2
     End Sub
 
 
-    Private Sub CloseChildrenAndOpenPrintForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CloseChildrenAndOpenPrintForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NonaryButton.Click
 
         While SingletonHolder1092.Invoke(Me) IsNot Nothing
             SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
@@ -180,7 +180,7 @@ Partial Public Class MainForm2
     End Sub
 
 
-    Private Sub CloseChildrenAndOpenBackupForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CloseChildrenAndOpenBackupForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThirteenthButton.Click
 
         While SingletonHolder1092.Invoke(Me) IsNot Nothing
             SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
