@@ -18,10 +18,20 @@ Friend NotInheritable Class FileWiper
 
     ''' <summary>
     ''' Overwrites the whole file with random bytes passes times, each pass flushed to disk, then
-    ''' deletes it. Errors are not caught; the file is left in place if a pass fails.
+    ''' deletes it. An I/O or access error ends the wipe quietly and leaves the file in place, so
+    ''' the caller sees it still there and reports the failure.
     ''' </summary>
     Friend Shared Sub OverWipe(ByVal path As String, ByVal passes As Integer)
         Dim buffer(65535) As Byte
+        Try
+            OverWritePasses(path, passes, buffer)
+            File.Delete(path)
+        Catch ex As IOException
+        Catch ex As UnauthorizedAccessException
+        End Try
+    End Sub
+
+    Private Shared Sub OverWritePasses(ByVal path As String, ByVal passes As Integer, ByVal buffer As Byte())
         Using rng As New RNGCryptoServiceProvider()
             For pass As Integer = 1 To passes
                 Using stream As New FileStream(path, FileMode.Open, FileAccess.Write, FileShare.None)
@@ -36,7 +46,6 @@ Friend NotInheritable Class FileWiper
                 End Using
             Next
         End Using
-        File.Delete(path)
     End Sub
 
 End Class

@@ -398,7 +398,7 @@ Partial Public Class KeyGenerationForm
         Me.AutoSaveCheck.Location = New System.Drawing.Point(8, 64)
         Me.AutoSaveCheck.Name = "AutoSaveCheck"
         Me.AutoSaveCheck.TabIndex = 4
-        Me.AutoSaveCheck.Text = "Uncompressed"
+        Me.AutoSaveCheck.Text = "ZIP"
         Me.AutoSaveCheck.UseVisualStyleBackColor = True
         '
         'ConfirmDeleteCheck
@@ -407,7 +407,7 @@ Partial Public Class KeyGenerationForm
         Me.ConfirmDeleteCheck.Location = New System.Drawing.Point(8, 88)
         Me.ConfirmDeleteCheck.Name = "ConfirmDeleteCheck"
         Me.ConfirmDeleteCheck.TabIndex = 5
-        Me.ConfirmDeleteCheck.Text = "ZIP"
+        Me.ConfirmDeleteCheck.Text = "ZLIB"
         Me.ConfirmDeleteCheck.UseVisualStyleBackColor = True
         '
         'Bzip2CheckBox
@@ -416,7 +416,7 @@ Partial Public Class KeyGenerationForm
         Me.Bzip2CheckBox.Location = New System.Drawing.Point(8, 112)
         Me.Bzip2CheckBox.Name = "Bzip2CheckBox"
         Me.Bzip2CheckBox.TabIndex = 6
-        Me.Bzip2CheckBox.Text = "ZLIB"
+        Me.Bzip2CheckBox.Text = "BZIP2"
         Me.Bzip2CheckBox.UseVisualStyleBackColor = True
         '
         'NoneCheckBox
@@ -425,7 +425,7 @@ Partial Public Class KeyGenerationForm
         Me.NoneCheckBox.Location = New System.Drawing.Point(8, 136)
         Me.NoneCheckBox.Name = "NoneCheckBox"
         Me.NoneCheckBox.TabIndex = 7
-        Me.NoneCheckBox.Text = "BZIP2"
+        Me.NoneCheckBox.Text = "Uncompressed"
         Me.NoneCheckBox.UseVisualStyleBackColor = True
         '
         'AllowDragDropCheck

@@ -75,6 +75,23 @@ Public Class MainFormOverWipeTests
     End Sub
 
     <Fact>
+    Public Sub OverWipe_FileInUse_EndsQuietlyAndLeavesFile()
+        Dim target As String = Path.GetTempFileName()
+        Try
+            File.WriteAllText(target, "kept")
+            ' The open handle shares nothing, so the wipe cannot open the file for writing.
+            Using lock As New FileStream(target, FileMode.Open, FileAccess.Read, FileShare.None)
+                Using form As New MainForm()
+                    Assert.Equal(1, ClickOverWipe(form, target))
+                End Using
+            End Using
+            Assert.Equal("kept", File.ReadAllText(target))
+        Finally
+            File.Delete(target)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub OverWipe_DialogCancelled_ReportsMissingFileWithoutError()
         Using form As New MainForm()
             ' "File Does Not Exist" first, then the final message.

@@ -5,6 +5,8 @@ Imports System.Text
 Imports Org.BouncyCastle.Asn1.Sec
 Imports Org.BouncyCastle.Bcpg
 Imports Org.BouncyCastle.Bcpg.OpenPgp
+Imports Org.BouncyCastle.Crypto.Agreement
+Imports Org.BouncyCastle.Crypto.Digests
 Imports Org.BouncyCastle.Crypto.Generators
 Imports Org.BouncyCastle.Crypto.Parameters
 Imports Org.BouncyCastle.Math
@@ -130,15 +132,29 @@ Namespace DidiSoft.Pgp
             Return Encoding.ASCII.GetString(Export(userId, False, True))
         End Function
 
-        ' Generates an RSA key pair: a signing master key and an encryption sub-key of keySize bits.
-        ' ElGamal, DSA and the EC algorithms are not generated here (EC keys: GenerateEccKeyPair).
+        ' Generates a signing master key and an encryption sub-key of keySize bits: RSA, or for
+        ' ELGAMAL and DSA a DSA master key (FIPS 186-3, at most 3072 bits) with an ElGamal sub-key on
+        ' the published MODP group of that size. EC keys come from GenerateEccKeyPair.
         Public Function GenerateKeyPair(keySize As Integer, userId As String, algorithm As KeyAlgorithm, password As String, compressions As CompressionAlgorithm(), hashes As HashAlgorithm(), ciphers As CypherAlgorithm(), Optional expirationDate As Date = Nothing) As KeyPairInformation
+            Dim now As DateTime = DateTime.UtcNow
+            If algorithm = KeyAlgorithm.ELGAMAL OrElse algorithm = KeyAlgorithm.DSA Then
+                Dim dsaSize As Integer = Math.Min(keySize, 3072)
+                Dim domain As New DsaParametersGenerator(New Sha256Digest())
+                domain.Init(New DsaParameterGenerationParameters(dsaSize, If(dsaSize = 1024, 160, 256), 80, Random))
+                Dim signing As New DsaKeyPairGenerator()
+                signing.Init(New DsaKeyGenerationParameters(Random, domain.GenerateParameters()))
+                Dim group As DHParameters = ElGamalGroup(keySize)
+                Dim encryption As New ElGamalKeyPairGenerator()
+                encryption.Init(New ElGamalKeyGenerationParameters(Random, New ElGamalParameters(group.P, group.G)))
+                Return AddKeyPair(New PgpKeyPair(PublicKeyAlgorithmTag.Dsa, signing.GenerateKeyPair(), now),
+                                  New PgpKeyPair(PublicKeyAlgorithmTag.ElGamalEncrypt, encryption.GenerateKeyPair(), now),
+                                  userId, password, compressions, hashes, ciphers, expirationDate, now)
+            End If
             If algorithm <> KeyAlgorithm.RSA Then
-                Throw New PGPException("Generating " & algorithm.ToString() & " keys is not supported; use RSA or an elliptic curve key.")
+                Throw New PGPException("Generating " & algorithm.ToString() & " keys is not supported here; use an elliptic curve key.")
             End If
             Dim generator As New RsaKeyPairGenerator()
             generator.Init(New RsaKeyGenerationParameters(BigInteger.ValueOf(65537), Random, keySize, 100))
-            Dim now As DateTime = DateTime.UtcNow
             Return AddKeyPair(New PgpKeyPair(PublicKeyAlgorithmTag.RsaGeneral, generator.GenerateKeyPair(), now),
                               New PgpKeyPair(PublicKeyAlgorithmTag.RsaGeneral, generator.GenerateKeyPair(), now),
                               userId, password, compressions, hashes, ciphers, expirationDate, now)
@@ -236,6 +252,17 @@ Namespace DidiSoft.Pgp
             If Not String.IsNullOrEmpty(version) Then headers(ArmoredOutputStream.HeaderVersion) = version
             If Not String.IsNullOrEmpty(comment) Then headers(ArmoredOutputStream.HeaderComment) = comment
             Return New ArmoredOutputStream(output, headers, False)
+        End Function
+
+        ' The RFC 2409 / RFC 3526 MODP group of the key sizes the key generation form offers.
+        Private Shared Function ElGamalGroup(keySize As Integer) As DHParameters
+            Select Case keySize
+                Case 1024 : Return DHStandardGroups.rfc2409_1024
+                Case 2048 : Return DHStandardGroups.rfc3526_2048
+                Case 3072 : Return DHStandardGroups.rfc3526_3072
+                Case 4096 : Return DHStandardGroups.rfc3526_4096
+            End Select
+            Throw New PGPException("There is no ElGamal group of " & keySize & " bits; use 1024, 2048, 3072 or 4096.")
         End Function
 
         Private Function Info(ring As PgpPublicKeyRing) As KeyPairInformation
