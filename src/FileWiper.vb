@@ -24,28 +24,24 @@ Friend NotInheritable Class FileWiper
     Friend Shared Sub OverWipe(ByVal path As String, ByVal passes As Integer)
         Dim buffer(65535) As Byte
         Try
-            OverWritePasses(path, passes, buffer)
+            Using rng As New RNGCryptoServiceProvider()
+                For pass As Integer = 1 To passes
+                    Using stream As New FileStream(path, FileMode.Open, FileAccess.Write, FileShare.None)
+                        Dim remaining As Long = stream.Length
+                        While remaining > 0
+                            Dim count As Integer = CInt(Math.Min(remaining, buffer.Length))
+                            rng.GetBytes(buffer)
+                            stream.Write(buffer, 0, count)
+                            remaining -= count
+                        End While
+                        stream.Flush(True)
+                    End Using
+                Next
+            End Using
             File.Delete(path)
         Catch ex As IOException
         Catch ex As UnauthorizedAccessException
         End Try
-    End Sub
-
-    Private Shared Sub OverWritePasses(ByVal path As String, ByVal passes As Integer, ByVal buffer As Byte())
-        Using rng As New RNGCryptoServiceProvider()
-            For pass As Integer = 1 To passes
-                Using stream As New FileStream(path, FileMode.Open, FileAccess.Write, FileShare.None)
-                    Dim remaining As Long = stream.Length
-                    While remaining > 0
-                        Dim count As Integer = CInt(Math.Min(remaining, buffer.Length))
-                        rng.GetBytes(buffer)
-                        stream.Write(buffer, 0, count)
-                        remaining -= count
-                    End While
-                    stream.Flush(True)
-                End Using
-            Next
-        End Using
     End Sub
 
 End Class

@@ -151,7 +151,7 @@ Namespace DidiSoft.Pgp
                                   userId, password, compressions, hashes, ciphers, expirationDate, now)
             End If
             If algorithm <> KeyAlgorithm.RSA Then
-                Throw New PGPException("Generating " & algorithm.ToString() & " keys is not supported here; use an elliptic curve key.")
+                Throw New PGPException("Generating " & algorithm.ToString() & " keys is not supported; use RSA or an elliptic curve key.")
             End If
             Dim generator As New RsaKeyPairGenerator()
             generator.Init(New RsaKeyGenerationParameters(BigInteger.ValueOf(65537), Random, keySize, 100))
