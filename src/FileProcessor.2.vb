@@ -31,9 +31,9 @@ Partial Public Class FileProcessor
                             ' notified below.
                             If IsCancelled Then Exit Try
                             ' A tick fires when index reaches the next multiple of
-                            ' size/(1024*pass), e.g. a 4096-byte file in pass 1 ticks every 4
-                            ' bytes.
-                            If CInt(index) = CInt(ToolbarHolder.Invoke(_sourceFile) / (1024.0 * pass) * progress) Then
+                            ' size/(100/3*pass), so the Byte counter ends the three passes at
+                            ' 100, the percent of the whole wipe.
+                            If CInt(index) = CInt(ToolbarHolder.Invoke(_sourceFile) / (100.0 / 3 * pass) * progress) Then
                                 progress += 1
                                 If Not _progressHandler Is Nothing Then ProgressNotifier.Invoke(_progressHandler, progress)
                             End If
@@ -53,7 +53,7 @@ Partial Public Class FileProcessor
                                 Pacer.Run()
                             End While
                             If IsCancelled Then Exit Try
-                            If CInt(index) = CInt(ToolbarHolder.Invoke(_sourceFile) / (1024.0 * pass) * progress) Then
+                            If CInt(index) = CInt(ToolbarHolder.Invoke(_sourceFile) / (100.0 / 3 * pass) * progress) Then
                                 progress += 1
                                 If Not _progressHandler Is Nothing Then ProgressNotifier.Invoke(_progressHandler, progress)
                             End If
@@ -72,7 +72,7 @@ Partial Public Class FileProcessor
                                 Pacer.Run()
                             End While
                             If IsCancelled Then Exit Try
-                            If CInt(index) = CInt(ToolbarHolder.Invoke(_sourceFile) / (1024.0 * pass) * progress) Then
+                            If CInt(index) = CInt(ToolbarHolder.Invoke(_sourceFile) / (100.0 / 3 * pass) * progress) Then
                                 progress += 1
                                 If Not _progressHandler Is Nothing Then ProgressNotifier.Invoke(_progressHandler, progress)
                             End If
@@ -121,7 +121,7 @@ Partial Public Class FileProcessor
                                 Pacer.Run()
                             End While
                             If IsCancelled Then Exit Try
-                            If CInt(index) = CInt(ToolbarHolder.Invoke(_sourceFile) / (1024.0 * pass) * progress) Then
+                            If CInt(index) = CInt(ToolbarHolder.Invoke(_sourceFile) / (100.0 / 3 * pass) * progress) Then
                                 progress += 1
                                 If Not _progressHandler Is Nothing Then ProgressNotifier.Invoke(_progressHandler, progress)
                             End If
@@ -137,7 +137,7 @@ Partial Public Class FileProcessor
                                 Pacer.Run()
                             End While
                             If IsCancelled Then Exit Try
-                            If CInt(index) = CInt(ToolbarHolder.Invoke(_sourceFile) / (1024.0 * pass) * progress) Then
+                            If CInt(index) = CInt(ToolbarHolder.Invoke(_sourceFile) / (100.0 / 3 * pass) * progress) Then
                                 progress += 1
                                 If Not _progressHandler Is Nothing Then ProgressNotifier.Invoke(_progressHandler, progress)
                             End If

@@ -17,15 +17,18 @@ Partial Public Class FileProcessor
 
         _fileStream = File.Open(PathName, CType(ResourceTable.ReadInt32(3664), FileMode), CType(ResourceTable.ReadInt32(3668), FileAccess), CType(ResourceTable.ReadInt32(3672), FileShare))
 
-        SetAttr(PathName, CType(ResourceTable.ReadInt32(3676), FileAttribute))
+        ' Using closes the handle even when a step below throws.
+        Using _fileStream
+            SetAttr(PathName, CType(ResourceTable.ReadInt32(3676), FileAttribute))
 
-        ' The byte array is written starting from wherever this seek leaves the stream position.
-        Dim f = _fileStream.Seek(ResourceTable.ReadInt32(3680), CType(ResourceTable.ReadInt32(3684), SeekOrigin))
-        _fileStream.Write(ByteArray, ResourceTable.ReadInt32(3688), ByteArray.Length)
-        ' Flush comes before Close so the buffered bytes reach the file before the handle is
-        ' released.
-        _fileStream.Flush()
-        _fileStream.Close()
+            ' The byte array is written starting from wherever this seek leaves the stream position.
+            Dim f = _fileStream.Seek(ResourceTable.ReadInt32(3680), CType(ResourceTable.ReadInt32(3684), SeekOrigin))
+            _fileStream.Write(ByteArray, ResourceTable.ReadInt32(3688), ByteArray.Length)
+            ' Flush comes before Close so the buffered bytes reach the file before the handle is
+            ' released.
+            _fileStream.Flush()
+            _fileStream.Close()
+        End Using
 
     End Sub
 

@@ -27,17 +27,18 @@ Public Class HardwareInfoReader
         ' they stay Nothing.
         For Each managementItem In diskSearcher.Get
             ' A missing property value makes ToString throw, and the constructor does not catch
-            ' it.
+            ' it. The signature is empty on GPT disks, so CStr reads it as Nothing.
             diskModel = managementItem("model").ToString
-            diskSignature = managementItem("signature").ToString
+            diskSignature = CStr(managementItem("signature"))
             diskName = managementItem("Name").ToString
             partitionCount = managementItem("NumberOfPartitions").ToString
         Next
 
         ' Same rule: only the last logical disk is kept. Nothing ties it to the disk kept above.
         For Each managementItem In volumeSearcher.Get()
-            volumeName = managementItem("VolumeName").ToString
-            volumeSerialNumber = managementItem("VolumeSerialNumber").ToString
+            ' A drive with no media has no volume name or serial; CStr keeps them Nothing.
+            volumeName = CStr(managementItem("VolumeName"))
+            volumeSerialNumber = CStr(managementItem("VolumeSerialNumber"))
             driveType = managementItem("DriveType").ToString
             ' The property name is read from StringTable at run time.
             volumeStatus = managementItem(StringTable.ReadString(4163)).ToString

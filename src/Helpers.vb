@@ -291,10 +291,9 @@ Module Helpers
 
             Dim x As New System.Security.Cryptography.MD5CryptoServiceProvider
             Dim FSEncrypted As FileStream
-            ' Opening with OpenOrCreate makes an empty file when the path is missing. That path
-            ' then hashes as empty input. FileShare.None makes this step fail if another handle
-            ' has the file open.
-            FSEncrypted = New FileStream(strfile, FileMode.OpenOrCreate, FileAccess.Write, FileShare.None, 1024)
+            ' A missing path throws FileNotFoundException here. FileShare.None makes this step
+            ' fail if another handle has the file open.
+            FSEncrypted = New FileStream(strfile, FileMode.Open, FileAccess.Read, FileShare.None, 1024)
             FSEncrypted.Close()
             ' The second open only reads and allows others to keep read or write handles.
             FSEncrypted = New FileStream(strfile, FileMode.Open, FileAccess.Read, FileShare.ReadWrite, 1024)

@@ -41,12 +41,12 @@ Public Partial Class KeyDetailsForm
         Helpers.FileSystemHelper.BackupOnSave = False
 
         ' open the current key store
-        currentKeyStore = New KeyStore(Helpers.LogFilePath & ("local.keystore"), Helpers.DefaultFilePath)
+        currentKeyStore = New KeyStore(Path.Combine(Helpers.LogFilePath, KeyStoreFileName), Helpers.DefaultFilePath)
 
         ' get the information of the current key pair
         Dim userKey As KeyPairInformation = GetKeyStore().GetKey(keyId)
 
-        lblKeyIDHex.Text = CStr(userKey.KeyId)
+        lblKeyIDHex.Text = userKey.KeyIdHex
 
         ' list the user ids of the key pair
         For Each userId As String In userKey.UserIds

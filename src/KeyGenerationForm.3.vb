@@ -234,7 +234,7 @@ Partial Class KeyGenerationForm
 
                     If selectedAlgorithm.Equals(CType(ResourceTable.ReadInt32(6344), DidiSoft.Pgp.KeyAlgorithm)) Then
                         curve = FormatCombo.SelectedIndex
-                        _keyStore.GenerateKeyPair(keySize, userId, selectedAlgorithm, keyPassword, GetSelectedAlgorithms(), hashes, ciphers)
+                        _keyStore.GenerateEccKeyPair(curve, userId, keyPassword, GetSelectedAlgorithms(), hashes, ciphers)
 
                     Else
                         GetSelectedAlgorithms()

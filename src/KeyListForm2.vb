@@ -24,7 +24,8 @@ Public Class KeyListForm2
 
     Private Sub chooseKey_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ApplyWindowLayout()
-        mKeyStore = New KeyStore(Path.Combine(Helpers.LogFilePath, "keystore.dat"), Helpers.DefaultFilePath)
+        ' The same store KeyDetailsForm opens to look up the selected key.
+        mKeyStore = New KeyStore(Path.Combine(Helpers.LogFilePath, "local.keystore"), Helpers.DefaultFilePath)
         LoadKeyPairs()
     End Sub
 
@@ -64,6 +65,7 @@ Public Class KeyListForm2
             ' must stay first and numeric for CLng to read it back.
             frmKeyProperties.SetKeyId(CLng(KeyList.Items(KeyList.SelectedIndices(0)).Text))
             Dim result As DialogResult = frmKeyProperties.ShowDialog()
+            frmKeyProperties.Dispose()
         Else
             MessageBox.Show("You must select a key first.")
         End If

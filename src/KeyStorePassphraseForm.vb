@@ -30,6 +30,7 @@ Public Class KeyStorePassphraseForm
             Else
                 passphrase = TxtKeyStorePassphrase.Text
                 TxtKeyStorePassphrase.Text = passphrase
+                Me.DialogResult = DialogResult.OK
                 Me.Close()
             End If
         Catch ex As System.IO.IOException

@@ -153,8 +153,9 @@ Public Class MainForm
                 fs = New FileStream(fileName, FileMode.Open, FileAccess.Read)
                 ' The stream is read to the end, so the result is a 32-byte SHA-256 digest. An
                 ' empty array never matches it, because the lengths differ.
-                data = hashAlg.ComputeHash(fs)
-                fs.Close()
+                Using fs
+                    data = hashAlg.ComputeHash(fs)
+                End Using
             Catch ex As IOException
                 MessageBox.Show("Could not read the file: " & ex.Message)
             End Try
@@ -306,7 +307,12 @@ Public Class MainForm
         hashFile = Helpers.LogFilePath & "notepad.cee"
         ' The literal below is lower-case and the comparison is case-sensitive, so the computed
         ' hash is lower-cased first.
-        Hash = LCase(Helpers.ComputeMd5Hash(hashFile))
+        Try
+            Hash = LCase(Helpers.ComputeMd5Hash(hashFile))
+        Catch ex As IOException
+            MessageBox.Show("Could not read the file: " & ex.Message)
+            Exit Sub
+        End Try
 
         Me.HashTextBox.Text = Hash
 
@@ -364,7 +370,12 @@ Public Class MainForm
         expectedHash = "0f343b0931126a20f133d67c2b018a3b"
         ' This reads from AppDataFolder, while HashButton reads a file of the same name from
         ' LogFilePath.
-        Hash = Me.ComputeMd5Hex(Helpers.AppDataFolder & "notepad.cee")
+        Try
+            Hash = Me.ComputeMd5Hex(Helpers.AppDataFolder & "notepad.cee")
+        Catch ex As IOException
+            MessageBox.Show("Could not read the file: " & ex.Message)
+            Exit Sub
+        End Try
 
         Me.HasherTextBox.Text = Hash
 
@@ -383,8 +394,9 @@ Public Class MainForm
 
         hasher = New MD5CryptoServiceProvider()
         fs = New FileStream(fileName, FileMode.Open, FileAccess.Read, FileShare.Read, 8192)
-        Dim computed As Byte() = hasher.ComputeHash(fs)
-        fs.Close()
+        Using fs
+            Dim computed As Byte() = hasher.ComputeHash(fs)
+        End Using
         ' Hash holds the result of the last ComputeHash call on this instance, so it equals
         ' computed.
         hashBytes = hasher.Hash

@@ -95,6 +95,14 @@ Partial Public Class MainForm2
                 
                 Dim passphraseResult As System.Windows.Forms.DialogResult = SingletonHolder26.Invoke(passphraseForm)
                 
+                ' A dialog closed without OK leaves the same way as a refused prompt, before its
+                ' text can become the store's passphrase.
+                If passphraseResult <> System.Windows.Forms.DialogResult.OK Then
+                    SingletonHolder09.Invoke()
+                    ServiceHolder122.Invoke(Me)
+                    Return
+                End If
+                
                 ' The true branch opens the existing store and the else branch creates one. Both
                 ' must derive Helpers.DefaultFilePath the same way, or a store created here won't
                 ' open on the next start.

@@ -1,6 +1,7 @@
 Imports System.Linq
 Imports System.Windows.Forms
 
+<Collection("Windows")>
 Public Class MainFormOverWipeTests
 
     ''' <summary>
