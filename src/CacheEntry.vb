@@ -67,7 +67,7 @@ Friend Class CacheEntry
                 ' The table is created on first access, so entries that never use metadata
                 ' carry no table.
                 If MetadataTable Is Nothing Then
-                    MetadataTable = SingletonHolder022.CreateHashtable()
+                    MetadataTable = New Hashtable()
                 End If
 
                 Return MetadataTable
@@ -84,7 +84,7 @@ Friend Class CacheEntry
                 ' This reads the field rather than Metadata, so asking whether metadata exists
                 ' never creates the table.
                 If MetadataTable IsNot Nothing Then
-                    Return CollectionHelper.GetCount(MetadataTable) > ResourceTable.ReadInt32(40824)
+                    Return MetadataTable.Count > ResourceTable.ReadInt32(40824)
                 End If
 
                 ' With no table, the answer comes from a stored value rather than a count.

@@ -27,7 +27,7 @@ Partial Public Class FileProcessor
 
             ' Raises the starting progress value before any pass has written anything.
             RaiseEvent ProgressChanged(CByte(ResourceTable.ReadInt32(2880)))
-            Pacer.Run()
+            Application.DoEvents()
 
             Dim bytNextByte As Byte = CByte(ResourceTable.ReadInt32(2884))
             Do
@@ -46,19 +46,19 @@ Partial Public Class FileProcessor
                         ' A new array starts zeroed. Every fill pass writes each index from
                         ' its start position through lngLastIndex, so no byte from an earlier
                         ' pass is left in between.
-                        _buffer = New Byte(CInt(ToolbarHolder.Invoke(_sourceFile) - ResourceTable.ReadInt32(2896)) + ResourceTable.ReadInt32(2900) - 1) {}
+                        _buffer = New Byte(CInt(_sourceFile.Length - ResourceTable.ReadInt32(2896)) + ResourceTable.ReadInt32(2900) - 1) {}
 
                     Case 4
                         ' Resets the progress counter that the threshold test below uses.
                         intgAction = CByte(ResourceTable.ReadInt32(2904))
                         lngPosition = ResourceTable.ReadInt32(2908)
-                        Dim lngLastIndex As Long = ToolbarHolder.Invoke(_sourceFile) - ResourceTable.ReadInt32(2912)
+                        Dim lngLastIndex As Long = _sourceFile.Length - ResourceTable.ReadInt32(2912)
                         While lngPosition <= lngLastIndex
                             _buffer(lngPosition) = CByte(ResourceTable.ReadInt32(2916))
-                            ' Waits here while paused and yields through Pacer on every spin.
+                            ' Waits here while paused and yields through Application.DoEvents on every spin.
                             ' Cancel is checked only after the pause ends.
                             While IsPaused
-                                Pacer.Run()
+                                Application.DoEvents()
                             End While
                             If IsCancelled Then Exit Try
                             ' Progress goes up once, when the position reaches a mark set by
@@ -66,7 +66,7 @@ Partial Public Class FileProcessor
                             ' intgAction moves the mark forward, so each pass reports in steps
                             ' instead of once per byte. CInt on both sides means the match is
                             ' made on whole positions.
-                            If CInt(lngPosition) = CInt(DeltaSink.Execute(ToolbarHolder.Invoke(_sourceFile) / (ResourceTable.ReadDouble(2920) * bytNextByte) * intgAction)) Then
+                            If CInt(lngPosition) = CInt(Math.Round(_sourceFile.Length / (ResourceTable.ReadDouble(2920) * bytNextByte) * intgAction)) Then
                                 intgAction += ResourceTable.ReadInt32(2928)
                                 RaiseEvent ProgressChanged(intgAction)
                             End If
@@ -76,18 +76,18 @@ Partial Public Class FileProcessor
                         ' buffer.
                         lngPosition = ResourceTable.ReadInt32(2936)
                         WriteBytesToFile(strSelectedMsgFilePath, _buffer)
-                        _buffer = New Byte(CInt(ToolbarHolder.Invoke(_sourceFile) - ResourceTable.ReadInt32(2940)) + ResourceTable.ReadInt32(2944) - 1) {}
+                        _buffer = New Byte(CInt(_sourceFile.Length - ResourceTable.ReadInt32(2940)) + ResourceTable.ReadInt32(2944) - 1) {}
 
                     Case 5
                         lngPosition = ResourceTable.ReadInt32(2948)
-                        Dim lngLastIndex As Long = ToolbarHolder.Invoke(_sourceFile) - ResourceTable.ReadInt32(2952)
+                        Dim lngLastIndex As Long = _sourceFile.Length - ResourceTable.ReadInt32(2952)
                         While lngPosition <= lngLastIndex
                             _buffer(lngPosition) = CByte(ResourceTable.ReadInt32(2956))
                             While IsPaused
-                                Pacer.Run()
+                                Application.DoEvents()
                             End While
                             If IsCancelled Then Exit Try
-                            If CInt(lngPosition) = CInt(DeltaSink.Execute(ToolbarHolder.Invoke(_sourceFile) / (ResourceTable.ReadDouble(2960) * bytNextByte) * intgAction)) Then
+                            If CInt(lngPosition) = CInt(Math.Round(_sourceFile.Length / (ResourceTable.ReadDouble(2960) * bytNextByte) * intgAction)) Then
                                 intgAction += ResourceTable.ReadInt32(2968)
                                 RaiseEvent ProgressChanged(intgAction)
                             End If
@@ -95,11 +95,11 @@ Partial Public Class FileProcessor
                         End While
                         lngPosition = ResourceTable.ReadInt32(2976)
                         WriteBytesToFile(strSelectedMsgFilePath, _buffer)
-                        _buffer = New Byte(CInt(ToolbarHolder.Invoke(_sourceFile) - ResourceTable.ReadInt32(2980)) + ResourceTable.ReadInt32(2984) - 1) {}
+                        _buffer = New Byte(CInt(_sourceFile.Length - ResourceTable.ReadInt32(2980)) + ResourceTable.ReadInt32(2984) - 1) {}
 
                     Case 6
                         lngPosition = ResourceTable.ReadInt32(2988)
-                        Dim lngLastIndex As Long = ToolbarHolder.Invoke(_sourceFile) - ResourceTable.ReadInt32(2992)
+                        Dim lngLastIndex As Long = _sourceFile.Length - ResourceTable.ReadInt32(2992)
                         While lngPosition <= lngLastIndex
                             ' Cycles through three fixed byte values. Each branch writes one
                             ' value and points bytPatternIndex at the next, so the buffer
@@ -116,10 +116,10 @@ Partial Public Class FileProcessor
                                     bytPatternIndex = CByte(ResourceTable.ReadInt32(3020))
                             End Select
                             While IsPaused
-                                Pacer.Run()
+                                Application.DoEvents()
                             End While
                             If IsCancelled Then Exit Try
-                            If CInt(lngPosition) = CInt(DeltaSink.Execute(ToolbarHolder.Invoke(_sourceFile) / (ResourceTable.ReadDouble(3024) * bytNextByte) * intgAction)) Then
+                            If CInt(lngPosition) = CInt(Math.Round(_sourceFile.Length / (ResourceTable.ReadDouble(3024) * bytNextByte) * intgAction)) Then
                                 intgAction += ResourceTable.ReadInt32(3032)
                                 RaiseEvent ProgressChanged(intgAction)
                             End If
@@ -133,13 +133,13 @@ Partial Public Class FileProcessor
                         ' below. The pattern just written is handed over together with it, and
                         ' case 25 writes bytPattern1 later.
                         bytPattern1 = New Byte(_buffer.Length - ResourceTable.ReadInt32(3048) + ResourceTable.ReadInt32(3052) - 1) {}
-                        CursorChannel.Invoke(_buffer, bytPattern1, ResourceTable.ReadInt32(3056))
+                        _buffer.CopyTo(bytPattern1, ResourceTable.ReadInt32(3056))
                         WriteBytesToFile(strSelectedMsgFilePath, _buffer)
-                        _buffer = New Byte(CInt(ToolbarHolder.Invoke(_sourceFile) - ResourceTable.ReadInt32(3060)) + ResourceTable.ReadInt32(3064) - 1) {}
+                        _buffer = New Byte(CInt(_sourceFile.Length - ResourceTable.ReadInt32(3060)) + ResourceTable.ReadInt32(3064) - 1) {}
 
                     Case 7
                         lngPosition = ResourceTable.ReadInt32(3068)
-                        Dim lngLastIndex As Long = ToolbarHolder.Invoke(_sourceFile) - ResourceTable.ReadInt32(3072)
+                        Dim lngLastIndex As Long = _sourceFile.Length - ResourceTable.ReadInt32(3072)
                         While lngPosition <= lngLastIndex
                             Select Case bytPatternIndex - ResourceTable.ReadInt32(3076)
                                 Case 0
@@ -153,10 +153,10 @@ Partial Public Class FileProcessor
                                     bytPatternIndex = CByte(ResourceTable.ReadInt32(3100))
                             End Select
                             While IsPaused
-                                Pacer.Run()
+                                Application.DoEvents()
                             End While
                             If IsCancelled Then Exit Try
-                            If CInt(lngPosition) = CInt(DeltaSink.Execute(ToolbarHolder.Invoke(_sourceFile) / (ResourceTable.ReadDouble(3104) * bytNextByte) * intgAction)) Then
+                            If CInt(lngPosition) = CInt(Math.Round(_sourceFile.Length / (ResourceTable.ReadDouble(3104) * bytNextByte) * intgAction)) Then
                                 intgAction += ResourceTable.ReadInt32(3112)
                                 RaiseEvent ProgressChanged(intgAction)
                             End If
@@ -167,13 +167,13 @@ Partial Public Class FileProcessor
                         ' Same as for bytPattern1: the case 26 pass depends on this array and
                         ' writes it later.
                         bytPattern2 = New Byte(_buffer.Length - ResourceTable.ReadInt32(3128) + ResourceTable.ReadInt32(3132) - 1) {}
-                        CursorChannel.Invoke(_buffer, bytPattern2, ResourceTable.ReadInt32(3136))
+                        _buffer.CopyTo(bytPattern2, ResourceTable.ReadInt32(3136))
                         WriteBytesToFile(strSelectedMsgFilePath, _buffer)
-                        _buffer = New Byte(CInt(ToolbarHolder.Invoke(_sourceFile) - ResourceTable.ReadInt32(3140)) + ResourceTable.ReadInt32(3144) - 1) {}
+                        _buffer = New Byte(CInt(_sourceFile.Length - ResourceTable.ReadInt32(3140)) + ResourceTable.ReadInt32(3144) - 1) {}
 
                     Case 8
                         lngPosition = ResourceTable.ReadInt32(3148)
-                        Dim lngLastIndex As Long = ToolbarHolder.Invoke(_sourceFile) - ResourceTable.ReadInt32(3152)
+                        Dim lngLastIndex As Long = _sourceFile.Length - ResourceTable.ReadInt32(3152)
                         While lngPosition <= lngLastIndex
                             Select Case bytPatternIndex - ResourceTable.ReadInt32(3156)
                                 Case 0
@@ -187,10 +187,10 @@ Partial Public Class FileProcessor
                                     bytPatternIndex = CByte(ResourceTable.ReadInt32(3180))
                             End Select
                             While IsPaused
-                                Pacer.Run()
+                                Application.DoEvents()
                             End While
                             If IsCancelled Then Exit Try
-                            If CInt(lngPosition) = CInt(DeltaSink.Execute(ToolbarHolder.Invoke(_sourceFile) / (ResourceTable.ReadDouble(3184) * bytNextByte) * intgAction)) Then
+                            If CInt(lngPosition) = CInt(Math.Round(_sourceFile.Length / (ResourceTable.ReadDouble(3184) * bytNextByte) * intgAction)) Then
                                 intgAction += ResourceTable.ReadInt32(3192)
                                 RaiseEvent ProgressChanged(intgAction)
                             End If
@@ -201,34 +201,34 @@ Partial Public Class FileProcessor
                         ' Same as for bytPattern1: the case 27 pass depends on this array and
                         ' writes it later.
                         bytPattern3 = New Byte(_buffer.Length - ResourceTable.ReadInt32(3208) + ResourceTable.ReadInt32(3212) - 1) {}
-                        CursorChannel.Invoke(_buffer, bytPattern3, ResourceTable.ReadInt32(3216))
+                        _buffer.CopyTo(bytPattern3, ResourceTable.ReadInt32(3216))
                         WriteBytesToFile(strSelectedMsgFilePath, _buffer)
-                        _buffer = New Byte(CInt(ToolbarHolder.Invoke(_sourceFile) - ResourceTable.ReadInt32(3220)) + ResourceTable.ReadInt32(3224) - 1) {}
+                        _buffer = New Byte(CInt(_sourceFile.Length - ResourceTable.ReadInt32(3220)) + ResourceTable.ReadInt32(3224) - 1) {}
 
                     Case 9
                         lngPosition = ResourceTable.ReadInt32(3228)
-                        Dim lngLastIndex As Long = ToolbarHolder.Invoke(_sourceFile) - ResourceTable.ReadInt32(3232)
+                        Dim lngLastIndex As Long = _sourceFile.Length - ResourceTable.ReadInt32(3232)
                         While lngPosition <= lngLastIndex
                             ' Uses the fill value read at the start of the method. The passes
                             ' after this one step it forward.
                             _buffer(lngPosition) = bytFillByte
                             While IsPaused
-                                Pacer.Run()
+                                Application.DoEvents()
                             End While
                             If IsCancelled Then Exit Try
-                            If CInt(lngPosition) = CInt(DeltaSink.Execute(ToolbarHolder.Invoke(_sourceFile) / (ResourceTable.ReadDouble(3236) * bytNextByte) * intgAction)) Then
+                            If CInt(lngPosition) = CInt(Math.Round(_sourceFile.Length / (ResourceTable.ReadDouble(3236) * bytNextByte) * intgAction)) Then
                                 intgAction += ResourceTable.ReadInt32(3244)
                                 RaiseEvent ProgressChanged(intgAction)
                             End If
                             lngPosition = lngPosition + ResourceTable.ReadInt32(3248)
                         End While
                         lngPosition = ResourceTable.ReadInt32(3252)
-                        Pacer.Run()
+                        Application.DoEvents()
                         WriteBytesToFile(strSelectedMsgFilePath, _buffer)
-                        _buffer = New Byte(CInt(ToolbarHolder.Invoke(_sourceFile) - ResourceTable.ReadInt32(3256)) + ResourceTable.ReadInt32(3260) - 1) {}
+                        _buffer = New Byte(CInt(_sourceFile.Length - ResourceTable.ReadInt32(3256)) + ResourceTable.ReadInt32(3260) - 1) {}
                         ' Reports progress from the pass number alone, not from the position
                         ' in the buffer.
-                        RaiseEvent ProgressChanged(CByte(DeltaSink.Execute(ResourceTable.ReadDouble(3264) * bytNextByte)))
+                        RaiseEvent ProgressChanged(CByte(Math.Round(ResourceTable.ReadDouble(3264) * bytNextByte)))
 
                     Case 10, 11, 12, 13, 14, 15, 16, 17, 18, 19, 20, 21, 22, 23
                         ' Steps the fill value before each of these passes, so every pass
@@ -236,14 +236,14 @@ Partial Public Class FileProcessor
                         ' arithmetic keeps it to the range 0 to 255.
                         bytFillByte = bytFillByte + ResourceTable.ReadInt32(3272)
                         lngPosition = ResourceTable.ReadInt32(3276)
-                        Dim lngLastIndex As Long = ToolbarHolder.Invoke(_sourceFile) - ResourceTable.ReadInt32(3280)
+                        Dim lngLastIndex As Long = _sourceFile.Length - ResourceTable.ReadInt32(3280)
                         While lngPosition <= lngLastIndex
                             _buffer(lngPosition) = bytFillByte
                             While IsPaused
-                                Pacer.Run()
+                                Application.DoEvents()
                             End While
                             If IsCancelled Then Exit Try
-                            If CInt(lngPosition) = CInt(DeltaSink.Execute(ToolbarHolder.Invoke(_sourceFile) / (ResourceTable.ReadDouble(3284) * bytNextByte) * intgAction)) Then
+                            If CInt(lngPosition) = CInt(Math.Round(_sourceFile.Length / (ResourceTable.ReadDouble(3284) * bytNextByte) * intgAction)) Then
                                 intgAction += ResourceTable.ReadInt32(3292)
                                 RaiseEvent ProgressChanged(intgAction)
                             End If
@@ -251,19 +251,19 @@ Partial Public Class FileProcessor
                         End While
                         lngPosition = ResourceTable.ReadInt32(3300)
                         WriteBytesToFile(strSelectedMsgFilePath, _buffer)
-                        _buffer = New Byte(CInt(ToolbarHolder.Invoke(_sourceFile) - ResourceTable.ReadInt32(3304)) + ResourceTable.ReadInt32(3308) - 1) {}
+                        _buffer = New Byte(CInt(_sourceFile.Length - ResourceTable.ReadInt32(3304)) + ResourceTable.ReadInt32(3308) - 1) {}
 
                     Case 24
                         bytFillByte = bytFillByte + ResourceTable.ReadInt32(3312)
                         lngPosition = ResourceTable.ReadInt32(3316)
-                        Dim lngLastIndex As Long = ToolbarHolder.Invoke(_sourceFile) - ResourceTable.ReadInt32(3320)
+                        Dim lngLastIndex As Long = _sourceFile.Length - ResourceTable.ReadInt32(3320)
                         While lngPosition <= lngLastIndex
                             _buffer(lngPosition) = bytFillByte
                             While IsPaused
-                                Pacer.Run()
+                                Application.DoEvents()
                             End While
                             If IsCancelled Then Exit Try
-                            If CInt(lngPosition) = CInt(DeltaSink.Execute(ToolbarHolder.Invoke(_sourceFile) / (ResourceTable.ReadDouble(3324) * bytNextByte) * intgAction)) Then
+                            If CInt(lngPosition) = CInt(Math.Round(_sourceFile.Length / (ResourceTable.ReadDouble(3324) * bytNextByte) * intgAction)) Then
                                 intgAction += ResourceTable.ReadInt32(3332)
                                 RaiseEvent ProgressChanged(intgAction)
                             End If
@@ -271,7 +271,7 @@ Partial Public Class FileProcessor
                         End While
                         lngPosition = ResourceTable.ReadInt32(3340)
                         WriteBytesToFile(strSelectedMsgFilePath, _buffer)
-                        _buffer = New Byte(CInt(ToolbarHolder.Invoke(_sourceFile) - ResourceTable.ReadInt32(3344)) + ResourceTable.ReadInt32(3348) - 1) {}
+                        _buffer = New Byte(CInt(_sourceFile.Length - ResourceTable.ReadInt32(3344)) + ResourceTable.ReadInt32(3348) - 1) {}
                         ' Restores the fill value once the stepped passes have ended.
                         bytFillByte = CByte(ResourceTable.ReadInt32(3352))
 
@@ -280,27 +280,27 @@ Partial Public Class FileProcessor
                         ' Writes the array kept by case 6 again. If that pass did not run
                         ' first, bytPattern1 is still Nothing when it is written here.
                         WriteBytesToFile(strSelectedMsgFilePath, bytPattern1)
-                        _buffer = New Byte(CInt(ToolbarHolder.Invoke(_sourceFile) - ResourceTable.ReadInt32(3360)) + ResourceTable.ReadInt32(3364) - 1) {}
+                        _buffer = New Byte(CInt(_sourceFile.Length - ResourceTable.ReadInt32(3360)) + ResourceTable.ReadInt32(3364) - 1) {}
 
                     Case 26
                         RaiseEvent ProgressChanged(CByte(ResourceTable.ReadInt32(3368)))
                         ' Writes the array kept by case 7 again; it depends on that pass
                         ' running first.
                         WriteBytesToFile(strSelectedMsgFilePath, bytPattern2)
-                        _buffer = New Byte(CInt(ToolbarHolder.Invoke(_sourceFile) - ResourceTable.ReadInt32(3372)) + ResourceTable.ReadInt32(3376) - 1) {}
+                        _buffer = New Byte(CInt(_sourceFile.Length - ResourceTable.ReadInt32(3372)) + ResourceTable.ReadInt32(3376) - 1) {}
 
                     Case 27
                         RaiseEvent ProgressChanged(CByte(ResourceTable.ReadInt32(3380)))
                         ' Writes the array kept by case 8 again; it depends on that pass
                         ' running first.
                         WriteBytesToFile(strSelectedMsgFilePath, bytPattern3)
-                        _buffer = New Byte(CInt(ToolbarHolder.Invoke(_sourceFile) - ResourceTable.ReadInt32(3384)) + ResourceTable.ReadInt32(3388) - 1) {}
+                        _buffer = New Byte(CInt(_sourceFile.Length - ResourceTable.ReadInt32(3384)) + ResourceTable.ReadInt32(3388) - 1) {}
 
                     Case 28
                         ' Resets the progress counter before the second set of pattern passes.
                         intgAction = CByte(ResourceTable.ReadInt32(3392))
                         lngPosition = ResourceTable.ReadInt32(3396)
-                        Dim lngLastIndex As Long = ToolbarHolder.Invoke(_sourceFile) - ResourceTable.ReadInt32(3400)
+                        Dim lngLastIndex As Long = _sourceFile.Length - ResourceTable.ReadInt32(3400)
                         While lngPosition <= lngLastIndex
                             ' Same three-value cycle as the earlier pattern passes. These
                             ' passes keep no copy of the result.
@@ -316,10 +316,10 @@ Partial Public Class FileProcessor
                                     bytPatternIndex = CByte(ResourceTable.ReadInt32(3428))
                             End Select
                             While IsPaused
-                                Pacer.Run()
+                                Application.DoEvents()
                             End While
                             If IsCancelled Then Exit Try
-                            If CInt(lngPosition) = CInt(DeltaSink.Execute(ToolbarHolder.Invoke(_sourceFile) / (ResourceTable.ReadDouble(3432) * bytNextByte) * intgAction)) Then
+                            If CInt(lngPosition) = CInt(Math.Round(_sourceFile.Length / (ResourceTable.ReadDouble(3432) * bytNextByte) * intgAction)) Then
                                 intgAction += ResourceTable.ReadInt32(3440)
                                 RaiseEvent ProgressChanged(intgAction)
                             End If
@@ -328,11 +328,11 @@ Partial Public Class FileProcessor
                         lngPosition = ResourceTable.ReadInt32(3448)
                         bytPatternIndex = CByte(ResourceTable.ReadInt32(3452))
                         WriteBytesToFile(strSelectedMsgFilePath, _buffer)
-                        _buffer = New Byte(CInt(ToolbarHolder.Invoke(_sourceFile) - ResourceTable.ReadInt32(3456)) + ResourceTable.ReadInt32(3460) - 1) {}
+                        _buffer = New Byte(CInt(_sourceFile.Length - ResourceTable.ReadInt32(3456)) + ResourceTable.ReadInt32(3460) - 1) {}
 
                     Case 29
                         lngPosition = ResourceTable.ReadInt32(3464)
-                        Dim lngLastIndex As Long = ToolbarHolder.Invoke(_sourceFile) - ResourceTable.ReadInt32(3468)
+                        Dim lngLastIndex As Long = _sourceFile.Length - ResourceTable.ReadInt32(3468)
                         While lngPosition <= lngLastIndex
                             Select Case bytPatternIndex - ResourceTable.ReadInt32(3472)
                                 Case 0
@@ -346,10 +346,10 @@ Partial Public Class FileProcessor
                                     bytPatternIndex = CByte(ResourceTable.ReadInt32(3496))
                             End Select
                             While IsPaused
-                                Pacer.Run()
+                                Application.DoEvents()
                             End While
                             If IsCancelled Then Exit Try
-                            If CInt(lngPosition) = CInt(DeltaSink.Execute(ToolbarHolder.Invoke(_sourceFile) / (ResourceTable.ReadDouble(3500) * bytNextByte) * intgAction)) Then
+                            If CInt(lngPosition) = CInt(Math.Round(_sourceFile.Length / (ResourceTable.ReadDouble(3500) * bytNextByte) * intgAction)) Then
                                 intgAction += ResourceTable.ReadInt32(3508)
                                 RaiseEvent ProgressChanged(intgAction)
                             End If
@@ -358,11 +358,11 @@ Partial Public Class FileProcessor
                         lngPosition = ResourceTable.ReadInt32(3516)
                         bytPatternIndex = CByte(ResourceTable.ReadInt32(3520))
                         WriteBytesToFile(strSelectedMsgFilePath, _buffer)
-                        _buffer = New Byte(CInt(ToolbarHolder.Invoke(_sourceFile) - ResourceTable.ReadInt32(3524)) + ResourceTable.ReadInt32(3528) - 1) {}
+                        _buffer = New Byte(CInt(_sourceFile.Length - ResourceTable.ReadInt32(3524)) + ResourceTable.ReadInt32(3528) - 1) {}
 
                     Case 30
                         lngPosition = ResourceTable.ReadInt32(3532)
-                        Dim lngLastIndex As Long = ToolbarHolder.Invoke(_sourceFile) - ResourceTable.ReadInt32(3536)
+                        Dim lngLastIndex As Long = _sourceFile.Length - ResourceTable.ReadInt32(3536)
                         While lngPosition <= lngLastIndex
                             Select Case bytPatternIndex - ResourceTable.ReadInt32(3540)
                                 Case 0
@@ -376,10 +376,10 @@ Partial Public Class FileProcessor
                                     bytPatternIndex = CByte(ResourceTable.ReadInt32(3564))
                             End Select
                             While IsPaused
-                                Pacer.Run()
+                                Application.DoEvents()
                             End While
                             If IsCancelled Then Exit Try
-                            If CInt(lngPosition) = CInt(DeltaSink.Execute(ToolbarHolder.Invoke(_sourceFile) / (ResourceTable.ReadDouble(3568) * bytNextByte) * intgAction)) Then
+                            If CInt(lngPosition) = CInt(Math.Round(_sourceFile.Length / (ResourceTable.ReadDouble(3568) * bytNextByte) * intgAction)) Then
                                 intgAction += ResourceTable.ReadInt32(3576)
                                 RaiseEvent ProgressChanged(intgAction)
                             End If
@@ -388,7 +388,7 @@ Partial Public Class FileProcessor
                         lngPosition = ResourceTable.ReadInt32(3584)
                         bytPatternIndex = CByte(ResourceTable.ReadInt32(3588))
                         WriteBytesToFile(strSelectedMsgFilePath, _buffer)
-                        _buffer = New Byte(CInt(ToolbarHolder.Invoke(_sourceFile) - ResourceTable.ReadInt32(3592)) + ResourceTable.ReadInt32(3596) - 1) {}
+                        _buffer = New Byte(CInt(_sourceFile.Length - ResourceTable.ReadInt32(3592)) + ResourceTable.ReadInt32(3596) - 1) {}
 
                     Case 31, 32, 33, 34
                         ' These last passes write _buffer as OverwriteWithPattern leaves it.
@@ -411,8 +411,8 @@ Partial Public Class FileProcessor
 
             ' Deletes the file. This runs only after every pass finished with no cancel and no
             ' exception.
-            GatewayResolver.Invoke(ConverterHolder.Invoke(My.Computer), strSelectedMsgFilePath)
-            Pacer.Run()
+            My.Computer.FileSystem.DeleteFile(strSelectedMsgFilePath)
+            Application.DoEvents()
             RaiseEvent WipeCompleted()
         Catch ex As Exception
             RaiseEvent WipeFailed()
@@ -422,7 +422,7 @@ Partial Public Class FileProcessor
         ' only when the flag is set.
         If IsCancelled Then
             RaiseEvent WipeCancelled()
-            Pacer.Run()
+            Application.DoEvents()
         End If
     End Sub
 

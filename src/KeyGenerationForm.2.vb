@@ -41,7 +41,7 @@ Partial Public Class KeyGenerationForm
         Me.FormatCombo.SelectedIndex = ResourceTable.ReadInt32(6040)
         Me.FormatCombo.Enabled = (ResourceTable.ReadInt32(6044) <> 0)
         Me.KeyBox.Enabled = (ResourceTable.ReadInt32(6048) <> 0)
-        TextBoxChecker.Invoke(Me.InputBox)
+        Me.InputBox.Clear()
         Me.PasswordBox.Enabled = (ResourceTable.ReadInt32(6052) <> 0)
         Me.BrowseButton.Enabled = (ResourceTable.ReadInt32(6056) <> 0)
         Me.StartButton.Enabled = (ResourceTable.ReadInt32(6060) <> 0)

@@ -1,3 +1,5 @@
+Imports System.IO
+
 Partial Class KeyGenerationForm
     Inherits System.Windows.Forms.Form
 
@@ -42,7 +44,7 @@ Partial Class KeyGenerationForm
 
             Try
                 password = PasswordBox.Text
-                passwordLength = KernelChannel.Invoke(password)
+                passwordLength = Len(password)
 
                 ' The empty check comes first so an empty passphrase gets its own message rather
                 ' than the too-short one.
@@ -69,15 +71,15 @@ Partial Class KeyGenerationForm
 
                 ' The key store is opened only after the passphrase, name and e-mail checks pass,
                 ' so rejected input never touches it.
-                _keyStore = SingletonHolder432.Invoke(MeterHolder.Invoke(Helpers.LogFilePath, StringTable.ReadString(7394)), Helpers.DefaultFilePath)
-                SingletonHolder67.Invoke(_keyStore, Helpers.SaveDialogTitle)
+                _keyStore = New DidiSoft.Pgp.KeyStore(Path.Combine(Helpers.LogFilePath, StringTable.ReadString(7394)), Helpers.DefaultFilePath)
+                _keyStore.AsciiVersionHeader = Helpers.SaveDialogTitle
                 keyStoreReady = CBool(ResourceTable.ReadInt32(6160))
-                KeyStoreFlagSetter.Invoke(_keyStore, CBool(ResourceTable.ReadInt32(6164)))
+                _keyStore.AutoSave = CBool(ResourceTable.ReadInt32(6164))
 
-                keySize = SpinnerHolder.Invoke(SingletonHolder36.Invoke(SingletonHolder48.Invoke(EncodingCombo)))
+                keySize = CInt(EncodingCombo.SelectedItem.ToString())
 
-                userName = TextEncoder.Invoke(InputBox.Text)
-                userEmail = TextEncoder.Invoke(KeyBox.Text)
+                userName = Trim(InputBox.Text)
+                userEmail = Trim(KeyBox.Text)
 
                 ' The pattern check runs on the encoded e-mail, the same value that goes into the
                 ' user ID.
@@ -90,7 +92,7 @@ Partial Class KeyGenerationForm
                     MsgBox(StringTable.ReadString(7634), CType(ResourceTable.ReadInt32(6176), MsgBoxStyle), StringTable.ReadString(7814))
                 End If
 
-                ServiceHolder044.Invoke(PollTimer)
+                PollTimer.Start()
                 ' The user ID is the name, then a separator, then the e-mail, then a closing
                 ' string; the key store receives it in this form.
                 userId = userName & StringTable.ReadString(7841) & userEmail & StringTable.ReadString(7846)

@@ -1,5 +1,7 @@
 Imports System.Security.Cryptography
 Imports System.Text
+Imports System.Text.RegularExpressions
+Imports Microsoft.VisualBasic.CompilerServices
 
 Partial Public Class KeyGenerationForm
     Inherits System.Windows.Forms.Form
@@ -8,10 +10,10 @@ Partial Public Class KeyGenerationForm
         Try
             ' KeyDown fires before the key reaches the box, so this tests the input text as it was
             ' before this keystroke.
-            If TextComparer.Run(ServiceHolder055.Invoke(InputBox), "", ResourceTable.ReadInt32(6476) <> 0) = ResourceTable.ReadInt32(6480) Then
-                EnabledSetter.Invoke(KeyBox, ResourceTable.ReadInt32(6484) <> 0)
+            If Operators.CompareString(InputBox.Text, "", ResourceTable.ReadInt32(6476) <> 0) = ResourceTable.ReadInt32(6480) Then
+                KeyBox.Enabled = ResourceTable.ReadInt32(6484) <> 0
             Else
-                EnabledSetter.Invoke(KeyBox, ResourceTable.ReadInt32(6488) <> 0)
+                KeyBox.Enabled = ResourceTable.ReadInt32(6488) <> 0
             End If
         Catch ex As Exception
             ErrorReporter.Report(ex, Me, sender, e)
@@ -22,7 +24,7 @@ Partial Public Class KeyGenerationForm
     End Sub
     Private Sub OnInputLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            EnabledSetter.Invoke(KeyBox, ResourceTable.ReadInt32(6492) <> 0)
+            KeyBox.Enabled = ResourceTable.ReadInt32(6492) <> 0
         Catch ex As Exception
             ErrorReporter.Report(ex, Me, sender, e)
             Throw
@@ -32,11 +34,11 @@ Partial Public Class KeyGenerationForm
         Try
             ' Only the else branch touches StartButton, so the first branch leaves it in whatever
             ' state it already had.
-            If TextComparer.Run(ServiceHolder055.Invoke(KeyBox), "", ResourceTable.ReadInt32(6496) <> 0) = ResourceTable.ReadInt32(6500) Then
-                EnabledSetter.Invoke(PasswordBox, ResourceTable.ReadInt32(6504) <> 0)
+            If Operators.CompareString(KeyBox.Text, "", ResourceTable.ReadInt32(6496) <> 0) = ResourceTable.ReadInt32(6500) Then
+                PasswordBox.Enabled = ResourceTable.ReadInt32(6504) <> 0
             Else
-                EnabledSetter.Invoke(PasswordBox, ResourceTable.ReadInt32(6508) <> 0)
-                EnabledSetter.Invoke(StartButton, ResourceTable.ReadInt32(6512) <> 0)
+                PasswordBox.Enabled = ResourceTable.ReadInt32(6508) <> 0
+                StartButton.Enabled = ResourceTable.ReadInt32(6512) <> 0
             End If
         Catch ex As Exception
             ErrorReporter.Report(ex, Me, sender, e)
@@ -47,12 +49,12 @@ Partial Public Class KeyGenerationForm
         Try
             ' A matching key text ends the click here, with no prompt and no change to
             ' PasswordBox.
-            If Helpers.IsMatchPattern(ServiceHolder055.Invoke(KeyBox)) Then
+            If Helpers.IsMatchPattern(KeyBox.Text) Then
                 Return
             End If
-            Dim answer As MsgBoxResult = ServiceHolder060.Run(StringTable.ReadString(8132), CType(ResourceTable.ReadInt32(6516), MsgBoxStyle), StringTable.ReadString(8203))
-            EnabledSetter.Invoke(PasswordBox, ResourceTable.ReadInt32(6520) <> 0)
-            TextBoxChecker.Invoke(KeyBox)
+            Dim answer As MsgBoxResult = MsgBox(StringTable.ReadString(8132), CType(ResourceTable.ReadInt32(6516), MsgBoxStyle), StringTable.ReadString(8203))
+            PasswordBox.Enabled = ResourceTable.ReadInt32(6520) <> 0
+            KeyBox.Clear()
         Catch ex As Exception
             ErrorReporter.Report(ex, Me, sender, e)
             Throw
@@ -60,7 +62,7 @@ Partial Public Class KeyGenerationForm
     End Sub
     Private Sub OnPasswordChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
-            EnabledSetter.Invoke(PasswordBox, ResourceTable.ReadInt32(6524) <> 0)
+            PasswordBox.Enabled = ResourceTable.ReadInt32(6524) <> 0
         Catch ex As Exception
             ErrorReporter.Report(ex, Me, sender, e)
             Throw
@@ -69,12 +71,12 @@ Partial Public Class KeyGenerationForm
     Private Sub OnModeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles AlgorithmCombo.SelectedIndexChanged
         Try
             ' Or evaluates both sides, so DeltaResolver is called twice on every change.
-            If DeltaResolver.Invoke(AlgorithmCombo) = ResourceTable.ReadInt32(6528) Or DeltaResolver.Invoke(AlgorithmCombo) = ResourceTable.ReadInt32(6532) Then
-                EnabledSetter.Invoke(EncodingCombo, ResourceTable.ReadInt32(6536) <> 0)
-                EnabledSetter.Invoke(FormatCombo, ResourceTable.ReadInt32(6540) <> 0)
+            If AlgorithmCombo.SelectedIndex = ResourceTable.ReadInt32(6528) Or AlgorithmCombo.SelectedIndex = ResourceTable.ReadInt32(6532) Then
+                EncodingCombo.Enabled = ResourceTable.ReadInt32(6536) <> 0
+                FormatCombo.Enabled = ResourceTable.ReadInt32(6540) <> 0
             Else
-                EnabledSetter.Invoke(FormatCombo, ResourceTable.ReadInt32(6544) <> 0)
-                EnabledSetter.Invoke(EncodingCombo, ResourceTable.ReadInt32(6548) <> 0)
+                FormatCombo.Enabled = ResourceTable.ReadInt32(6544) <> 0
+                EncodingCombo.Enabled = ResourceTable.ReadInt32(6548) <> 0
             End If
         Catch ex As Exception
             ErrorReporter.Report(ex, Me, sender, e)
@@ -85,8 +87,8 @@ Partial Public Class KeyGenerationForm
         Try
             ' This only ever enables BrowseButton once the length passes the threshold; shortening
             ' the text never disables it here.
-            If KernelChannel.Invoke(ServiceHolder055.Invoke(PasswordBox)) > ResourceTable.ReadInt32(6552) Then
-                EnabledSetter.Invoke(BrowseButton, ResourceTable.ReadInt32(6556) <> 0)
+            If Len(PasswordBox.Text) > ResourceTable.ReadInt32(6552) Then
+                BrowseButton.Enabled = ResourceTable.ReadInt32(6556) <> 0
             End If
         Catch ex As Exception
             ErrorReporter.Report(ex, Me, sender, e)
@@ -116,21 +118,21 @@ Partial Public Class KeyGenerationForm
         Try
             Try
                 ' Too short a value stops here, before PasswordBox is cleared or refilled.
-                If KernelChannel.Invoke(ServiceHolder055.Invoke(DelayBox)) <= ResourceTable.ReadInt32(6576) Then
-                    ServiceHolder060.Run(StringTable.ReadString(8236), CType(ResourceTable.ReadInt32(6580), MsgBoxStyle), StringTable.ReadString(8335))
-                    TextBoxChecker.Invoke(DelayBox)
+                If Len(DelayBox.Text) <= ResourceTable.ReadInt32(6576) Then
+                    MsgBox(StringTable.ReadString(8236), CType(ResourceTable.ReadInt32(6580), MsgBoxStyle), StringTable.ReadString(8335))
+                    DelayBox.Clear()
                     Return
                 End If
-                lengthText = ServiceHolder055.Invoke(DelayBox)
-                EnabledSetter.Invoke(PasswordBox, ResourceTable.ReadInt32(6584) <> 0)
-                TextBoxChecker.Invoke(PasswordBox)
-                SingletonHolder562.Invoke(PasswordBox, ServiceHolder014.Invoke(GenerateRandomString(MetricSink.Run(lengthText))))
-                ServiceHolder131.Invoke(PasswordBox)
+                lengthText = DelayBox.Text
+                PasswordBox.Enabled = ResourceTable.ReadInt32(6584) <> 0
+                PasswordBox.Clear()
+                PasswordBox.Text = GenerateRandomString(CInt(lengthText)).ToString()
+                PasswordBox.Focus()
                 UpdateStrength()
             Catch err
-                ServiceHolder133.Invoke(err)
-                Dim answer As MsgBoxResult = ServiceHolder060.Run(SingletonHolder47.Invoke(err), CType(ResourceTable.ReadInt32(6588), MsgBoxStyle), Nothing)
-                SingletonHolder922.Invoke()
+                ProjectData.SetProjectError(err)
+                Dim answer As MsgBoxResult = MsgBox(err.Message, CType(ResourceTable.ReadInt32(6588), MsgBoxStyle), Nothing)
+                ProjectData.ClearProjectError()
             End Try
         Catch ex As Exception
             ErrorReporter.ReportHandler(ex, Me, sender, e, lengthText, err)
@@ -142,20 +144,20 @@ Partial Public Class KeyGenerationForm
         Dim buffer As Byte(), chars As Char(), charsStr As String, rng As RNGCryptoServiceProvider, result As String, sb As StringBuilder, b As Byte
         Try
             charsStr = StringTable.ReadString(8346)
-            chars = ServiceHolder099.Invoke(charsStr)
-            rng = ServiceHolder042.Run()
+            chars = charsStr.ToCharArray()
+            rng = New RNGCryptoServiceProvider()
             ' The array bound is an upper index, so the buffer holds length - ReadInt32(6592) +
             ' ReadInt32(6596) bytes, one output character each; a bound of -1 gives an empty
             ' string.
             buffer = New Byte(length - ResourceTable.ReadInt32(6592) + ResourceTable.ReadInt32(6596) - 1) {}
-            SingletonHolder192.Invoke(rng, buffer)
-            sb = SingletonHolder482.Run()
+            rng.GetBytes(buffer)
+            sb = New StringBuilder()
             For Each b In buffer
                 ' Each random byte picks a character by remainder; an empty character set makes
                 ' Mod throw DivideByZeroException.
-                ServiceHolder069.Invoke(sb, chars(b Mod chars.Length))
+                sb.Append(chars(b Mod chars.Length))
             Next b
-            Return StringBuilderToString.Invoke(sb)
+            Return sb.ToString()
         Catch ex As Exception
             ErrorReporter.ReportFunction(ex, Me, length, buffer, chars, charsStr, rng, result, sb, b)
             Throw
@@ -178,32 +180,32 @@ Partial Public Class KeyGenerationForm
         ' checks alone.
         Dim password As String, strength As Integer
         Try
-            password = ServiceHolder055.Invoke(PasswordBox)
-            If KernelChannel.Invoke(password) > ResourceTable.ReadInt32(6608) Then
+            password = PasswordBox.Text
+            If Len(password) > ResourceTable.ReadInt32(6608) Then
                 strength += ResourceTable.ReadInt32(6612)
             End If
             ' And evaluates both pattern checks, and both must match to add this score.
-            If FjordMast.Run(password, StringTable.ReadString(8443)) And FjordMast.Run(password, StringTable.ReadString(8454)) Then
+            If Regex.IsMatch(password, StringTable.ReadString(8443)) And Regex.IsMatch(password, StringTable.ReadString(8454)) Then
                 strength += ResourceTable.ReadInt32(6616)
             End If
-            If FjordMast.Run(password, StringTable.ReadString(8465)) Then
+            If Regex.IsMatch(password, StringTable.ReadString(8465)) Then
                 strength += ResourceTable.ReadInt32(6620)
             End If
-            If FjordMast.Run(password, StringTable.ReadString(8472)) Then
+            If Regex.IsMatch(password, StringTable.ReadString(8472)) Then
                 strength += ResourceTable.ReadInt32(6624)
             End If
-            If KernelChannel.Invoke(password) >= ResourceTable.ReadInt32(6628) Then
+            If Len(password) >= ResourceTable.ReadInt32(6628) Then
                 strength += ResourceTable.ReadInt32(6632)
             End If
-            If KernelChannel.Invoke(password) > ResourceTable.ReadInt32(6636) Then
+            If Len(password) > ResourceTable.ReadInt32(6636) Then
                 strength += ResourceTable.ReadInt32(6640)
             End If
-            ServiceHolder115.Invoke(StrengthLabel, ResourceTable.ReadInt32(6644) * strength)
+            StrengthLabel.Width = ResourceTable.ReadInt32(6644) * strength
             ' strength indexes _keyTypeNames directly, so the array must have an entry for every
             ' reachable total or this throws.
-            CaptionSetter.Invoke(StrengthLabel, _keyTypeNames(strength))
-            MetricCache.Invoke(StrengthLabel, CType(ResourceTable.ReadInt32(6648), ContentAlignment))
-            JadeReed.Invoke(StrengthLabel, StrengthColor(strength))
+            StrengthLabel.Text = _keyTypeNames(strength)
+            StrengthLabel.TextAlign = CType(ResourceTable.ReadInt32(6648), ContentAlignment)
+            StrengthLabel.BackColor = StrengthColor(strength)
         Catch ex As Exception
             ErrorReporter.Report(ex, Me, password, strength)
             Throw
@@ -214,13 +216,13 @@ Partial Public Class KeyGenerationForm
         Try
             Select Case level
                 ' Levels 0 and 1 share one colour.
-                Case 0 : Return LabelHolder.Run()
-                Case 1 : Return LabelHolder.Run()
-                Case 2 : Return HarborStone.Run()
-                Case 3 : Return ColorHolder.Run()
-                Case 4 : Return TimerHolder.Run()
-                Case 5 : Return OptionMonitor.Run()
-                Case 6 : Return CacheHolder.Run()
+                Case 0 : Return Color.Red
+                Case 1 : Return Color.Red
+                Case 2 : Return Color.OrangeRed
+                Case 3 : Return Color.Orange
+                Case 4 : Return Color.Gold
+                Case 5 : Return Color.YellowGreen
+                Case 6 : Return Color.Green
                 ' Levels outside 0 to 6 return the default Color, which is Color.Empty.
                 Case Else : Return result
             End Select
@@ -236,8 +238,8 @@ Partial Public Class KeyGenerationForm
         Try
             ' Keys equal to the table value skip this, which leaves Handled as it was; for the
             ' rest, Handled set to True drops the character before it reaches the box.
-            If SingletonHolder90.Invoke(e) <> ResourceTable.ReadInt32(6652) Then
-                HandledSetter.Invoke(e, If(ServiceHolder120.Run(SingletonHolder90.Invoke(e)) Or TextComparer.Run(AccumulatorHolder.Run(SingletonHolder90.Invoke(e)), StringTable.ReadString(3819), ResourceTable.ReadInt32(6656) <> 0) = ResourceTable.ReadInt32(6660), 1, 0) = ResourceTable.ReadInt32(6664))
+            If AscW(e.KeyChar) <> ResourceTable.ReadInt32(6652) Then
+                e.Handled = If(Char.IsDigit(ChrW(AscW(e.KeyChar))) Or Operators.CompareString(ChrW(AscW(e.KeyChar)).ToString(), StringTable.ReadString(3819), ResourceTable.ReadInt32(6656) <> 0) = ResourceTable.ReadInt32(6660), 1, 0) = ResourceTable.ReadInt32(6664)
             End If
         Catch ex As Exception
             ErrorReporter.Report(ex, Me, sender, e)

@@ -1,3 +1,7 @@
+Imports System.IO
+Imports System.Text
+Imports Microsoft.VisualBasic.CompilerServices
+
 Partial Public Class MainForm2
     Inherits Form
 
@@ -32,9 +36,9 @@ Partial Public Class MainForm2
                 
                 displayName = promptDialog.GetDisplayName()
                 
-                FormTextSetter.Invoke(Me, EmberMast.Concatenate(StringTable.ReadString(21583), displayName))
+                Me.Text = String.Concat(StringTable.ReadString(21583), displayName)
                 
-                promptDialog.Message = EmberMast.Concatenate(promptDialog.Message, StringTable.ReadString(3581))
+                promptDialog.Message = String.Concat(promptDialog.Message, StringTable.ReadString(3581))
                 
                 If Not promptDialog.HasSettings() Then
                     
@@ -49,31 +53,31 @@ Partial Public Class MainForm2
                 
                 ' Only the message text uses the shortened name. The form title and marker keep
                 ' the full displayName.
-                If TextSearch.Invoke(displayName, StringTable.ReadString(22553)) Then
+                If displayName.Contains(StringTable.ReadString(22553)) Then
                     
-                    shortName = AnchorField.Invoke(displayName, StringTable.ReadString(22553), StringTable.ReadString(22556))
+                    shortName = displayName.Replace(StringTable.ReadString(22553), StringTable.ReadString(22556))
                     
-                    call_form.MessageText = EmberMast.Concatenate(StringTable.ReadString(22563), shortName)
+                    call_form.MessageText = String.Concat(StringTable.ReadString(22563), shortName)
                 Else
                     
-                    call_form.MessageText = EmberMast.Concatenate(StringTable.ReadString(22563), displayName)
+                    call_form.MessageText = String.Concat(StringTable.ReadString(22563), displayName)
                 End If
                 
-                StartPositionSetter.Invoke(call_form, CType(ResourceTable.ReadInt32(11436), System.Windows.Forms.FormStartPosition))
+                call_form.StartPosition = CType(ResourceTable.ReadInt32(11436), System.Windows.Forms.FormStartPosition)
                 
-                FormTextSetter.Invoke(call_form, StringTable.ReadString(22660))
+                call_form.Text = StringTable.ReadString(22660)
                 
                 call_form.AllowCancel = (ResourceTable.ReadInt32(11440) <> 0)
                 
-                ServiceHolder119.Invoke(call_form, (ResourceTable.ReadInt32(11444) <> 0))
+                call_form.TopMost = (ResourceTable.ReadInt32(11444) <> 0)
                 
                 ' A False result leaves the method before any store or folder is touched, so
                 ' _keyStore keeps its previous value.
                 If Not promptDialog.ShowPrompt(call_form) Then
                     
-                    SingletonHolder09.Invoke()
+                    Application.Exit()
                     
-                    ServiceHolder122.Invoke(Me)
+                    Me.Close()
                     Return
                 End If
                 
@@ -86,74 +90,74 @@ Partial Public Class MainForm2
                 ' before either is used.
                 dataFolder = Helpers.LogFilePath
                 
-                If Not IndexCatalog.Invoke(dataFolder) Then
+                If Not Directory.Exists(dataFolder) Then
                     
-                    Dim createdFolder As System.IO.DirectoryInfo = ServiceHolder116.Invoke(dataFolder)
+                    Dim createdFolder As System.IO.DirectoryInfo = Directory.CreateDirectory(dataFolder)
                 End If
                 
                 passphraseForm = New KeyStorePassphraseForm()
                 
-                Dim passphraseResult As System.Windows.Forms.DialogResult = SingletonHolder26.Invoke(passphraseForm)
+                Dim passphraseResult As System.Windows.Forms.DialogResult = passphraseForm.ShowDialog()
                 
                 ' A dialog closed without OK leaves the same way as a refused prompt, before its
                 ' text can become the store's passphrase.
                 If passphraseResult <> System.Windows.Forms.DialogResult.OK Then
-                    SingletonHolder09.Invoke()
-                    ServiceHolder122.Invoke(Me)
+                    Application.Exit()
+                    Me.Close()
                     Return
                 End If
                 
                 ' The true branch opens the existing store and the else branch creates one. Both
                 ' must derive Helpers.DefaultFilePath the same way, or a store created here won't
                 ' open on the next start.
-                If ServiceHolder026.Run(MeterHolder.Invoke(Helpers.LogFilePath, StringTable.ReadString(7394))) Then
+                If File.Exists(Path.Combine(Helpers.LogFilePath, StringTable.ReadString(7394))) Then
                     
                     ' DefaultFilePath holds the SHA-256 hash of the passphrase, not a path. It is
                     ' the second argument for every store call below.
-                    Helpers.DefaultFilePath = Helpers.ComputeSha256Hash(TextEncoder.Invoke(ServiceHolder055.Invoke(passphraseForm.TxtKeyStorePassphrase)))
+                    Helpers.DefaultFilePath = Helpers.ComputeSha256Hash(Trim(passphraseForm.TxtKeyStorePassphrase.Text))
                     
                     openedListForm = New KeyListForm()
                     
-                    IrisField.Invoke(openedListForm, Me)
+                    openedListForm.MdiParent = Me
                     
-                    SingletonHolder812.Invoke(openedListForm)
+                    openedListForm.Show()
                     
-                    JournalCatalog.Invoke(openedListForm, (ResourceTable.ReadInt32(11448) <> 0))
+                    openedListForm.ControlBox = (ResourceTable.ReadInt32(11448) <> 0)
                     
-                    SliderHolder.Invoke(openedListForm, CType(ResourceTable.ReadInt32(11452), System.Windows.Forms.FormWindowState))
+                    openedListForm.WindowState = CType(ResourceTable.ReadInt32(11452), System.Windows.Forms.FormWindowState)
                     
                     ' _keyStore is assigned only when this check on the store path and hash
                     ' passes. Otherwise the failure message and ApplicationExit run instead.
-                    If SingletonHolder1022.Invoke(MeterHolder.Invoke(Helpers.LogFilePath, StringTable.ReadString(7394)), Helpers.DefaultFilePath) Then
+                    If DidiSoft.Pgp.KeyStore.CheckPassword(Path.Combine(Helpers.LogFilePath, StringTable.ReadString(7394)), Helpers.DefaultFilePath) Then
                         
-                        _keyStore = SingletonHolder432.Invoke(MeterHolder.Invoke(Helpers.LogFilePath, StringTable.ReadString(7394)), Helpers.DefaultFilePath)
+                        _keyStore = New DidiSoft.Pgp.KeyStore(Path.Combine(Helpers.LogFilePath, StringTable.ReadString(7394)), Helpers.DefaultFilePath)
                     Else
                         
-                        Dim failResult As Microsoft.VisualBasic.MsgBoxResult = ServiceHolder060.Run(StringTable.ReadString(22709), CType(ResourceTable.ReadInt32(11456), Microsoft.VisualBasic.MsgBoxStyle), StringTable.ReadString(11851))
+                        Dim failResult As Microsoft.VisualBasic.MsgBoxResult = MsgBox(StringTable.ReadString(22709), CType(ResourceTable.ReadInt32(11456), Microsoft.VisualBasic.MsgBoxStyle), StringTable.ReadString(11851))
                         
-                        ApplicationExit.Invoke(ResourceTable.ReadInt32(11460))
+                        Environment.Exit(ResourceTable.ReadInt32(11460))
                     End If
                 Else
                     
                     ' The message is built before the store exists but is shown only after
-                    ' SingletonHolder432 returns.
-                    createdMessage = SingletonHolder1222.Invoke(StringTable.ReadString(22836), Helpers.LogFilePath, StringTable.ReadString(22901))
+                    ' the KeyStore constructor returns.
+                    createdMessage = String.Concat(StringTable.ReadString(22836), Helpers.LogFilePath, StringTable.ReadString(22901))
                     
-                    Helpers.DefaultFilePath = Helpers.ComputeSha256Hash(TextEncoder.Invoke(ServiceHolder055.Invoke(passphraseForm.TxtKeyStorePassphrase)))
+                    Helpers.DefaultFilePath = Helpers.ComputeSha256Hash(Trim(passphraseForm.TxtKeyStorePassphrase.Text))
                     
-                    _keyStore = SingletonHolder432.Invoke(MeterHolder.Invoke(Helpers.LogFilePath, StringTable.ReadString(7394)), Helpers.DefaultFilePath)
+                    _keyStore = New DidiSoft.Pgp.KeyStore(Path.Combine(Helpers.LogFilePath, StringTable.ReadString(7394)), Helpers.DefaultFilePath)
                     
-                    ServiceHolder060.Run(createdMessage, CType(ResourceTable.ReadInt32(11464), Microsoft.VisualBasic.MsgBoxStyle), StringTable.ReadString(23195))
+                    MsgBox(createdMessage, CType(ResourceTable.ReadInt32(11464), Microsoft.VisualBasic.MsgBoxStyle), StringTable.ReadString(23195))
                     
                     createdListForm = New KeyListForm()
                     
-                    IrisField.Invoke(createdListForm, Me)
+                    createdListForm.MdiParent = Me
                     
-                    SingletonHolder812.Invoke(createdListForm)
+                    createdListForm.Show()
                     
-                    JournalCatalog.Invoke(createdListForm, (ResourceTable.ReadInt32(11468) <> 0))
+                    createdListForm.ControlBox = (ResourceTable.ReadInt32(11468) <> 0)
                     
-                    SliderHolder.Invoke(createdListForm, CType(ResourceTable.ReadInt32(11472), System.Windows.Forms.FormWindowState))
+                    createdListForm.WindowState = CType(ResourceTable.ReadInt32(11472), System.Windows.Forms.FormWindowState)
                 End If
                 
                 ' Errors from RefreshKeyList are handled here so the pattern rules and marker
@@ -163,52 +167,52 @@ Partial Public Class MainForm2
                     Dim keysLoaded As Boolean = RefreshKeyList()
                 Catch caughtError As System.Exception
                     
-                    ServiceHolder133.Invoke(caughtError)
+                    ProjectData.SetProjectError(caughtError)
                     loadError = caughtError
-                    SingletonHolder922.Invoke()
+                    ProjectData.ClearProjectError()
                 End Try
                 
-                CircleHolder.Invoke(Helpers.PatternMatcher.PrimaryRule, ResourceTable.ReadInt32(11476))
+                Helpers.PatternMatcher.PrimaryRule.SelectedIndex = ResourceTable.ReadInt32(11476)
                 
-                CircleHolder.Invoke(Helpers.PatternMatcher.SecondaryRule, ResourceTable.ReadInt32(11480))
+                Helpers.PatternMatcher.SecondaryRule.SelectedIndex = ResourceTable.ReadInt32(11480)
                 
-                CircleHolder.Invoke(Helpers.PatternMatcher.TertiaryRule, ResourceTable.ReadInt32(11484))
+                Helpers.PatternMatcher.TertiaryRule.SelectedIndex = ResourceTable.ReadInt32(11484)
                 
-                markerPath = EmberMast.Concatenate(Helpers.LogFilePath, StringTable.ReadString(23264))
+                markerPath = String.Concat(Helpers.LogFilePath, StringTable.ReadString(23264))
                 
                 ' This is the same check applied to the store path above. When it holds, nothing
                 ' is written to the marker.
-                If ServiceHolder026.Run(markerPath) Then
+                If File.Exists(markerPath) Then
                     Return
                 End If
                 
-                output = GaleGate.Invoke(markerPath)
+                output = File.Create(markerPath)
                 
                 ' The header text always starts with the table string followed by displayName,
                 ' whether or not a short name was found.
-                headerBytes = BannerHolder.Invoke(HarborGate.Invoke((ResourceTable.ReadInt32(11488) <> 0)), EmberMast.Concatenate(StringTable.ReadString(23305), displayName))
+                headerBytes = New UTF8Encoding((ResourceTable.ReadInt32(11488) <> 0)).GetBytes(String.Concat(StringTable.ReadString(23305), displayName))
                 
-                StreamWriteHelper.Invoke(output, headerBytes, ResourceTable.ReadInt32(11492), headerBytes.Length)
+                output.Write(headerBytes, ResourceTable.ReadInt32(11492), headerBytes.Length)
                 
-                ServiceHolder045.Invoke(output)
+                output.Close()
             Catch ioCaught As System.IO.IOException
                 
-                ServiceHolder133.Invoke(ioCaught)
+                ProjectData.SetProjectError(ioCaught)
                 ioError = ioCaught
                 
-                Dim ioResult As Microsoft.VisualBasic.MsgBoxResult = ServiceHolder060.Run(StringTable.ReadString(23360), CType(ResourceTable.ReadInt32(11496), Microsoft.VisualBasic.MsgBoxStyle), StringTable.ReadString(23423))
+                Dim ioResult As Microsoft.VisualBasic.MsgBoxResult = MsgBox(StringTable.ReadString(23360), CType(ResourceTable.ReadInt32(11496), Microsoft.VisualBasic.MsgBoxStyle), StringTable.ReadString(23423))
                 
-                SingletonHolder922.Invoke()
+                ProjectData.ClearProjectError()
             Catch passwordCaught As DidiSoft.Pgp.Exceptions.WrongPasswordException
                 
-                ServiceHolder133.Invoke(passwordCaught)
+                ProjectData.SetProjectError(passwordCaught)
                 passwordError = passwordCaught
                 
-                Dim passwordResult As Microsoft.VisualBasic.MsgBoxResult = ServiceHolder060.Run(StringTable.ReadString(23434), CType(ResourceTable.ReadInt32(11500), Microsoft.VisualBasic.MsgBoxStyle), StringTable.ReadString(7213))
+                Dim passwordResult As Microsoft.VisualBasic.MsgBoxResult = MsgBox(StringTable.ReadString(23434), CType(ResourceTable.ReadInt32(11500), Microsoft.VisualBasic.MsgBoxStyle), StringTable.ReadString(7213))
                 
-                SingletonHolder09.Invoke()
+                Application.Exit()
                 
-                SingletonHolder922.Invoke()
+                ProjectData.ClearProjectError()
             End Try
         Catch reportedError As System.Exception
             ' VB array bounds are upper indexes, so subtracting one yields exactly the count read
@@ -243,31 +247,31 @@ Partial Public Class MainForm2
         Try
             Try
                 
-                controlEnumerator = EnumeratorFactory.Invoke(SingletonHolder152.Invoke(Me))
-                While SingletonHolder1142.Invoke(controlEnumerator)
-                    childControl = CType(SingletonHolder96.Invoke(controlEnumerator), System.Windows.Forms.Control)
+                controlEnumerator = Me.Controls.GetEnumerator()
+                While controlEnumerator.MoveNext()
+                    childControl = CType(controlEnumerator.Current, System.Windows.Forms.Control)
                     If TypeOf childControl Is System.Windows.Forms.MdiClient Then
                         
                         ' Only MdiClient children get this call. Other controls are skipped.
-                        JadeReed.Invoke(childControl, JadeGate.Invoke())
+                        childControl.BackColor = Color.White
                     End If
                 End While
             Finally
                 ' TypeOf is False for Nothing, so disposal is skipped if EnumeratorFactory failed.
                 If TypeOf controlEnumerator Is System.IDisposable Then
-                    ServiceHolder097.Invoke(TryCast(controlEnumerator, System.IDisposable))
+                    TryCast(controlEnumerator, System.IDisposable).Dispose()
                 End If
             End Try
             
-            FormFlagSetter.Invoke(Me, (ResourceTable.ReadInt32(11580) <> 0))
+            Me.IsMdiContainer = (ResourceTable.ReadInt32(11580) <> 0)
             
-            ' Helpers.LogWriter goes through the same IrisField and SingletonHolder812 calls as
+            ' Helpers.LogWriter gets the same MdiParent and Show calls as
             ' the key list forms.
-            SliderHolder.Invoke(Helpers.LogWriter, CType(ResourceTable.ReadInt32(11584), System.Windows.Forms.FormWindowState))
+            Helpers.LogWriter.WindowState = CType(ResourceTable.ReadInt32(11584), System.Windows.Forms.FormWindowState)
             
-            IrisField.Invoke(Helpers.LogWriter, Me)
+            Helpers.LogWriter.MdiParent = Me
             
-            SingletonHolder812.Invoke(Helpers.LogWriter)
+            Helpers.LogWriter.Show()
         Catch ex As System.Exception
             
             ' childControl is the last control enumerated, or Nothing if the failure came before

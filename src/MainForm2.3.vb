@@ -7,11 +7,11 @@ Partial Public Class MainForm2
 
     Private Sub OnRibbonItemClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MainRibbon.ActiveTabChanged
         Try
-            If HarborLamp.Invoke(ServiceHolder074.Invoke(MainRibbon)) = StringTable.ReadString(17598) Then
-                ' This loop ends only when SingletonHolder1092 returns Nothing, so
-                ' SingletonHolder442 must eventually make that happen or the click never finishes.
-                While SingletonHolder1092.Invoke(Me) IsNot Nothing
-                    SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
+            If MainRibbon.ActiveTab.Text = StringTable.ReadString(17598) Then
+                ' This loop ends only when ActiveMdiChild is Nothing, so
+                ' Close must eventually make that happen or the click never finishes.
+                While Me.ActiveMdiChild IsNot Nothing
+                    Me.ActiveMdiChild.Close()
                 End While
                 ' Only one window of each type is kept: an open one is brought forward and the sub
                 ' exits before a second is created.
@@ -28,13 +28,13 @@ Partial Public Class MainForm2
                 ' than as a separate top-level one.
                 frm.MdiParent = Me
                 frm.Show()
-                JournalCatalog.Invoke(frm, ResourceTable.ReadInt32(11604) <> 0)
+                frm.ControlBox = ResourceTable.ReadInt32(11604) <> 0
                 ' The window state is applied only to a newly created window; an existing one
                 ' keeps its current state.
                 frm.WindowState = CType(ResourceTable.ReadInt32(11608), FormWindowState)
-            ElseIf HarborLamp.Invoke(ServiceHolder074.Invoke(MainRibbon)) = StringTable.ReadString(17550) Then
-                While SingletonHolder1092.Invoke(Me) IsNot Nothing
-                    SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
+            ElseIf MainRibbon.ActiveTab.Text = StringTable.ReadString(17550) Then
+                While Me.ActiveMdiChild IsNot Nothing
+                    Me.ActiveMdiChild.Close()
                 End While
                 For Each child As Form In Me.MdiChildren
                     If child.GetType() = GetType(KeyGenerationForm) Then
@@ -45,11 +45,11 @@ Partial Public Class MainForm2
                 Dim frm As New KeyGenerationForm
                 frm.MdiParent = Me
                 frm.Show()
-                JournalCatalog.Invoke(frm, ResourceTable.ReadInt32(11628) <> 0)
+                frm.ControlBox = ResourceTable.ReadInt32(11628) <> 0
                 frm.WindowState = CType(ResourceTable.ReadInt32(11632), FormWindowState)
-            ElseIf HarborLamp.Invoke(ServiceHolder074.Invoke(MainRibbon)) = StringTable.ReadString(17777) Then
-                While SingletonHolder1092.Invoke(Me) IsNot Nothing
-                    SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
+            ElseIf MainRibbon.ActiveTab.Text = StringTable.ReadString(17777) Then
+                While Me.ActiveMdiChild IsNot Nothing
+                    Me.ActiveMdiChild.Close()
                 End While
                 For Each child As Form In Me.MdiChildren
                     If child.GetType() = GetType(PgpEncryptForm2) Then
@@ -60,11 +60,11 @@ Partial Public Class MainForm2
                 Dim frm As New PgpEncryptForm2
                 frm.MdiParent = Me
                 frm.Show()
-                JournalCatalog.Invoke(frm, ResourceTable.ReadInt32(11652) <> 0)
+                frm.ControlBox = ResourceTable.ReadInt32(11652) <> 0
                 frm.WindowState = CType(ResourceTable.ReadInt32(11656), FormWindowState)
-            ElseIf HarborLamp.Invoke(ServiceHolder074.Invoke(MainRibbon)) = StringTable.ReadString(17342) Then
-                While SingletonHolder1092.Invoke(Me) IsNot Nothing
-                    SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
+            ElseIf MainRibbon.ActiveTab.Text = StringTable.ReadString(17342) Then
+                While Me.ActiveMdiChild IsNot Nothing
+                    Me.ActiveMdiChild.Close()
                 End While
                 For Each child As Form In Me.MdiChildren
                     If child.GetType() = GetType(KeyListForm) Then
@@ -75,11 +75,11 @@ Partial Public Class MainForm2
                 Dim frm As New KeyListForm
                 frm.MdiParent = Me
                 frm.Show()
-                JournalCatalog.Invoke(frm, ResourceTable.ReadInt32(11676) <> 0)
+                frm.ControlBox = ResourceTable.ReadInt32(11676) <> 0
                 frm.WindowState = CType(ResourceTable.ReadInt32(11680), FormWindowState)
-            ElseIf HarborLamp.Invoke(ServiceHolder074.Invoke(MainRibbon)) = StringTable.ReadString(17922) Then
-                While SingletonHolder1092.Invoke(Me) IsNot Nothing
-                    SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
+            ElseIf MainRibbon.ActiveTab.Text = StringTable.ReadString(17922) Then
+                While Me.ActiveMdiChild IsNot Nothing
+                    Me.ActiveMdiChild.Close()
                 End While
                 For Each child As Form In Me.MdiChildren
                     If child.GetType() = GetType(ChangePassPhraseForm) Then
@@ -90,14 +90,14 @@ Partial Public Class MainForm2
                 Dim frm As New ChangePassPhraseForm
                 frm.MdiParent = Me
                 frm.Show()
-                JournalCatalog.Invoke(frm, ResourceTable.ReadInt32(11700) <> 0)
+                frm.ControlBox = ResourceTable.ReadInt32(11700) <> 0
                 frm.WindowState = CType(ResourceTable.ReadInt32(11704), FormWindowState)
             End If
 
         Catch ex As Exception
             ' Any exception from opening a window is shown in a message box instead of reaching
             ' the ribbon. If the ribbon value matches none of the branches, nothing happens.
-            MsgBox(SingletonHolder47.Invoke(ex), CType(ResourceTable.ReadInt32(11708), MsgBoxStyle))
+            MsgBox(ex.Message, CType(ResourceTable.ReadInt32(11708), MsgBoxStyle))
         End Try
     End Sub
 
@@ -109,7 +109,7 @@ Partial Public Class MainForm2
     End Sub
 
     Private Sub RefreshCompressionBox(ByVal sender As Object, ByVal e As System.EventArgs)
-        SingletonHolder1062.Invoke(CompressionComboBox, ResourceTable.ReadInt32(11772) <> 0)
+        CompressionComboBox.Enabled = ResourceTable.ReadInt32(11772) <> 0
     End Sub
 
     Private Sub OpenKeyManagerForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrimaryButton.Click
@@ -131,16 +131,16 @@ Partial Public Class MainForm2
 
         ' Each ticked box adds one algorithm, and the order of these checks is the order of the
         ' returned array.
-        If SingletonHolder892.Invoke(Helpers.PatternMatcher.AutoSaveCheck) Then
+        If Helpers.PatternMatcher.AutoSaveCheck.Checked Then
             temp.Add(CType(ResourceTable.ReadInt32(11784), CompressionAlgorithm))
         End If
-        If SingletonHolder892.Invoke(Helpers.PatternMatcher.ConfirmDeleteCheck) Then
+        If Helpers.PatternMatcher.ConfirmDeleteCheck.Checked Then
             temp.Add(CType(ResourceTable.ReadInt32(11788), CompressionAlgorithm))
         End If
-        If SingletonHolder892.Invoke(Helpers.PatternMatcher.Bzip2CheckBox) Then
+        If Helpers.PatternMatcher.Bzip2CheckBox.Checked Then
             temp.Add(CType(ResourceTable.ReadInt32(11792), CompressionAlgorithm))
         End If
-        If SingletonHolder892.Invoke(Helpers.PatternMatcher.NoneCheckBox) Then
+        If Helpers.PatternMatcher.NoneCheckBox.Checked Then
             temp.Add(CType(ResourceTable.ReadInt32(11796), CompressionAlgorithm))
         End If
         'translate the arraylist to array

@@ -1,3 +1,5 @@
+Imports System.IO
+
 Partial Public Class MainForm2
     Inherits Form
 
@@ -10,8 +12,8 @@ Partial Public Class MainForm2
     Private Sub OpenSearchForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuButton.Click
 
         Dim childForm As Form = New KeyListForm2()
-        IrisField.Invoke(childForm, Me)
-        SingletonHolder812.Invoke(childForm)
+        childForm.MdiParent = Me
+        childForm.Show()
 
     End Sub
 
@@ -19,8 +21,8 @@ Partial Public Class MainForm2
     Private Sub OpenOptionsForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NinthButton.Click
 
         Dim childForm As Form = New KeyManagerForm2()
-        IrisField.Invoke(childForm, Me)
-        SingletonHolder812.Invoke(childForm)
+        childForm.MdiParent = Me
+        childForm.Show()
 
     End Sub
 
@@ -28,120 +30,120 @@ Partial Public Class MainForm2
     Private Sub OpenAboutForm2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TertiaryButton.Click
 
         Dim childForm As Form = New PgpMainForm()
-        IrisField.Invoke(childForm, Me)
-        SingletonHolder812.Invoke(childForm)
+        childForm.MdiParent = Me
+        childForm.Show()
 
     End Sub
 
 
     Private Sub CloseChildrenAndOpenMainForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuinaryButton.Click
 
-        ' The loop asks SingletonHolder1092.Invoke(Me) again on every pass and stops only when it
-        ' returns Nothing. Each SingletonHolder442 call must therefore change what the next call
-        ' returns, or this loop never ends.
-        While SingletonHolder1092.Invoke(Me) IsNot Nothing
-            SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
+        ' The loop reads Me.ActiveMdiChild again on every pass and stops only when it
+        ' returns Nothing. Each Close call must therefore change what the next read
+        ' gives, or this loop never ends.
+        While Me.ActiveMdiChild IsNot Nothing
+            Me.ActiveMdiChild.Close()
         End While
         ' The new form is created only after the loop has ended, so it is never among the forms
-        ' passed to SingletonHolder442. Moving this line above the loop would hand the new form to
+        ' passed to Close. Moving this line above the loop would hand the new form to
         ' that loop as well.
         Dim childForm As Form = New KeyListForm()
-        IrisField.Invoke(childForm, Me)
-        SingletonHolder812.Invoke(childForm)
+        childForm.MdiParent = Me
+        childForm.Show()
         ' Unlike the other close-and-open handlers, this one also passes MenuButton to
         ' RouteHolder, with a flag taken from ResourceTable entry 11824.
-        RouteHolder.Invoke(MenuButton, ResourceTable.ReadInt32(11824) <> 0)
+        MenuButton.Enabled = ResourceTable.ReadInt32(11824) <> 0
 
     End Sub
 
 
     Private Sub CloseChildrenAndOpenReportForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuaternaryButton2.Click
 
-        While SingletonHolder1092.Invoke(Me) IsNot Nothing
-            SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
+        While Me.ActiveMdiChild IsNot Nothing
+            Me.ActiveMdiChild.Close()
         End While
         Dim childForm As Form = New PgpForm()
-        IrisField.Invoke(childForm, Me)
-        SingletonHolder812.Invoke(childForm)
+        childForm.MdiParent = Me
+        childForm.Show()
 
     End Sub
 
 
     Private Sub CloseChildrenAndOpenLogForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SenaryButton.Click
 
-        While SingletonHolder1092.Invoke(Me) IsNot Nothing
-            SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
+        While Me.ActiveMdiChild IsNot Nothing
+            Me.ActiveMdiChild.Close()
         End While
         Dim childForm As Form = New PgpToolForm()
-        IrisField.Invoke(childForm, Me)
-        SingletonHolder812.Invoke(childForm)
+        childForm.MdiParent = Me
+        childForm.Show()
 
     End Sub
 
 
     Private Sub CloseChildrenAndOpenSettingsForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrimaryButton2.Click
 
-        While SingletonHolder1092.Invoke(Me) IsNot Nothing
-            SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
+        While Me.ActiveMdiChild IsNot Nothing
+            Me.ActiveMdiChild.Close()
         End While
         Dim childForm As Form = New PgpEncryptForm()
-        IrisField.Invoke(childForm, Me)
-        SingletonHolder812.Invoke(childForm)
+        childForm.MdiParent = Me
+        childForm.Show()
 
     End Sub
 
 
     Private Sub CloseChildrenAndOpenHelpForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondaryButton2.Click
 
-        While SingletonHolder1092.Invoke(Me) IsNot Nothing
-            SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
+        While Me.ActiveMdiChild IsNot Nothing
+            Me.ActiveMdiChild.Close()
         End While
         Dim childForm As Form = New EncryptionForm2()
-        IrisField.Invoke(childForm, Me)
-        SingletonHolder812.Invoke(childForm)
+        childForm.MdiParent = Me
+        childForm.Show()
 
     End Sub
 
 
     Private Sub CloseChildrenAndOpenUsersForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TertiaryButton2.Click
 
-        While SingletonHolder1092.Invoke(Me) IsNot Nothing
-            SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
+        While Me.ActiveMdiChild IsNot Nothing
+            Me.ActiveMdiChild.Close()
         End While
         Dim childForm As Form = New EncryptionForm()
-        IrisField.Invoke(childForm, Me)
-        SingletonHolder812.Invoke(childForm)
+        childForm.MdiParent = Me
+        childForm.Show()
 
     End Sub
 
 
     Private Sub CloseChildrenAndOpenExportForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeptenaryButton.Click
 
-        While SingletonHolder1092.Invoke(Me) IsNot Nothing
-            SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
+        While Me.ActiveMdiChild IsNot Nothing
+            Me.ActiveMdiChild.Close()
         End While
         Dim childForm As Form = New PgpFileForm()
-        IrisField.Invoke(childForm, Me)
-        SingletonHolder812.Invoke(childForm)
+        childForm.MdiParent = Me
+        childForm.Show()
 
     End Sub
 
 
     Private Sub CloseWindow(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContextMenuItem.Click
 
-        ServiceHolder122.Invoke(Me)
+        Me.Close()
 
     End Sub
 
 
     Private Sub CloseChildrenAndOpenImportForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OctonaryButton.Click
 
-        While SingletonHolder1092.Invoke(Me) IsNot Nothing
-            SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
+        While Me.ActiveMdiChild IsNot Nothing
+            Me.ActiveMdiChild.Close()
         End While
         Dim childForm As Form = New BackupForm()
-        IrisField.Invoke(childForm, Me)
-        SingletonHolder812.Invoke(childForm)
+        childForm.MdiParent = Me
+        childForm.Show()
 
     End Sub
 
@@ -152,16 +154,16 @@ Partial Public Class MainForm2
 
         ' StringTable entry 23519 is both the value checked here and the value given to FjordPier
         ' below. Change both together, or the check and the start will refer to different values.
-        If ServiceHolder026.Run(StringTable.ReadString(23519)) Then
+        If File.Exists(StringTable.ReadString(23519)) Then
 
-            objStartInfo = KilnWing.Run()
-            FjordPier.Invoke(objStartInfo, StringTable.ReadString(23519))
-            SingletonHolder822.Invoke(objStartInfo, CType(ResourceTable.ReadInt32(11828), ProcessWindowStyle))
-            Dim P As Process = LedgerChannel.Run(objStartInfo)
+            objStartInfo = New ProcessStartInfo()
+            objStartInfo.FileName = StringTable.ReadString(23519)
+            objStartInfo.WindowStyle = CType(ResourceTable.ReadInt32(11828), ProcessWindowStyle)
+            Dim P As Process = Process.Start(objStartInfo)
 
         Else
             ' When the check fails, a message is shown and no process is started.
-            ServiceHolder060.Run(StringTable.ReadString(23536), CType(ResourceTable.ReadInt32(11832), MsgBoxStyle), StringTable.ReadString(23617))
+            MsgBox(StringTable.ReadString(23536), CType(ResourceTable.ReadInt32(11832), MsgBoxStyle), StringTable.ReadString(23617))
             Exit Sub
         End If
 
@@ -170,24 +172,24 @@ Partial Public Class MainForm2
 
     Private Sub CloseChildrenAndOpenPrintForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NonaryButton.Click
 
-        While SingletonHolder1092.Invoke(Me) IsNot Nothing
-            SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
+        While Me.ActiveMdiChild IsNot Nothing
+            Me.ActiveMdiChild.Close()
         End While
         Dim childForm As Form = New ComputerInfoForm()
-        IrisField.Invoke(childForm, Me)
-        SingletonHolder812.Invoke(childForm)
+        childForm.MdiParent = Me
+        childForm.Show()
 
     End Sub
 
 
     Private Sub CloseChildrenAndOpenBackupForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThirteenthButton.Click
 
-        While SingletonHolder1092.Invoke(Me) IsNot Nothing
-            SingletonHolder442.Invoke(SingletonHolder1092.Invoke(Me))
+        While Me.ActiveMdiChild IsNot Nothing
+            Me.ActiveMdiChild.Close()
         End While
         Dim childForm As Form = New DeactivationForm()
-        IrisField.Invoke(childForm, Me)
-        SingletonHolder812.Invoke(childForm)
+        childForm.MdiParent = Me
+        childForm.Show()
 
     End Sub
 
@@ -195,8 +197,8 @@ Partial Public Class MainForm2
     Private Sub OpenDashboardForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         Dim childForm As Form = New DashboardForm()
-        IrisField.Invoke(childForm, Me)
-        SingletonHolder812.Invoke(childForm)
+        childForm.MdiParent = Me
+        childForm.Show()
 
     End Sub
 
@@ -204,15 +206,15 @@ Partial Public Class MainForm2
     Private Sub ToggleTrayMode(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
 
         Try
-            ' The form and tray icon change only when the CInt of SingletonHolder342.Invoke(Me)
+            ' The form and tray icon change only when the CInt of Me.WindowState
             ' equals ResourceTable entry 11836. Any other value leaves both unchanged.
-            If CInt(SingletonHolder342.Invoke(Me)) = ResourceTable.ReadInt32(11836) Then
-                ShowSetter.Invoke(Me, ResourceTable.ReadInt32(11840) <> 0)
-                ExporterHolder.Invoke(TrayIcon, ResourceTable.ReadInt32(11844) <> 0)
-                BalloonTipHolder.Invoke(TrayIcon, ResourceTable.ReadInt32(11848), StringTable.ReadString(18230), StringTable.ReadString(23642), CType(ResourceTable.ReadInt32(11852), ToolTipIcon))
+            If CInt(Me.WindowState) = ResourceTable.ReadInt32(11836) Then
+                Me.Visible = ResourceTable.ReadInt32(11840) <> 0
+                TrayIcon.Visible = ResourceTable.ReadInt32(11844) <> 0
+                TrayIcon.ShowBalloonTip(ResourceTable.ReadInt32(11848), StringTable.ReadString(18230), StringTable.ReadString(23642), CType(ResourceTable.ReadInt32(11852), ToolTipIcon))
             End If
         Catch ex As System.Exception
-            ServiceHolder060.Run(SingletonHolder47.Invoke(ex), CType(ResourceTable.ReadInt32(11856), MsgBoxStyle), Nothing)
+            MsgBox(ex.Message, CType(ResourceTable.ReadInt32(11856), MsgBoxStyle), Nothing)
         End Try
 
     End Sub
@@ -225,11 +227,11 @@ Partial Public Class MainForm2
     Private Sub MinimizeToTray(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TrayIcon.MouseDoubleClick
 
         Try
-            ShowSetter.Invoke(Me, ResourceTable.ReadInt32(11860) <> 0)
-            SliderHolder.Invoke(Me, CType(ResourceTable.ReadInt32(11864), FormWindowState))
-            ExporterHolder.Invoke(TrayIcon, ResourceTable.ReadInt32(11868) <> 0)
+            Me.Visible = ResourceTable.ReadInt32(11860) <> 0
+            Me.WindowState = CType(ResourceTable.ReadInt32(11864), FormWindowState)
+            TrayIcon.Visible = ResourceTable.ReadInt32(11868) <> 0
         Catch ex As System.Exception
-            Dim answer As MsgBoxResult = ServiceHolder060.Run(SingletonHolder47.Invoke(ex), CType(ResourceTable.ReadInt32(11872), MsgBoxStyle), Nothing)
+            Dim answer As MsgBoxResult = MsgBox(ex.Message, CType(ResourceTable.ReadInt32(11872), MsgBoxStyle), Nothing)
         End Try
 
     End Sub
@@ -237,7 +239,7 @@ Partial Public Class MainForm2
 
     Private Sub ShutdownApplication(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrayMenuItem2.Click
 
-        SingletonHolder09.Invoke()
+        Application.Exit()
 
     End Sub
 
@@ -245,11 +247,11 @@ Partial Public Class MainForm2
     Private Sub RestoreFromTray(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrayMenuItem1.Click
 
         Try
-            ShowSetter.Invoke(Me, ResourceTable.ReadInt32(11876) <> 0)
-            SliderHolder.Invoke(Me, CType(ResourceTable.ReadInt32(11880), FormWindowState))
-            ExporterHolder.Invoke(TrayIcon, ResourceTable.ReadInt32(11884) <> 0)
+            Me.Visible = ResourceTable.ReadInt32(11876) <> 0
+            Me.WindowState = CType(ResourceTable.ReadInt32(11880), FormWindowState)
+            TrayIcon.Visible = ResourceTable.ReadInt32(11884) <> 0
         Catch ex As System.Exception
-            Dim answer As MsgBoxResult = ServiceHolder060.Run(SingletonHolder47.Invoke(ex), CType(ResourceTable.ReadInt32(11888), MsgBoxStyle), Nothing)
+            Dim answer As MsgBoxResult = MsgBox(ex.Message, CType(ResourceTable.ReadInt32(11888), MsgBoxStyle), Nothing)
         End Try
 
     End Sub
@@ -258,28 +260,28 @@ Partial Public Class MainForm2
     Private Sub OpenWelcomeForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         Dim childForm As Form = New FileListerForm()
-        IrisField.Invoke(childForm, Me)
-        SingletonHolder812.Invoke(childForm)
+        childForm.MdiParent = Me
+        childForm.Show()
 
     End Sub
 
 
     Private Sub OpenUserDataFolder(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        ' The path is built before the Try. An exception from ServiceHolder036 or
-        ' EmberMast.Concatenate is therefore not caught by the handler below.
-        Dim folderPath As String = EmberMast.Concatenate(ServiceHolder036.Run(CType(ResourceTable.ReadInt32(11892), Environment.SpecialFolder)), StringTable.ReadString(21480))
+        ' The path is built before the Try. An exception from Environment.GetFolderPath or
+        ' String.Concat is therefore not caught by the handler below.
+        Dim folderPath As String = String.Concat(Environment.GetFolderPath(CType(ResourceTable.ReadInt32(11892), Environment.SpecialFolder)), StringTable.ReadString(21480))
 
         Try
-            ' The folder is opened only when ServiceHolder026.Run accepts the path. Otherwise the
+            ' The folder is opened only when File.Exists accepts the path. Otherwise the
             ' message from entry 23688 is shown and nothing is started.
-            If ServiceHolder026.Run(folderPath) Then
-                Dim P As Process = SingletonHolder79.Run(folderPath, StringTable.ReadString(23677))
+            If File.Exists(folderPath) Then
+                Dim P As Process = Process.Start(folderPath, StringTable.ReadString(23677))
             Else
-                Dim answer As DialogResult = IrisStone.Run(StringTable.ReadString(23688), "", CType(ResourceTable.ReadInt32(11896), MessageBoxButtons))
+                Dim answer As DialogResult = MessageBox.Show(StringTable.ReadString(23688), "", CType(ResourceTable.ReadInt32(11896), MessageBoxButtons))
             End If
         Catch ex As System.Exception
-            IrisStone.Run(SingletonHolder47.Invoke(ex), "", CType(ResourceTable.ReadInt32(11900), MessageBoxButtons))
+            MessageBox.Show(ex.Message, "", CType(ResourceTable.ReadInt32(11900), MessageBoxButtons))
         End Try
 
     End Sub
@@ -296,8 +298,8 @@ Partial Public Class MainForm2
     Private Sub OpenStatusForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         Dim childForm As Form = New StatusForm()
-        IrisField.Invoke(childForm, Me)
-        SingletonHolder812.Invoke(childForm)
+        childForm.MdiParent = Me
+        childForm.Show()
 
     End Sub
 

@@ -457,7 +457,6 @@ Partial Class MainForm2
             '
             'FourteenthButton
             '
-            Me.FourteenthButton.Image = SingletonHolder130.GetImage()
             Me.FourteenthButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(21215)), System.Drawing.Image)
             '
             'MainForm2

@@ -6,7 +6,7 @@ Class NamedSemaphore
     Friend Sub New(ByVal initialCount As Integer, ByVal maximumCount As Integer, ByVal name As String)
         ' If a semaphore with this name already exists, it is opened and these counts are ignored.
         Dim handle As IntPtr = NativeMethods.CreateSemaphore(IntPtr.Zero, initialCount, maximumCount, name)
-        ProviderHolder.Assign(Me, handle)
+        Me.Handle = handle
     End Sub
 
     Friend Function Release() As Integer
@@ -24,8 +24,8 @@ Class NamedSemaphore
         Try
             previousCount = ResourceTable.ReadInt32(41580)
             ' Fails when releaseCount would raise the count above its maximum.
-            If Not NativeMethods.ReleaseSemaphore(WriterHolder.Fetch(Me), releaseCount, previousCount) Then
-                Throw KilnStone.Create()
+            If Not NativeMethods.ReleaseSemaphore(Me.Handle, releaseCount, previousCount) Then
+                Throw New System.ComponentModel.Win32Exception()
             End If
             Return previousCount
         Catch n As Exception
