@@ -23,13 +23,13 @@ Public Class ChangePassPhraseForm
                 Dim iI As MsgBoxResult = MsgBox("PassPhrase not defined.", MsgBoxStyle.Exclamation, "Keystore PassPhrase")
                 Exit Sub
             End If
-            Dim KS As DidiSoft.Pgp.KeyStore = New DidiSoft.Pgp.KeyStore(Helpers.LogFilePath & "keystore\local.keystore", Helpers.ComputeSha256Hash(Me.TxtCurrent.Text))
+            Dim KS As DidiSoft.Pgp.KeyStore = New DidiSoft.Pgp.KeyStore(Helpers.DataFolder & "keystore\local.keystore", Helpers.ComputeSha256Hash(Me.TxtCurrent.Text))
             KS.Password = Helpers.ComputeSha256Hash(Me.TxtNewPassPhrase.Text)
             KS.Save()
 
-            If DidiSoft.Pgp.KeyStore.CheckPassword(Helpers.LogFilePath & "keystore\local.keystore", Helpers.ComputeSha256Hash(Me.TxtNewPassPhrase.Text)) Then
+            If DidiSoft.Pgp.KeyStore.CheckPassword(Helpers.DataFolder & "keystore\local.keystore", Helpers.ComputeSha256Hash(Me.TxtNewPassPhrase.Text)) Then
                 MsgBox("PassPhrase changed.", MsgBoxStyle.Information, "Keystore PassPhrase")
-                Helpers.DefaultFilePath = Helpers.ComputeSha256Hash(Me.TxtNewPassPhrase.Text)
+                Helpers.KeyStorePasswordHash = Helpers.ComputeSha256Hash(Me.TxtNewPassPhrase.Text)
                 Exit Sub
             End If
 

@@ -47,7 +47,7 @@ Partial Public Class ChangePrivateKeyPassphraseForm
                 MsgBox(StringTable.ReadString(41855) & TextBoxPrivateKeyUserId.Text & StringTable.ReadString(41944), CType(ResourceTable.ReadInt32(19700), MsgBoxStyle), StringTable.ReadString(41560))
                 TextBoxNewPassword.Focus()
             Else
-                keyStore = New DidiSoft.Pgp.KeyStore(System.IO.Path.Combine(Helpers.LogFilePath, StringTable.ReadString(7394)), Helpers.ComputeSha256Hash(TextBoxKeyStorePath.Text))
+                keyStore = New DidiSoft.Pgp.KeyStore(System.IO.Path.Combine(Helpers.DataFolder, StringTable.ReadString(7394)), Helpers.ComputeSha256Hash(TextBoxKeyStorePath.Text))
                 userId = TextBoxPrivateKeyUserId.Text
                 currentPassword = TextBoxCurrentPassword.Text
                 newPassword = TextBoxNewPassword.Text
@@ -71,7 +71,7 @@ Partial Public Class ChangePrivateKeyPassphraseForm
     End Sub
 
     Private Sub ButtonGetId_Click(sender As Object, e As System.EventArgs) Handles ButtonGetId.Click
-        Dim result As System.Windows.Forms.DialogResult = Helpers.StreamHelper.ShowDialog()
+        Dim result As System.Windows.Forms.DialogResult = Helpers.DefaultKeyManagerForm.ShowDialog()
     End Sub
 
     Private Sub CheckBoxShowKeyStore_CheckedChanged(sender As Object, e As System.EventArgs) Handles CheckBoxShowKeyStore.CheckedChanged

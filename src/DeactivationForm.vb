@@ -48,7 +48,7 @@ Partial Class DeactivationForm
             End If
             deactivationKey = prompt.GetDeactivationKey()
             Me.DeactivateCodeTextBox.Text = "" & deactivationKey & "" & prompt.GetSoftwareNumber()
-            filePath = Helpers.LogFilePath & ""
+            filePath = Helpers.DataFolder & ""
             If File.Exists(filePath) Then
                 Exit Sub
             End If

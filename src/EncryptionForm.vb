@@ -68,7 +68,7 @@ Public Class EncryptionForm
                     Helpers.ConfirmOverwrite(Me.txtEncryptedOutputFile, "Please select the output file.")
 
                 If checksPassed Then
-                    pgpKeyStore = New KeyStore(System.IO.Path.Combine(Helpers.LogFilePath, KeyStoreFileName), Helpers.ComputeSha256Hash(Trim(Me.KeyStorePathTextBox.Text)))
+                    pgpKeyStore = New KeyStore(System.IO.Path.Combine(Helpers.DataFolder, KeyStoreFileName), Helpers.ComputeSha256Hash(Trim(Me.KeyStorePathTextBox.Text)))
 
                     ' create a PGPLib instance and use it for encryption
                     pgp = New PGPLib()
@@ -77,7 +77,7 @@ Public Class EncryptionForm
                     ' ENCRYPT with PGP 2.6 compatible format ?
                     pgp.Pgp2Compatible = Me.Pgp2CompatibleCheckBox.Checked
                     pgpKeyStore.AutoSave = False
-                    pgp.Comment = Helpers.SaveDialogTitle
+                    pgp.Comment = Helpers.VersionHeader
 
                     ' use ASCII armor ?
                     asciiArmor = Me.AsciiArmorCheckBox.Checked
@@ -115,7 +115,7 @@ Public Class EncryptionForm
     End Sub
 
     Private Sub GetIdButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetIdButton.Click
-        Dim result As DialogResult = Helpers.StreamHelper.ShowDialog()
+        Dim result As DialogResult = Helpers.DefaultKeyManagerForm.ShowDialog()
         Me.StartHereLabel.Visible = False
         Me.RecipientKeyIdTextBox.Enabled = True
         Me.StartupTimer.Stop()

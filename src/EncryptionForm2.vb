@@ -46,7 +46,7 @@ Partial Public Class EncryptionForm2
 
     Private Sub ShowHelpScreen(ByVal sender As Object, ByVal e As System.EventArgs)
 
-        Dim resDialog As DialogResult = Helpers.StreamHelper.ShowDialog()
+        Dim resDialog As DialogResult = Helpers.DefaultKeyManagerForm.ShowDialog()
         Me.StartHereLabel.Visible = False
         Me.KeyStorePassword.Enabled = True
 
@@ -132,7 +132,7 @@ Partial Public Class EncryptionForm2
             '
             ' Load the KeyStore
             '
-            theKS = New DidiSoft.Pgp.KeyStore(Helpers.LogFilePath & StringTable.ReadString(7394), Helpers.ComputeSha256Hash(keyStorePW))
+            theKS = New DidiSoft.Pgp.KeyStore(Helpers.DataFolder & StringTable.ReadString(7394), Helpers.ComputeSha256Hash(keyStorePW))
 
             'Initialize the Pgp Library object
             aPgp = New DidiSoft.Pgp.PGPLib()

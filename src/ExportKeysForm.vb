@@ -45,8 +45,8 @@ Public Class ExportKeysForm
     Private Sub ExportKeysButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportKeysButton.Click
         Try
             'Open the local keystore with the hashed password.
-            Dim masterKeyStore As KeyStore = New KeyStore(Helpers.LogFilePath & StringTable.ReadString(7394), Helpers.ComputeSha256Hash(Trim(Me.PasswordTextBox.Text)))
-            masterKeyStore.AsciiVersionHeader = Helpers.SaveDialogTitle
+            Dim masterKeyStore As KeyStore = New KeyStore(Helpers.DataFolder & StringTable.ReadString(7394), Helpers.ComputeSha256Hash(Trim(Me.PasswordTextBox.Text)))
+            masterKeyStore.AsciiVersionHeader = Helpers.VersionHeader
             masterKeyStore.AsciiCommentHeader = Me.CommentTextBox.Text
 
             Dim asciiArmor As Boolean = ResourceTable.ReadInt32(15060) <> 0
@@ -115,7 +115,7 @@ Public Class ExportKeysForm
 
     Private Sub GetIdButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetIdButton.Click
 
-        Helpers.StreamHelper.ShowDialog()
+        Helpers.DefaultKeyManagerForm.ShowDialog()
 
     End Sub
 #End Region

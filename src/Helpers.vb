@@ -3,34 +3,34 @@ Imports System.Text
 Imports System.Security.Cryptography
 
 Module Helpers
-    Public DefaultFilePath As String
+    Public KeyStorePasswordHash As String
     ''' <summary>
     ''' Each of these fields holds one shared form instance, created when the module is first
     ''' accessed.
     ''' </summary>
-    Public FileDialogFactory As New MainForm2
+    Public DefaultMainForm2 As New MainForm2
     Public TextBoxFactory As New TextBoxFactoryType
-    Public FileSystemHelper As New KeyDetailsForm
-    Public MessageBoxHelper As New PgpEncryptForm2
-    Public HashProvider As New PgpMainForm
-    Public LogWriter As New KeyListForm
-    Public PatternMatcher As New KeyGenerationForm
-    Public StreamHelper As New KeyManagerForm
-    Public ConfigReader As New KeyImportForm
-    Public ConfigWriter As New PgpKeyExportForm
-    Public DialogResultHelper As New KeyExportForm
-    Public PathBuilder As New ExportKeysForm
-    Public FileFilterBuilder As New KeyManagerForm2
-    Public StringBuilderHelper As New ChangePassPhraseForm
-    Public EncodingHelper As New ChangePrivateKeyPassphraseForm
-    Public SaveDialogTitle As String = StringTable.ReadString(3419)
+    Public DefaultKeyDetailsForm As New KeyDetailsForm
+    Public DefaultPgpEncryptForm2 As New PgpEncryptForm2
+    Public DefaultPgpMainForm As New PgpMainForm
+    Public DefaultKeyListForm As New KeyListForm
+    Public DefaultKeyGenerationForm As New KeyGenerationForm
+    Public DefaultKeyManagerForm As New KeyManagerForm
+    Public DefaultKeyImportForm As New KeyImportForm
+    Public DefaultPgpKeyExportForm As New PgpKeyExportForm
+    Public DefaultKeyExportForm As New KeyExportForm
+    Public DefaultExportKeysForm As New ExportKeysForm
+    Public DefaultKeyManagerForm2 As New KeyManagerForm2
+    Public DefaultChangePassPhraseForm As New ChangePassPhraseForm
+    Public DefaultChangePrivateKeyPassphraseForm As New ChangePrivateKeyPassphraseForm
+    Public VersionHeader As String = StringTable.ReadString(3419)
     Public OpenDialogTitle As String = StringTable.ReadString(3516)
     Public AppDataFolder As String = Application.CommonAppDataPath
     ''' <summary>
     ''' Plain concatenation adds no separator, so the table text must begin with one to land inside
     ''' the folder.
     ''' </summary>
-    Public LogFilePath As String = System.Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & StringTable.ReadString(3557)
+    Public DataFolder As String = System.Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & StringTable.ReadString(3557)
     Public ErrorLogFilePath As String = System.Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & StringTable.ReadString(3570)
     Public ConfirmMessage As String = StringTable.ReadString(3581)
     ''' <summary>
@@ -260,7 +260,7 @@ Module Helpers
         Try
 
             Dim backupFolder As String() = New String(0) {}
-            backupFolder(0) = LogFilePath & StringTable.ReadString(3374)
+            backupFolder(0) = DataFolder & StringTable.ReadString(3374)
             ' Path.Combine with a single element returns it unchanged. CreateText overwrites, so
             ' the file holds only the latest event.
             sr = File.CreateText(Path.Combine(backupFolder))

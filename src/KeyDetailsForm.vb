@@ -37,11 +37,11 @@ Public Partial Class KeyDetailsForm
     End Sub
 
     Private Sub KeyDetailsForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Helpers.FileSystemHelper.AutoSave = False
-        Helpers.FileSystemHelper.BackupOnSave = False
+        Helpers.DefaultKeyDetailsForm.AutoSave = False
+        Helpers.DefaultKeyDetailsForm.BackupOnSave = False
 
         ' open the current key store
-        currentKeyStore = New KeyStore(Path.Combine(Helpers.LogFilePath, KeyStoreFileName), Helpers.DefaultFilePath)
+        currentKeyStore = New KeyStore(Path.Combine(Helpers.DataFolder, KeyStoreFileName), Helpers.KeyStorePasswordHash)
 
         ' get the information of the current key pair
         Dim userKey As KeyPairInformation = GetKeyStore().GetKey(keyId)

@@ -21,8 +21,8 @@ Public Class KeyExportForm
         Dim asciiArmored As Boolean
         Dim store As KeyStore
         Try
-            store = New KeyStore(Path.Combine(Helpers.LogFilePath, LOCAL_KEY_STORE), Helpers.ComputeSha256Hash(Trim(Me.ExportPasswordBox.Text)))
-            store.AsciiVersionHeader = Helpers.SaveDialogTitle
+            store = New KeyStore(Path.Combine(Helpers.DataFolder, LOCAL_KEY_STORE), Helpers.ComputeSha256Hash(Trim(Me.ExportPasswordBox.Text)))
+            store.AsciiVersionHeader = Helpers.VersionHeader
             store.AsciiCommentHeader = Me.CommentBox.Text
             asciiArmored = True
             If Me.PgpBlockCheckBox.Checked Then
@@ -73,7 +73,7 @@ Public Class KeyExportForm
     End Sub
 
     Private Sub GetIdButton_Click(sender As System.Object, e As System.EventArgs) Handles GetIdButton.Click
-        Helpers.StreamHelper.ShowDialog()
+        Helpers.DefaultKeyManagerForm.ShowDialog()
     End Sub
 
     Private Sub ExportIdBox_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles ExportIdBox.MouseClick

@@ -1,7 +1,7 @@
 Partial Public Class KeyGenerationForm
     Inherits System.Windows.Forms.Form
 
-    'The three combos MainForm2 presets on Helpers.PatternMatcher, in the order InitializeControlStates sets them.
+    'The three combos MainForm2 presets on Helpers.DefaultKeyGenerationForm, in the order InitializeControlStates sets them.
     Public ReadOnly Property PrimaryRule() As System.Windows.Forms.ComboBox
         Get
             Return Me.AlgorithmCombo

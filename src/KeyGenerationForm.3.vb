@@ -71,8 +71,8 @@ Partial Class KeyGenerationForm
 
                 ' The key store is opened only after the passphrase, name and e-mail checks pass,
                 ' so rejected input never touches it.
-                _keyStore = New DidiSoft.Pgp.KeyStore(Path.Combine(Helpers.LogFilePath, StringTable.ReadString(7394)), Helpers.DefaultFilePath)
-                _keyStore.AsciiVersionHeader = Helpers.SaveDialogTitle
+                _keyStore = New DidiSoft.Pgp.KeyStore(Path.Combine(Helpers.DataFolder, StringTable.ReadString(7394)), Helpers.KeyStorePasswordHash)
+                _keyStore.AsciiVersionHeader = Helpers.VersionHeader
                 keyStoreReady = CBool(ResourceTable.ReadInt32(6160))
                 _keyStore.AutoSave = CBool(ResourceTable.ReadInt32(6164))
 

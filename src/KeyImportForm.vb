@@ -48,7 +48,7 @@ Public Class KeyImportForm
         ' the key data is imported into the keystore, either from the pasted import string or from the located key file
 
         Try
-            m_oPGP = New KeyStore(Path.Combine(Helpers.LogFilePath, CURRENT_KEYSTORE_NAME), Helpers.DefaultFilePath)
+            m_oPGP = New KeyStore(Path.Combine(Helpers.DataFolder, CURRENT_KEYSTORE_NAME), Helpers.KeyStorePasswordHash)
 
             If (PgpBlockCheckBox.Checked And PublicKeyRadioButton.Checked) Then
 

@@ -33,18 +33,18 @@ Partial Public Class KeyListForm
     Private Sub KeyListForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ApplyFormSettings()
 
-        PGP_KeyStore = New KeyStore(Path.Combine(Helpers.LogFilePath, LocalKeyStoreName), Helpers.DefaultFilePath)
+        PGP_KeyStore = New KeyStore(Path.Combine(Helpers.DataFolder, LocalKeyStoreName), Helpers.KeyStorePasswordHash)
         PopulateKeyList()
 
         'load key info file data
         Dim keyInfoString As String
         Try
-            Dim keyFolder As String = Helpers.LogFilePath & "Keys"
+            Dim keyFolder As String = Helpers.DataFolder & "Keys"
             If Not Directory.Exists(keyFolder) Then
                 Directory.CreateDirectory(keyFolder)
             End If
 
-            keyInfoString = Helpers.LogFilePath & "key.dat"
+            keyInfoString = Helpers.DataFolder & "key.dat"
             ' When key.dat already exists the handler returns here, so the validity-period block
             ' below runs only on a load that has just created the file.
             If Not File.Exists(keyInfoString) Then
@@ -54,9 +54,9 @@ Partial Public Class KeyListForm
             End If
 
             Dim sFileName As String
-            sFileName = Helpers.LogFilePath & "key.dat"
+            sFileName = Helpers.DataFolder & "key.dat"
 
-            Dim keyInfoFile As FileInfo = New FileInfo(Helpers.LogFilePath & "key.dat")
+            Dim keyInfoFile As FileInfo = New FileInfo(Helpers.DataFolder & "key.dat")
             Dim fileLen As Long = keyInfoFile.Length
 
             If File.Exists(sFileName) Then

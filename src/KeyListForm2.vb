@@ -25,7 +25,7 @@ Public Class KeyListForm2
     Private Sub chooseKey_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ApplyWindowLayout()
         ' The same store KeyDetailsForm opens to look up the selected key.
-        mKeyStore = New KeyStore(Path.Combine(Helpers.LogFilePath, "local.keystore"), Helpers.DefaultFilePath)
+        mKeyStore = New KeyStore(Path.Combine(Helpers.DataFolder, "local.keystore"), Helpers.KeyStorePasswordHash)
         LoadKeyPairs()
     End Sub
 

@@ -59,7 +59,7 @@ Public Class KeyManagerForm
 
 
     Private Sub form_Load(sender As Object, e As EventArgs) Handles Me.Load
-        pgpKeyStore = New KeyStore(Path.Combine(Helpers.LogFilePath, ""), Helpers.DefaultFilePath)
+        pgpKeyStore = New KeyStore(Path.Combine(Helpers.DataFolder, ""), Helpers.KeyStorePasswordHash)
         RefreshKeyPairs()
     End Sub
 

@@ -34,7 +34,7 @@ Public Class KeyManagerForm2
         KeyStorePasswordBox.Focus()
 
         ' load KeyStore from this file
-        myKeyStore = New KeyStore(Path.Combine(Helpers.LogFilePath, KEY_STORE_FILE_NAME), Helpers.DefaultFilePath)
+        myKeyStore = New KeyStore(Path.Combine(Helpers.DataFolder, KEY_STORE_FILE_NAME), Helpers.KeyStorePasswordHash)
 
         DeleteButton.Enabled = False
 
@@ -80,7 +80,7 @@ Public Class KeyManagerForm2
 
         Try
             ' read KeyStore from this file
-            Dim checkedKeyStore As KeyStore = New KeyStore(Path.Combine(Helpers.LogFilePath, KEY_STORE_FILE_NAME), Helpers.ComputeSha256Hash(KeyStorePasswordBox.Text.Trim()))
+            Dim checkedKeyStore As KeyStore = New KeyStore(Path.Combine(Helpers.DataFolder, KEY_STORE_FILE_NAME), Helpers.ComputeSha256Hash(KeyStorePasswordBox.Text.Trim()))
 
             ' still a question for deleting keys
             Dim result As DialogResult

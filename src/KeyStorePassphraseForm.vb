@@ -53,7 +53,7 @@ Public Class KeyStorePassphraseForm
     Private Sub KeyStorePassphraseForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ShowPasswordCheckBox.Checked = False
         Try
-            If Not File.Exists(Helpers.LogFilePath + "local.keystore") Then
+            If Not File.Exists(Helpers.DataFolder + "local.keystore") Then
                 CheckTimer.Start()
                 CheckTimer.Interval = 500
             Else
@@ -68,7 +68,7 @@ Public Class KeyStorePassphraseForm
         Dim result As DialogResult
 
         Try
-            If Not File.Exists(Helpers.LogFilePath + "local.keystore") Then
+            If Not File.Exists(Helpers.DataFolder + "local.keystore") Then
                 result = MessageBox.Show("No key store exists yet. Do you want to enter a passphrase now?", "Login", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 If result = DialogResult.Yes Then
                     Dim focused As Boolean = TxtKeyStorePassphrase.Focus()

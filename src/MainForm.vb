@@ -42,9 +42,9 @@ Public Class MainForm
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             Dim FilePath As String
-            ' Plain concatenation means LogFilePath must already end with a path separator.
-            FilePath = Helpers.LogFilePath & "Button1.txt"
-            Dim fff As New FileInfo(Helpers.LogFilePath & "Button1.txt")
+            ' Plain concatenation means DataFolder must already end with a path separator.
+            FilePath = Helpers.DataFolder & "Button1.txt"
+            Dim fff As New FileInfo(Helpers.DataFolder & "Button1.txt")
             Dim size As Long
             If File.Exists(FilePath) Then
                 size = fff.Length
@@ -68,11 +68,11 @@ Public Class MainForm
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub ByteArrayButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ByteArrayButton.Click
-        My.Computer.FileSystem.WriteAllText(Helpers.LogFilePath & "ByteArrayTest.txt", "Start", False)
+        My.Computer.FileSystem.WriteAllText(Helpers.DataFolder & "ByteArrayTest.txt", "Start", False)
         ' 0 To 200 runs 201 times, and the loop file is never reset, so each click adds 201
         ' characters. Only ByteArrayTest.txt is overwritten.
         For i As Integer = 0 To 200
-            My.Computer.FileSystem.WriteAllText(Helpers.LogFilePath & "ByteArrayLoop.txt", "1", True)
+            My.Computer.FileSystem.WriteAllText(Helpers.DataFolder & "ByteArrayLoop.txt", "1", True)
         Next
 
         MsgBox("End")
@@ -304,7 +304,7 @@ Public Class MainForm
     Private Sub HashButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HashButton.Click
         Dim Hash As String
         Dim hashFile As String
-        hashFile = Helpers.LogFilePath & "notepad.cee"
+        hashFile = Helpers.DataFolder & "notepad.cee"
         ' The literal below is lower-case and the comparison is case-sensitive, so the computed
         ' hash is lower-cased first.
         Try
@@ -344,7 +344,7 @@ Public Class MainForm
         Dim folderPath As String = Nothing
         Dim newPath As String = Nothing
 
-        folderPath = Helpers.LogFilePath
+        folderPath = Helpers.DataFolder
         ' Path.Combine adds the separator, so folderPath need not end with one. The directory
         ' created is named test.wmv.
         newPath = System.IO.Path.Combine(folderPath, "test.wmv")
@@ -369,7 +369,7 @@ Public Class MainForm
         Dim expectedHash As String
         expectedHash = "0f343b0931126a20f133d67c2b018a3b"
         ' This reads from AppDataFolder, while HashButton reads a file of the same name from
-        ' LogFilePath.
+        ' DataFolder.
         Try
             Hash = Me.ComputeMd5Hex(Helpers.AppDataFolder & "notepad.cee")
         Catch ex As IOException

@@ -88,7 +88,7 @@ Partial Public Class MainForm2
                 
                 ' The store and marker paths are built under this folder, so this step must run
                 ' before either is used.
-                dataFolder = Helpers.LogFilePath
+                dataFolder = Helpers.DataFolder
                 
                 If Not Directory.Exists(dataFolder) Then
                     
@@ -108,13 +108,13 @@ Partial Public Class MainForm2
                 End If
                 
                 ' The true branch opens the existing store and the else branch creates one. Both
-                ' must derive Helpers.DefaultFilePath the same way, or a store created here won't
+                ' must derive Helpers.KeyStorePasswordHash the same way, or a store created here won't
                 ' open on the next start.
-                If File.Exists(Path.Combine(Helpers.LogFilePath, StringTable.ReadString(7394))) Then
+                If File.Exists(Path.Combine(Helpers.DataFolder, StringTable.ReadString(7394))) Then
                     
-                    ' DefaultFilePath holds the SHA-256 hash of the passphrase, not a path. It is
+                    ' KeyStorePasswordHash holds the SHA-256 hash of the passphrase, not a path. It is
                     ' the second argument for every store call below.
-                    Helpers.DefaultFilePath = Helpers.ComputeSha256Hash(Trim(passphraseForm.TxtKeyStorePassphrase.Text))
+                    Helpers.KeyStorePasswordHash = Helpers.ComputeSha256Hash(Trim(passphraseForm.TxtKeyStorePassphrase.Text))
                     
                     openedListForm = New KeyListForm()
                     
@@ -128,9 +128,9 @@ Partial Public Class MainForm2
                     
                     ' _keyStore is assigned only when this check on the store path and hash
                     ' passes. Otherwise the failure message and ApplicationExit run instead.
-                    If DidiSoft.Pgp.KeyStore.CheckPassword(Path.Combine(Helpers.LogFilePath, StringTable.ReadString(7394)), Helpers.DefaultFilePath) Then
+                    If DidiSoft.Pgp.KeyStore.CheckPassword(Path.Combine(Helpers.DataFolder, StringTable.ReadString(7394)), Helpers.KeyStorePasswordHash) Then
                         
-                        _keyStore = New DidiSoft.Pgp.KeyStore(Path.Combine(Helpers.LogFilePath, StringTable.ReadString(7394)), Helpers.DefaultFilePath)
+                        _keyStore = New DidiSoft.Pgp.KeyStore(Path.Combine(Helpers.DataFolder, StringTable.ReadString(7394)), Helpers.KeyStorePasswordHash)
                     Else
                         
                         Dim failResult As Microsoft.VisualBasic.MsgBoxResult = MsgBox(StringTable.ReadString(22709), CType(ResourceTable.ReadInt32(11456), Microsoft.VisualBasic.MsgBoxStyle), StringTable.ReadString(11851))
@@ -141,11 +141,11 @@ Partial Public Class MainForm2
                     
                     ' The message is built before the store exists but is shown only after
                     ' the KeyStore constructor returns.
-                    createdMessage = String.Concat(StringTable.ReadString(22836), Helpers.LogFilePath, StringTable.ReadString(22901))
+                    createdMessage = String.Concat(StringTable.ReadString(22836), Helpers.DataFolder, StringTable.ReadString(22901))
                     
-                    Helpers.DefaultFilePath = Helpers.ComputeSha256Hash(Trim(passphraseForm.TxtKeyStorePassphrase.Text))
+                    Helpers.KeyStorePasswordHash = Helpers.ComputeSha256Hash(Trim(passphraseForm.TxtKeyStorePassphrase.Text))
                     
-                    _keyStore = New DidiSoft.Pgp.KeyStore(Path.Combine(Helpers.LogFilePath, StringTable.ReadString(7394)), Helpers.DefaultFilePath)
+                    _keyStore = New DidiSoft.Pgp.KeyStore(Path.Combine(Helpers.DataFolder, StringTable.ReadString(7394)), Helpers.KeyStorePasswordHash)
                     
                     MsgBox(createdMessage, CType(ResourceTable.ReadInt32(11464), Microsoft.VisualBasic.MsgBoxStyle), StringTable.ReadString(23195))
                     
@@ -172,13 +172,13 @@ Partial Public Class MainForm2
                     ProjectData.ClearProjectError()
                 End Try
                 
-                Helpers.PatternMatcher.PrimaryRule.SelectedIndex = ResourceTable.ReadInt32(11476)
+                Helpers.DefaultKeyGenerationForm.PrimaryRule.SelectedIndex = ResourceTable.ReadInt32(11476)
                 
-                Helpers.PatternMatcher.SecondaryRule.SelectedIndex = ResourceTable.ReadInt32(11480)
+                Helpers.DefaultKeyGenerationForm.SecondaryRule.SelectedIndex = ResourceTable.ReadInt32(11480)
                 
-                Helpers.PatternMatcher.TertiaryRule.SelectedIndex = ResourceTable.ReadInt32(11484)
+                Helpers.DefaultKeyGenerationForm.TertiaryRule.SelectedIndex = ResourceTable.ReadInt32(11484)
                 
-                markerPath = String.Concat(Helpers.LogFilePath, StringTable.ReadString(23264))
+                markerPath = String.Concat(Helpers.DataFolder, StringTable.ReadString(23264))
                 
                 ' This is the same check applied to the store path above. When it holds, nothing
                 ' is written to the marker.
@@ -265,13 +265,13 @@ Partial Public Class MainForm2
             
             Me.IsMdiContainer = (ResourceTable.ReadInt32(11580) <> 0)
             
-            ' Helpers.LogWriter gets the same MdiParent and Show calls as
+            ' Helpers.DefaultKeyListForm gets the same MdiParent and Show calls as
             ' the key list forms.
-            Helpers.LogWriter.WindowState = CType(ResourceTable.ReadInt32(11584), System.Windows.Forms.FormWindowState)
+            Helpers.DefaultKeyListForm.WindowState = CType(ResourceTable.ReadInt32(11584), System.Windows.Forms.FormWindowState)
             
-            Helpers.LogWriter.MdiParent = Me
+            Helpers.DefaultKeyListForm.MdiParent = Me
             
-            Helpers.LogWriter.Show()
+            Helpers.DefaultKeyListForm.Show()
         Catch ex As System.Exception
             
             ' childControl is the last control enumerated, or Nothing if the failure came before

@@ -131,16 +131,16 @@ Partial Public Class MainForm2
 
         ' Each ticked box adds one algorithm, and the order of these checks is the order of the
         ' returned array.
-        If Helpers.PatternMatcher.AutoSaveCheck.Checked Then
+        If Helpers.DefaultKeyGenerationForm.AutoSaveCheck.Checked Then
             temp.Add(CType(ResourceTable.ReadInt32(11784), CompressionAlgorithm))
         End If
-        If Helpers.PatternMatcher.ConfirmDeleteCheck.Checked Then
+        If Helpers.DefaultKeyGenerationForm.ConfirmDeleteCheck.Checked Then
             temp.Add(CType(ResourceTable.ReadInt32(11788), CompressionAlgorithm))
         End If
-        If Helpers.PatternMatcher.Bzip2CheckBox.Checked Then
+        If Helpers.DefaultKeyGenerationForm.Bzip2CheckBox.Checked Then
             temp.Add(CType(ResourceTable.ReadInt32(11792), CompressionAlgorithm))
         End If
-        If Helpers.PatternMatcher.NoneCheckBox.Checked Then
+        If Helpers.DefaultKeyGenerationForm.NoneCheckBox.Checked Then
             temp.Add(CType(ResourceTable.ReadInt32(11796), CompressionAlgorithm))
         End If
         'translate the arraylist to array

@@ -90,14 +90,14 @@ Public Class PgpEncryptForm
             MsgBox(StringTable.ReadString(7041), CType(ResourceTable.ReadInt32(9772), MsgBoxStyle), StringTable.ReadString(1657))
         Else
             Try
-                m_KeyStore = New KeyStore(Path.Combine(Helpers.LogFilePath, StringTable.ReadString(7394)), Helpers.ComputeSha256Hash(passPhrase))
+                m_KeyStore = New KeyStore(Path.Combine(Helpers.DataFolder, StringTable.ReadString(7394)), Helpers.ComputeSha256Hash(passPhrase))
 
                 Dim pgp As New PGPLib()
 
                 AddHandler pgp.LogEvent, AddressOf Helpers.WriteLogEntry
 
                 pgp.Pgp2Compatible = PgpCompatibleCheck.Checked
-                pgp.VersionHeader = Helpers.SaveDialogTitle
+                pgp.VersionHeader = Helpers.VersionHeader
                 pgp.Comment = CommentBox.Text
                 m_KeyStore.AutoSave = ResourceTable.ReadInt32(9776) <> 0
 
@@ -160,7 +160,7 @@ Public Class PgpEncryptForm
     End Sub
 
     Private Sub GetIdButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetIdButton.Click
-        Dim result As DialogResult = Helpers.StreamHelper.ShowDialog()
+        Dim result As DialogResult = Helpers.DefaultKeyManagerForm.ShowDialog()
         IdTextBox.Enabled = ResourceTable.ReadInt32(9888) <> 0
         StepOneLabel.Visible = ResourceTable.ReadInt32(9892) <> 0
         StartHereLabel.Visible = ResourceTable.ReadInt32(9896) <> 0

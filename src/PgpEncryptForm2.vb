@@ -62,7 +62,7 @@ Public Class PgpEncryptForm2
     End Sub
 
     Private Sub GetIdButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GetIdButton.Click
-        Helpers.StreamHelper.Show()
+        Helpers.DefaultKeyManagerForm.Show()
     End Sub
 
     Private Sub RecipientKeyBox_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles RecipientKeyBox.MouseDown
@@ -113,7 +113,7 @@ Public Class PgpEncryptForm2
                 End If
 
                 ' Open the key store
-                keyStore = New DidiSoft.Pgp.KeyStore(System.IO.Path.Combine(Helpers.LogFilePath, KeyStoreFileName), Helpers.DefaultFilePath)
+                keyStore = New DidiSoft.Pgp.KeyStore(System.IO.Path.Combine(Helpers.DataFolder, KeyStoreFileName), Helpers.KeyStorePasswordHash)
                 keyStore.AutoSave = False
 
                 ' Initialize the library instance and report all logging events
@@ -123,7 +123,7 @@ Public Class PgpEncryptForm2
                 ' Encrypt the string with the specified key using the specified options
                 pgpLib.Pgp2Compatible = Pgp2CompatibleBox.Checked
                 pgpLib.Comment = CommentBox.Text
-                pgpLib.VersionHeader = Helpers.SaveDialogTitle
+                pgpLib.VersionHeader = Helpers.VersionHeader
                 lboolIsNotCancel = False
                 ApplyAlgorithms(pgpLib)
 

@@ -80,7 +80,7 @@ Public Class PgpFileForm
                         Exit Sub
                     End If
                 Else
-                    Dim pgpKeyStore As DidiSoft.Pgp.KeyStore = New KeyStore(Path.Combine(Helpers.LogFilePath, KeyStoreFileName), Helpers.ComputeSha256Hash(TextKeyStore.Text))
+                    Dim pgpKeyStore As DidiSoft.Pgp.KeyStore = New KeyStore(Path.Combine(Helpers.DataFolder, KeyStoreFileName), Helpers.ComputeSha256Hash(TextKeyStore.Text))
                     Dim pgp As PGPLib = New PGPLib
                     AddHandler pgp.LogEvent, AddressOf Helpers.WriteLogEntry
                     pgp.Pgp2Compatible = CheckPgp2Compatible.Checked
@@ -89,7 +89,7 @@ Public Class PgpFileForm
 
                     Dim PGPPassword As String = txtPrivateKeyPW.Text
                     Dim asciiArmor As Boolean = CheckAsciiEncrypt2.Checked
-                    pgp.Comment = Helpers.SaveDialogTitle
+                    pgp.Comment = Helpers.VersionHeader
 
                     Dim ret As Boolean = pgp.DecryptAndVerifyFile(txtEncryptedFile.Text, pgpKeyStore, PGPPassword, txtDataToEncFile.Text)
 
@@ -124,7 +124,7 @@ Public Class PgpFileForm
     End Sub
 
     Private Sub OnPromptCancelled(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim ret As DialogResult = Helpers.StreamHelper.ShowDialog()
+        Dim ret As DialogResult = Helpers.DefaultKeyManagerForm.ShowDialog()
     End Sub
 
     Private Sub txtDataToEncFile_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDataToEncFile.TextChanged

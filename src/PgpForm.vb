@@ -106,15 +106,15 @@ Public Partial Class PgpForm
                     passwrd = Me.txtStringSigningESPassword.Text
                     recepientKeyId = Me.RecipientKeyText.Text
                     mainForm = New MainForm2()
-                    store = New KeyStore(System.IO.Path.Combine(Helpers.LogFilePath, KEY_STORE_FILE_NAME), Helpers.DefaultFilePath)
+                    store = New KeyStore(System.IO.Path.Combine(Helpers.DataFolder, KEY_STORE_FILE_NAME), Helpers.KeyStorePasswordHash)
                     objPgpLib = New PGPLib()
                     AddHandler objPgpLib.LogEvent, AddressOf Helpers.WriteLogEntry
                     objPgpLib.Pgp2Compatible = Me.Pgp2CompatibleCheck.Checked
                     objPgpLib.Comment = Me.CommentText.Text
-                    objPgpLib.VersionHeader = Helpers.SaveDialogTitle
+                    objPgpLib.VersionHeader = Helpers.VersionHeader
                     ApplySelectedAlgorithms(objPgpLib)
                     If store.ContainsKey(recepientKeyId) Then
-                        objPgpLib.VersionHeader = Helpers.SaveDialogTitle
+                        objPgpLib.VersionHeader = Helpers.VersionHeader
                         plainString = Me.PlanStringText.Text
                         encryptedString = objPgpLib.SignAndEncryptString(plainString, store, privateKeyId, passwrd, recepientKeyId)
                         EncryptedStringText.Enabled = True
@@ -135,7 +135,7 @@ Public Partial Class PgpForm
         End If
     End Sub
     Private Sub btnGetID_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetIdButton.Click
-        Dim dlgResult As Windows.Forms.DialogResult = Helpers.StreamHelper.ShowDialog()
+        Dim dlgResult As Windows.Forms.DialogResult = Helpers.DefaultKeyManagerForm.ShowDialog()
     End Sub
     Private Sub RecipientKeyText_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles RecipientKeyText.Leave
         If RecipientKeyText.Text = "" Then

@@ -23,8 +23,8 @@ Public Class PgpKeyExportForm
 
     Private Sub ExportKeysButton_Click(sender As Object, e As EventArgs) Handles ExportKeysButton.Click
         Try
-            Dim ks As KeyStore = New KeyStore(IO.Path.Combine(Helpers.LogFilePath, StringTable.ReadString(7394)), Helpers.ComputeSha256Hash(Trim(PasswordTextBox.Text)))
-            ks.AsciiVersionHeader = Helpers.SaveDialogTitle
+            Dim ks As KeyStore = New KeyStore(IO.Path.Combine(Helpers.DataFolder, StringTable.ReadString(7394)), Helpers.ComputeSha256Hash(Trim(PasswordTextBox.Text)))
+            ks.AsciiVersionHeader = Helpers.VersionHeader
             ks.AsciiCommentHeader = CommentTextBox.Text
             Dim isArmor As Boolean = True
             Dim AscArmor As Boolean = False
@@ -78,7 +78,7 @@ Public Class PgpKeyExportForm
     End Sub
 
     Private Sub GetIdButton_Click(sender As Object, e As EventArgs) Handles GetIdButton.Click
-        Dim result As DialogResult = Helpers.StreamHelper.ShowDialog()
+        Dim result As DialogResult = Helpers.DefaultKeyManagerForm.ShowDialog()
     End Sub
 
     Private Sub KeyIdTextBox_MouseClick(sender As Object, e As MouseEventArgs) Handles KeyIdTextBox.MouseClick

@@ -56,7 +56,7 @@ Public Class PgpMainForm
     End Sub
 
     Private Sub ShowStreamHelper(ByVal sender As Object, ByVal e As EventArgs)
-        Dim result As DialogResult = Helpers.StreamHelper.ShowDialog()
+        Dim result As DialogResult = Helpers.DefaultKeyManagerForm.ShowDialog()
     End Sub
 
     Private Sub DecryptButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DecryptButton.Click
@@ -79,7 +79,7 @@ Public Class PgpMainForm
                 End If
 
                 Dim mainForm As New MainForm2()
-                Dim keyStore As New KeyStore(Path.Combine(Helpers.LogFilePath, StringTable.ReadString(7394)), Helpers.DefaultFilePath)
+                Dim keyStore As New KeyStore(Path.Combine(Helpers.DataFolder, StringTable.ReadString(7394)), Helpers.KeyStorePasswordHash)
                 keyStore.AutoSave = ResourceTable.ReadInt32(26708) <> 0
 
                 ' create new instance of the main class for all PGP
@@ -88,7 +88,7 @@ Public Class PgpMainForm
                 AddHandler pgp.LogEvent, AddressOf Helpers.WriteLogEntry
                 pgp.Pgp2Compatible = Pgp2CompatibleCheckBox.Checked
                 pgp.Comment = CommentBox.Text
-                pgp.VersionHeader = Helpers.SaveDialogTitle
+                pgp.VersionHeader = Helpers.VersionHeader
                 Dim armored As Boolean = ResourceTable.ReadInt32(26712) <> 0
                 ApplyTheUserPreferences(pgp)
 

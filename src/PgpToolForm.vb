@@ -99,8 +99,8 @@ Public Class PgpToolForm
                 AddHandler pgp.LogEvent, AddressOf Helpers.WriteLogEntry
                 pgp.Pgp2Compatible = PGP2Compatible.Checked
                 pgp.Comment = _txtComment.Text
-                pgp.VersionHeader = Helpers.SaveDialogTitle
-                Dim store As KeyStore = New KeyStore(Path.Combine(Helpers.LogFilePath, KEY_STORE_FILE), Helpers.DefaultFilePath)
+                pgp.VersionHeader = Helpers.VersionHeader
+                Dim store As KeyStore = New KeyStore(Path.Combine(Helpers.DataFolder, KEY_STORE_FILE), Helpers.KeyStorePasswordHash)
                 store.AutoSave = False
                 Dim signatureValid As Boolean = pgp.DecryptAndVerifyString(encryptedString, store, password, plainString)
                 _txtPlanString.Text = plainString
@@ -145,7 +145,7 @@ Public Class PgpToolForm
     End Sub
 
     Private Sub btnGetID_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _btnGetID.Click
-        Dim result As DialogResult = Helpers.StreamHelper.ShowDialog()
+        Dim result As DialogResult = Helpers.DefaultKeyManagerForm.ShowDialog()
     End Sub
 
     Private Sub txtStringSigningESPassword_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtStringSigningESPassword.Leave
