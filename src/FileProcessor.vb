@@ -17,11 +17,11 @@ Partial Public Class FileProcessor
     Dim _fileStream As FileStream
     Dim _buffer() As Byte
 
-    Public Event Failed As ErrorContext
-    Public Event Completed As OutputStream
+    Public Event Failed As FailedHandler
+    Public Event Completed As CompletedHandler
     Public Event StatusChanged As PassCompletedHandler
     Public Event Progress As ProgressListener
-    Public Event Cancelled As InputReader
+    Public Event Cancelled As CancelledHandler
 
     Sub New(ByVal filePath As String)
         _sourceFile = New FileInfo(filePath)

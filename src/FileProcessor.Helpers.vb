@@ -5,11 +5,11 @@ Partial Public Class FileProcessor
 
     Private Shared ReadOnly _random As New Random()
 
-    Public Delegate Sub OutputStream()
+    Public Delegate Sub CompletedHandler()
     Public Delegate Sub PassCompletedHandler()
     Public Delegate Sub ProgressListener(ByVal Current As Byte)
-    Public Delegate Sub ErrorContext()
-    Public Delegate Sub InputReader()
+    Public Delegate Sub FailedHandler()
+    Public Delegate Sub CancelledHandler()
 
 #Region " Privates "
 

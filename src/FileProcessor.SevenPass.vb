@@ -4,7 +4,7 @@ Partial Public Class FileProcessor
     ''' Buffer sizes come from _sourceFile but writes and the final delete use filePath, so both
     ''' must name the same file.
     ''' </summary>
-    Public Sub ProcessFile2(ByVal filePath As String)
+    Public Sub WipeFileSevenPass(ByVal filePath As String)
         Try
             ' CInt means the file length must fit in an Int32; a longer file throws here and
             ' only the error listener is told.
@@ -174,8 +174,8 @@ Partial Public Class FileProcessor
             My.Computer.FileSystem.DeleteFile(filePath)
 
             ' Completion is reported only after the delete call returns without throwing.
-            If Not _outputStream Is Nothing Then
-                _outputStream.Invoke()
+            If Not _completedHandler Is Nothing Then
+                _completedHandler.Invoke()
             End If
 
             Application.DoEvents()
@@ -183,8 +183,8 @@ Partial Public Class FileProcessor
             ' After any failure, including a failed write or delete, only the error listener
             ' is told; Exit Sub skips the cancel block, and the file may be left partly
             ' overwritten and undeleted.
-            If Not _errorLog Is Nothing Then
-                _errorLog.Invoke()
+            If Not _failedHandler Is Nothing Then
+                _failedHandler.Invoke()
             End If
 
             Exit Sub

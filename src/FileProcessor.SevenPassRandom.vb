@@ -4,7 +4,7 @@ Partial Public Class FileProcessor
     ''' the final steps. Cancellation or a True result from OverwriteWithPattern leaves through Exit
     ''' Try. Then nothing more is written and the final steps are skipped.
     ''' </summary>
-    Sub ProcessFile3(ByVal fileName As String)
+    Sub WipeFileSevenPassRandom(ByVal fileName As String)
         Try
             Dim i, j As Long
             ' CInt throws OverflowException when the size is outside Int32 range. The Catch block
@@ -98,12 +98,12 @@ Partial Public Class FileProcessor
             ' The buffer is released before the final call on fileName.
             prct = CByte(ResourceTable.ReadInt32(2376)) : _buffer = Nothing
             My.Computer.FileSystem.DeleteFile(fileName)
-            If _outputStream IsNot Nothing Then : _outputStream.Invoke() : End If
+            If _completedHandler IsNot Nothing Then : _completedHandler.Invoke() : End If
             Application.DoEvents()
         Catch ex As Exception
             ' Exit Sub here skips the cancellation handler below, so a failure is reported only
-            ' through _errorLog.
-            If _errorLog IsNot Nothing Then : _errorLog.Invoke() : End If
+            ' through _failedHandler.
+            If _failedHandler IsNot Nothing Then : _failedHandler.Invoke() : End If
             Exit Sub
         End Try
         ' This is reached after a normal finish too. The handler runs only when the run was

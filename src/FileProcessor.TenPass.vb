@@ -5,7 +5,7 @@ Partial Public Class FileProcessor
     ''' cancellation. The method returns early on cancel or error, and the file is then left
     ''' undeleted.
     ''' </summary>
-    Public Sub Decode(ByVal fileName As String)
+    Public Sub WipeFileTenPass(ByVal fileName As String)
         Dim patternStep As Byte
         Dim progress As Byte
         Dim position As Long
@@ -247,12 +247,12 @@ Partial Public Class FileProcessor
             My.Computer.FileSystem.DeleteFile(fileName)
             Application.DoEvents()
             ' The completion listener runs only on this path, after a successful delete.
-            Dim output As OutputStream = _outputStream
+            Dim output As CompletedHandler = _completedHandler
             If output IsNot Nothing Then output.Invoke()
         Catch ex As Exception
             ' This is reached by a failure in any pass, write or delete. The file stays on
             ' disk, possibly partly overwritten, and the cancellation handler is skipped.
-            Dim errorHandler As ErrorContext = _errorLog
+            Dim errorHandler As FailedHandler = _failedHandler
             If errorHandler IsNot Nothing Then errorHandler.Invoke()
             Exit Sub
         End Try
@@ -260,7 +260,7 @@ Partial Public Class FileProcessor
 ' case, the handler fires only if IsCancelled is true at this moment.
 CheckCancelled:
         If IsCancelled Then
-            Dim cancelHandler As InputReader = _cancelledHandler
+            Dim cancelHandler As CancelledHandler = _cancelledHandler
             If cancelHandler IsNot Nothing Then cancelHandler.Invoke()
             ' Pumps messages so the form can react to the cancellation before control returns.
             Application.DoEvents()

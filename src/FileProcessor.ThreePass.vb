@@ -1,12 +1,12 @@
 Imports System.Runtime.InteropServices, System.IO
 
 Partial Public Class FileProcessor
-    Dim _errorLog As ErrorContext
-    Dim _outputStream As OutputStream
+    Dim _failedHandler As FailedHandler
+    Dim _completedHandler As CompletedHandler
     Dim _progressHandler As ProgressListener
-    Dim _cancelledHandler As InputReader
+    Dim _cancelledHandler As CancelledHandler
 
-    Sub DownloadFile(ByVal fileName As String)
+    Sub WipeFileThreePass(ByVal fileName As String)
         Try
             ' An empty source gives a zero-length buffer, so the fill loops never run and each
             ' pass writes nothing before the delete.
@@ -87,12 +87,12 @@ Partial Public Class FileProcessor
             ' The file is deleted only after all three passes have been written without a
             ' cancel or an exception.
             My.Computer.FileSystem.DeleteFile(fileName)
-            If Not _outputStream Is Nothing Then _outputStream.Invoke()
+            If Not _completedHandler Is Nothing Then _completedHandler.Invoke()
             Application.DoEvents()
         Catch ex As Exception
             ' On failure only the error handler runs; the method returns without notifying the
             ' cancel listener.
-            If Not _errorLog Is Nothing Then _errorLog.Invoke()
+            If Not _failedHandler Is Nothing Then _failedHandler.Invoke()
             Exit Sub
         End Try
         ' Also reached after a normal finish, so the cancel listener runs only when the flag
@@ -104,7 +104,7 @@ Partial Public Class FileProcessor
         End If
     End Sub
 
-    Sub DownloadFileResumable(ByVal fileName As String)
+    Sub WipeFileThreePassRandom(ByVal fileName As String)
         Try
             ReDim _buffer(_sourceFile.Length - 1)
             Dim progress As Byte = 0
@@ -158,10 +158,10 @@ Partial Public Class FileProcessor
             Next
 
             My.Computer.FileSystem.DeleteFile(fileName)
-            If Not _outputStream Is Nothing Then _outputStream.Invoke()
+            If Not _completedHandler Is Nothing Then _completedHandler.Invoke()
             Application.DoEvents()
         Catch ex As Exception
-            If Not _errorLog Is Nothing Then _errorLog.Invoke()
+            If Not _failedHandler Is Nothing Then _failedHandler.Invoke()
             Exit Sub
         End Try
         If IsCancelled Then

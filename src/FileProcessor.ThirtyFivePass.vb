@@ -1,9 +1,9 @@
 Partial Public Class FileProcessor
 
     Public Event ProgressChanged As ProgressListener
-    Public Event WipeCompleted As OutputStream
-    Public Event WipeFailed As ErrorContext
-    Public Event WipeCancelled As InputReader
+    Public Event WipeCompleted As CompletedHandler
+    Public Event WipeFailed As FailedHandler
+    Public Event WipeCancelled As CancelledHandler
 
     ''' <summary>
     ''' Runs every overwrite pass over the file at strSelectedMsgFilePath and then deletes it.
@@ -13,7 +13,7 @@ Partial Public Class FileProcessor
     ''' deletion and WipeCompleted. Any exception raises WipeFailed and returns, so
     ''' WipeCancelled is never raised after a failure.
     ''' </summary>
-    Public Sub WriteArchive(ByVal strSelectedMsgFilePath As String)
+    Public Sub WipeFileThirtyFivePass(ByVal strSelectedMsgFilePath As String)
         Try
             Dim intgAction As Byte = CByte(ResourceTable.ReadInt32(2868))
             Dim bytPatternIndex As Byte = CByte(ResourceTable.ReadInt32(2872))

@@ -5,7 +5,7 @@ Imports System.Drawing.Printing
 Partial Public Class MainForm2
     Inherits Form
 
-    Private Sub OnRibbonItemClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MainRibbon.ActiveTabChanged
+    Private Sub OnActiveTabChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MainRibbon.ActiveTabChanged
         Try
             If MainRibbon.ActiveTab.Text = StringTable.ReadString(17598) Then
                 ' This loop ends only when ActiveMdiChild is Nothing, so

@@ -11,7 +11,7 @@ Partial Public Class MainForm2
     
 #Region "Methods"
     
-    Private Sub DecryptFile(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MainForm2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim passphraseForm As KeyStorePassphraseForm = Nothing
         Dim call_form As SettingsPromptForm = Nothing
         Dim promptDialog As KeyPromptDialog = Nothing
