@@ -130,9 +130,7 @@ Partial Public Class KeyGenerationForm
                 PasswordBox.Focus()
                 UpdateStrength()
             Catch err
-                ProjectData.SetProjectError(err)
                 Dim answer As MsgBoxResult = MsgBox(err.Message, CType(ResourceTable.ReadInt32(6588), MsgBoxStyle), Nothing)
-                ProjectData.ClearProjectError()
             End Try
         Catch ex As Exception
             ErrorReporter.ReportHandler(ex, Me, sender, e, lengthText, err)

@@ -50,8 +50,8 @@ Partial Public Class MainForm2
         Dim childForm As Form = New KeyListForm()
         childForm.MdiParent = Me
         childForm.Show()
-        ' Unlike the other close-and-open handlers, this one also passes MenuButton to
-        ' RouteHolder, with a flag taken from ResourceTable entry 11824.
+        ' Unlike the other close-and-open handlers, this one also sets
+        ' MenuButton.Enabled, with a flag taken from ResourceTable entry 11824.
         MenuButton.Enabled = ResourceTable.ReadInt32(11824) <> 0
 
     End Sub
@@ -152,7 +152,7 @@ Partial Public Class MainForm2
 
         Dim objStartInfo As ProcessStartInfo
 
-        ' StringTable entry 23519 is both the value checked here and the value given to FjordPier
+        ' StringTable entry 23519 is both the value checked here and the value given to FileName
         ' below. Change both together, or the check and the start will refer to different values.
         If File.Exists(StringTable.ReadString(23519)) Then
 

@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Text
-Imports Microsoft.VisualBasic.CompilerServices
 
 Partial Public Class MainForm2
     Inherits Form
@@ -167,9 +166,7 @@ Partial Public Class MainForm2
                     Dim keysLoaded As Boolean = RefreshKeyList()
                 Catch caughtError As System.Exception
                     
-                    ProjectData.SetProjectError(caughtError)
                     loadError = caughtError
-                    ProjectData.ClearProjectError()
                 End Try
                 
                 Helpers.DefaultKeyGenerationForm.PrimaryRule.SelectedIndex = ResourceTable.ReadInt32(11476)
@@ -197,22 +194,18 @@ Partial Public Class MainForm2
                 output.Close()
             Catch ioCaught As System.IO.IOException
                 
-                ProjectData.SetProjectError(ioCaught)
                 ioError = ioCaught
                 
                 Dim ioResult As Microsoft.VisualBasic.MsgBoxResult = MsgBox(StringTable.ReadString(23360), CType(ResourceTable.ReadInt32(11496), Microsoft.VisualBasic.MsgBoxStyle), StringTable.ReadString(23423))
                 
-                ProjectData.ClearProjectError()
             Catch passwordCaught As DidiSoft.Pgp.Exceptions.WrongPasswordException
                 
-                ProjectData.SetProjectError(passwordCaught)
                 passwordError = passwordCaught
                 
                 Dim passwordResult As Microsoft.VisualBasic.MsgBoxResult = MsgBox(StringTable.ReadString(23434), CType(ResourceTable.ReadInt32(11500), Microsoft.VisualBasic.MsgBoxStyle), StringTable.ReadString(7213))
                 
                 Application.Exit()
                 
-                ProjectData.ClearProjectError()
             End Try
         Catch reportedError As System.Exception
             ' VB array bounds are upper indexes, so subtracting one yields exactly the count read
