@@ -39,4 +39,4 @@ Public Enum ModuleOptions As Integer
     LegacyOptions = 26500
 End Enum
 
-Friend Delegate Sub StateChangedHandler(ByVal sender As Object, ByVal e As ProcessErrorEventArgs)
+Friend Delegate Sub ProcessErrorHandler(ByVal sender As Object, ByVal e As ProcessErrorEventArgs)

@@ -1,4 +1,4 @@
-Friend Enum Level2 As UInteger
+Friend Enum Priority As UInteger
     Unset = 0UI
     Low = 1UI
     Medium = 2UI

@@ -1,4 +1,4 @@
 ''' <summary>
 ''' Any method taking (Object, ErrorDetailsEventArgs) can be bound, as with standard event handlers.
 ''' </summary>
-Friend Delegate Sub StateChangedHandler2(ByVal sender As Object, ByVal e As ErrorDetailsEventArgs)
+Friend Delegate Sub ErrorDetailsHandler(ByVal sender As Object, ByVal e As ErrorDetailsEventArgs)
