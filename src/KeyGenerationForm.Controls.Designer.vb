@@ -4,19 +4,19 @@ Partial Public Class KeyGenerationForm
     'The three combos MainForm2 presets on Helpers.DefaultKeyGenerationForm, in the order InitializeControlStates sets them.
     Public ReadOnly Property PrimaryRule() As System.Windows.Forms.ComboBox
         Get
-            Return Me.AlgorithmCombo
+            Return Me.KeyTypeCombo
         End Get
     End Property
 
     Public ReadOnly Property SecondaryRule() As System.Windows.Forms.ComboBox
         Get
-            Return Me.EncodingCombo
+            Return Me.KeySizeCombo
         End Get
     End Property
 
     Public ReadOnly Property TertiaryRule() As System.Windows.Forms.ComboBox
         Get
-            Return Me.FormatCombo
+            Return Me.CurveCombo
         End Get
     End Property
 
@@ -26,67 +26,67 @@ Partial Public Class KeyGenerationForm
         Me.TitleLabel = New System.Windows.Forms.Label()
         Me.MainTabs = New System.Windows.Forms.TabControl()
         Me.GeneralTab = New System.Windows.Forms.TabPage()
-        Me.FilterGroup = New System.Windows.Forms.GroupBox()
-        Me.CountLabel = New System.Windows.Forms.Label()
-        Me.InputBox = New System.Windows.Forms.TextBox()
-        Me.PathLabel = New System.Windows.Forms.Label()
-        Me.KeyBox = New System.Windows.Forms.TextBox()
-        Me.SizeLabel = New System.Windows.Forms.Label()
-        Me.PasswordBox = New System.Windows.Forms.TextBox()
-        Me.ArchiveCheck = New System.Windows.Forms.CheckBox()
-        Me.RateLabel = New System.Windows.Forms.Label()
+        Me.UserIdGroup = New System.Windows.Forms.GroupBox()
+        Me.UserNameLabel = New System.Windows.Forms.Label()
+        Me.UserNameBox = New System.Windows.Forms.TextBox()
+        Me.EmailLabel = New System.Windows.Forms.Label()
+        Me.EmailBox = New System.Windows.Forms.TextBox()
+        Me.PassphraseLabel = New System.Windows.Forms.Label()
+        Me.PassphraseBox = New System.Windows.Forms.TextBox()
+        Me.HidePassphraseCheck = New System.Windows.Forms.CheckBox()
+        Me.StrengthCaptionLabel = New System.Windows.Forms.Label()
         Me.StrengthLabel = New System.Windows.Forms.Label()
-        Me.ElapsedLabel = New System.Windows.Forms.Label()
-        Me.DelayBox = New System.Windows.Forms.TextBox()
-        Me.FooterLabel2 = New System.Windows.Forms.Label()
-        Me.StartButton = New System.Windows.Forms.Button()
-        Me.OptionsGroup = New System.Windows.Forms.GroupBox()
-        Me.HeaderLabel = New System.Windows.Forms.Label()
-        Me.AlgorithmCombo = New System.Windows.Forms.ComboBox()
-        Me.HintLabel2 = New System.Windows.Forms.Label()
-        Me.EncodingCombo = New System.Windows.Forms.ComboBox()
-        Me.SourceLabel = New System.Windows.Forms.Label()
-        Me.FormatCombo = New System.Windows.Forms.ComboBox()
-        Me.HintLabel = New System.Windows.Forms.Label()
-        Me.LargeSizeOption = New System.Windows.Forms.RadioButton()
-        Me.SmallSizeOption = New System.Windows.Forms.RadioButton()
-        Me.StartDatePicker = New System.Windows.Forms.DateTimePicker()
+        Me.RandomPassphraseLabel = New System.Windows.Forms.Label()
+        Me.PassphraseLengthBox = New System.Windows.Forms.TextBox()
+        Me.CharactersLabel = New System.Windows.Forms.Label()
+        Me.GeneratePassphraseButton = New System.Windows.Forms.Button()
+        Me.KeyGroup = New System.Windows.Forms.GroupBox()
+        Me.KeyTypeLabel = New System.Windows.Forms.Label()
+        Me.KeyTypeCombo = New System.Windows.Forms.ComboBox()
+        Me.KeySizeLabel = New System.Windows.Forms.Label()
+        Me.KeySizeCombo = New System.Windows.Forms.ComboBox()
+        Me.CurveLabel = New System.Windows.Forms.Label()
+        Me.CurveCombo = New System.Windows.Forms.ComboBox()
+        Me.ExpirationLabel = New System.Windows.Forms.Label()
+        Me.NeverExpiresOption = New System.Windows.Forms.RadioButton()
+        Me.ExpiresOption = New System.Windows.Forms.RadioButton()
+        Me.ExpirationDatePicker = New System.Windows.Forms.DateTimePicker()
         Me.AdvancedTab = New System.Windows.Forms.TabPage()
-        Me.DescriptionLabel = New System.Windows.Forms.Label()
-        Me.ErrorLabel = New System.Windows.Forms.Label()
-        Me.AutoSaveCheck = New System.Windows.Forms.CheckBox()
-        Me.ConfirmDeleteCheck = New System.Windows.Forms.CheckBox()
-        Me.Bzip2CheckBox = New System.Windows.Forms.CheckBox()
-        Me.NoneCheckBox = New System.Windows.Forms.CheckBox()
-        Me.CaptionLabel = New System.Windows.Forms.Label()
-        Me.AllowDragDropCheck = New System.Windows.Forms.CheckBox()
-        Me.ShowStatusBarCheck = New System.Windows.Forms.CheckBox()
-        Me.ShowToolbarCheck = New System.Windows.Forms.CheckBox()
-        Me.ConfirmExitCheck = New System.Windows.Forms.CheckBox()
-        Me.ReopenLastFileCheck = New System.Windows.Forms.CheckBox()
-        Me.RememberWindowCheck = New System.Windows.Forms.CheckBox()
-        Me.CompactModeCheck = New System.Windows.Forms.CheckBox()
-        Me.CheckSpellingCheck = New System.Windows.Forms.CheckBox()
-        Me.FooterLabel = New System.Windows.Forms.Label()
-        Me.ShowLineEndingsCheck = New System.Windows.Forms.CheckBox()
-        Me.ShowTooltipsCheck = New System.Windows.Forms.CheckBox()
-        Me.AutoUpdateCheck = New System.Windows.Forms.CheckBox()
-        Me.ShowHiddenFilesCheck = New System.Windows.Forms.CheckBox()
-        Me.WordWrapCheck = New System.Windows.Forms.CheckBox()
-        Me.LineNumbersCheck = New System.Windows.Forms.CheckBox()
-        Me.EnableSoundCheck = New System.Windows.Forms.CheckBox()
-        Me.HighlightSyntaxCheck = New System.Windows.Forms.CheckBox()
-        Me.BackupOnSaveCheck = New System.Windows.Forms.CheckBox()
-        Me.TrimWhitespaceCheck = New System.Windows.Forms.CheckBox()
-        Me.StatusLabel = New System.Windows.Forms.Label()
-        Me.ImportProgress = New System.Windows.Forms.ProgressBar()
-        Me.BrowseButton = New System.Windows.Forms.Button()
-        Me.PollTimer = New System.Windows.Forms.Timer(Me._components)
+        Me.PreferredAlgorithmsLabel = New System.Windows.Forms.Label()
+        Me.CompressionLabel = New System.Windows.Forms.Label()
+        Me.ZipCheck = New System.Windows.Forms.CheckBox()
+        Me.ZlibCheck = New System.Windows.Forms.CheckBox()
+        Me.Bzip2Check = New System.Windows.Forms.CheckBox()
+        Me.UncompressedCheck = New System.Windows.Forms.CheckBox()
+        Me.HashLabel = New System.Windows.Forms.Label()
+        Me.Md5Check = New System.Windows.Forms.CheckBox()
+        Me.Md2Check = New System.Windows.Forms.CheckBox()
+        Me.Ripemd160Check = New System.Windows.Forms.CheckBox()
+        Me.Sha1Check = New System.Windows.Forms.CheckBox()
+        Me.Sha224Check = New System.Windows.Forms.CheckBox()
+        Me.Sha256Check = New System.Windows.Forms.CheckBox()
+        Me.Sha384Check = New System.Windows.Forms.CheckBox()
+        Me.Sha512Check = New System.Windows.Forms.CheckBox()
+        Me.CipherLabel = New System.Windows.Forms.Label()
+        Me.Cast5Check = New System.Windows.Forms.CheckBox()
+        Me.Aes128Check = New System.Windows.Forms.CheckBox()
+        Me.Aes192Check = New System.Windows.Forms.CheckBox()
+        Me.Aes256Check = New System.Windows.Forms.CheckBox()
+        Me.BlowfishCheck = New System.Windows.Forms.CheckBox()
+        Me.TwofishCheck = New System.Windows.Forms.CheckBox()
+        Me.TripleDesCheck = New System.Windows.Forms.CheckBox()
+        Me.SaferCheck = New System.Windows.Forms.CheckBox()
+        Me.DesCheck = New System.Windows.Forms.CheckBox()
+        Me.IdeaCheck = New System.Windows.Forms.CheckBox()
+        Me.ProgressLabel = New System.Windows.Forms.Label()
+        Me.GenerationProgress = New System.Windows.Forms.ProgressBar()
+        Me.CreateKeyButton = New System.Windows.Forms.Button()
+        Me.ProgressTimer = New System.Windows.Forms.Timer(Me._components)
         Me.HelpTips = New System.Windows.Forms.ToolTip(Me._components)
         Me.MainTabs.SuspendLayout()
         Me.GeneralTab.SuspendLayout()
-        Me.FilterGroup.SuspendLayout()
-        Me.OptionsGroup.SuspendLayout()
+        Me.UserIdGroup.SuspendLayout()
+        Me.KeyGroup.SuspendLayout()
         Me.AdvancedTab.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -110,8 +110,8 @@ Partial Public Class KeyGenerationForm
         '
         'GeneralTab
         '
-        Me.GeneralTab.Controls.Add(Me.FilterGroup)
-        Me.GeneralTab.Controls.Add(Me.OptionsGroup)
+        Me.GeneralTab.Controls.Add(Me.UserIdGroup)
+        Me.GeneralTab.Controls.Add(Me.KeyGroup)
         Me.GeneralTab.BackColor = System.Drawing.Color.Black
         Me.GeneralTab.Location = New System.Drawing.Point(4, 22)
         Me.GeneralTab.Name = "GeneralTab"
@@ -119,89 +119,89 @@ Partial Public Class KeyGenerationForm
         Me.GeneralTab.TabIndex = 0
         Me.GeneralTab.Text = "General"
         '
-        'FilterGroup
+        'UserIdGroup
         '
-        Me.FilterGroup.Controls.Add(Me.CountLabel)
-        Me.FilterGroup.Controls.Add(Me.InputBox)
-        Me.FilterGroup.Controls.Add(Me.PathLabel)
-        Me.FilterGroup.Controls.Add(Me.KeyBox)
-        Me.FilterGroup.Controls.Add(Me.SizeLabel)
-        Me.FilterGroup.Controls.Add(Me.PasswordBox)
-        Me.FilterGroup.Controls.Add(Me.ArchiveCheck)
-        Me.FilterGroup.Controls.Add(Me.RateLabel)
-        Me.FilterGroup.Controls.Add(Me.StrengthLabel)
-        Me.FilterGroup.Controls.Add(Me.ElapsedLabel)
-        Me.FilterGroup.Controls.Add(Me.DelayBox)
-        Me.FilterGroup.Controls.Add(Me.FooterLabel2)
-        Me.FilterGroup.Controls.Add(Me.StartButton)
-        Me.FilterGroup.Location = New System.Drawing.Point(8, 8)
-        Me.FilterGroup.Name = "FilterGroup"
-        Me.FilterGroup.Size = New System.Drawing.Size(736, 200)
-        Me.FilterGroup.TabIndex = 0
-        Me.FilterGroup.TabStop = False
-        Me.FilterGroup.Text = "User ID and passphrase"
+        Me.UserIdGroup.Controls.Add(Me.UserNameLabel)
+        Me.UserIdGroup.Controls.Add(Me.UserNameBox)
+        Me.UserIdGroup.Controls.Add(Me.EmailLabel)
+        Me.UserIdGroup.Controls.Add(Me.EmailBox)
+        Me.UserIdGroup.Controls.Add(Me.PassphraseLabel)
+        Me.UserIdGroup.Controls.Add(Me.PassphraseBox)
+        Me.UserIdGroup.Controls.Add(Me.HidePassphraseCheck)
+        Me.UserIdGroup.Controls.Add(Me.StrengthCaptionLabel)
+        Me.UserIdGroup.Controls.Add(Me.StrengthLabel)
+        Me.UserIdGroup.Controls.Add(Me.RandomPassphraseLabel)
+        Me.UserIdGroup.Controls.Add(Me.PassphraseLengthBox)
+        Me.UserIdGroup.Controls.Add(Me.CharactersLabel)
+        Me.UserIdGroup.Controls.Add(Me.GeneratePassphraseButton)
+        Me.UserIdGroup.Location = New System.Drawing.Point(8, 8)
+        Me.UserIdGroup.Name = "UserIdGroup"
+        Me.UserIdGroup.Size = New System.Drawing.Size(736, 200)
+        Me.UserIdGroup.TabIndex = 0
+        Me.UserIdGroup.TabStop = False
+        Me.UserIdGroup.Text = "User ID and passphrase"
         '
-        'CountLabel
+        'UserNameLabel
         '
-        Me.CountLabel.AutoSize = True
-        Me.CountLabel.Location = New System.Drawing.Point(16, 30)
-        Me.CountLabel.Name = "CountLabel"
-        Me.CountLabel.TabIndex = 0
-        Me.CountLabel.Text = "Name:"
+        Me.UserNameLabel.AutoSize = True
+        Me.UserNameLabel.Location = New System.Drawing.Point(16, 30)
+        Me.UserNameLabel.Name = "UserNameLabel"
+        Me.UserNameLabel.TabIndex = 0
+        Me.UserNameLabel.Text = "Name:"
         '
-        'InputBox
+        'UserNameBox
         '
-        Me.InputBox.Location = New System.Drawing.Point(160, 27)
-        Me.InputBox.Name = "InputBox"
-        Me.InputBox.Size = New System.Drawing.Size(300, 20)
-        Me.InputBox.TabIndex = 1
+        Me.UserNameBox.Location = New System.Drawing.Point(160, 27)
+        Me.UserNameBox.Name = "UserNameBox"
+        Me.UserNameBox.Size = New System.Drawing.Size(300, 20)
+        Me.UserNameBox.TabIndex = 1
         '
-        'PathLabel
+        'EmailLabel
         '
-        Me.PathLabel.AutoSize = True
-        Me.PathLabel.Location = New System.Drawing.Point(16, 62)
-        Me.PathLabel.Name = "PathLabel"
-        Me.PathLabel.TabIndex = 2
-        Me.PathLabel.Text = "E-mail:"
+        Me.EmailLabel.AutoSize = True
+        Me.EmailLabel.Location = New System.Drawing.Point(16, 62)
+        Me.EmailLabel.Name = "EmailLabel"
+        Me.EmailLabel.TabIndex = 2
+        Me.EmailLabel.Text = "E-mail:"
         '
-        'KeyBox
+        'EmailBox
         '
-        Me.KeyBox.Location = New System.Drawing.Point(160, 59)
-        Me.KeyBox.Name = "KeyBox"
-        Me.KeyBox.Size = New System.Drawing.Size(300, 20)
-        Me.KeyBox.TabIndex = 3
+        Me.EmailBox.Location = New System.Drawing.Point(160, 59)
+        Me.EmailBox.Name = "EmailBox"
+        Me.EmailBox.Size = New System.Drawing.Size(300, 20)
+        Me.EmailBox.TabIndex = 3
         '
-        'SizeLabel
+        'PassphraseLabel
         '
-        Me.SizeLabel.AutoSize = True
-        Me.SizeLabel.Location = New System.Drawing.Point(16, 94)
-        Me.SizeLabel.Name = "SizeLabel"
-        Me.SizeLabel.TabIndex = 4
-        Me.SizeLabel.Text = "Passphrase:"
+        Me.PassphraseLabel.AutoSize = True
+        Me.PassphraseLabel.Location = New System.Drawing.Point(16, 94)
+        Me.PassphraseLabel.Name = "PassphraseLabel"
+        Me.PassphraseLabel.TabIndex = 4
+        Me.PassphraseLabel.Text = "Passphrase:"
         '
-        'PasswordBox
+        'PassphraseBox
         '
-        Me.PasswordBox.Location = New System.Drawing.Point(160, 91)
-        Me.PasswordBox.Name = "PasswordBox"
-        Me.PasswordBox.Size = New System.Drawing.Size(300, 20)
-        Me.PasswordBox.TabIndex = 5
+        Me.PassphraseBox.Location = New System.Drawing.Point(160, 91)
+        Me.PassphraseBox.Name = "PassphraseBox"
+        Me.PassphraseBox.Size = New System.Drawing.Size(300, 20)
+        Me.PassphraseBox.TabIndex = 5
         '
-        'ArchiveCheck
+        'HidePassphraseCheck
         '
-        Me.ArchiveCheck.AutoSize = True
-        Me.ArchiveCheck.Location = New System.Drawing.Point(480, 93)
-        Me.ArchiveCheck.Name = "ArchiveCheck"
-        Me.ArchiveCheck.TabIndex = 6
-        Me.ArchiveCheck.Text = "Hide passphrase"
-        Me.ArchiveCheck.UseVisualStyleBackColor = True
+        Me.HidePassphraseCheck.AutoSize = True
+        Me.HidePassphraseCheck.Location = New System.Drawing.Point(480, 93)
+        Me.HidePassphraseCheck.Name = "HidePassphraseCheck"
+        Me.HidePassphraseCheck.TabIndex = 6
+        Me.HidePassphraseCheck.Text = "Hide passphrase"
+        Me.HidePassphraseCheck.UseVisualStyleBackColor = True
         '
-        'RateLabel
+        'StrengthCaptionLabel
         '
-        Me.RateLabel.AutoSize = True
-        Me.RateLabel.Location = New System.Drawing.Point(16, 126)
-        Me.RateLabel.Name = "RateLabel"
-        Me.RateLabel.TabIndex = 7
-        Me.RateLabel.Text = "Strength:"
+        Me.StrengthCaptionLabel.AutoSize = True
+        Me.StrengthCaptionLabel.Location = New System.Drawing.Point(16, 126)
+        Me.StrengthCaptionLabel.Name = "StrengthCaptionLabel"
+        Me.StrengthCaptionLabel.TabIndex = 7
+        Me.StrengthCaptionLabel.Text = "Strength:"
         '
         'StrengthLabel
         '
@@ -210,149 +210,149 @@ Partial Public Class KeyGenerationForm
         Me.StrengthLabel.Size = New System.Drawing.Size(300, 20)
         Me.StrengthLabel.TabIndex = 8
         '
-        'ElapsedLabel
+        'RandomPassphraseLabel
         '
-        Me.ElapsedLabel.AutoSize = True
-        Me.ElapsedLabel.Location = New System.Drawing.Point(16, 162)
-        Me.ElapsedLabel.Name = "ElapsedLabel"
-        Me.ElapsedLabel.TabIndex = 9
-        Me.ElapsedLabel.Text = "Random passphrase:"
+        Me.RandomPassphraseLabel.AutoSize = True
+        Me.RandomPassphraseLabel.Location = New System.Drawing.Point(16, 162)
+        Me.RandomPassphraseLabel.Name = "RandomPassphraseLabel"
+        Me.RandomPassphraseLabel.TabIndex = 9
+        Me.RandomPassphraseLabel.Text = "Random passphrase:"
         '
-        'DelayBox
+        'PassphraseLengthBox
         '
-        Me.DelayBox.Location = New System.Drawing.Point(160, 159)
-        Me.DelayBox.Name = "DelayBox"
-        Me.DelayBox.Size = New System.Drawing.Size(60, 20)
-        Me.DelayBox.TabIndex = 10
+        Me.PassphraseLengthBox.Location = New System.Drawing.Point(160, 159)
+        Me.PassphraseLengthBox.Name = "PassphraseLengthBox"
+        Me.PassphraseLengthBox.Size = New System.Drawing.Size(60, 20)
+        Me.PassphraseLengthBox.TabIndex = 10
         '
-        'FooterLabel2
+        'CharactersLabel
         '
-        Me.FooterLabel2.AutoSize = True
-        Me.FooterLabel2.Location = New System.Drawing.Point(226, 162)
-        Me.FooterLabel2.Name = "FooterLabel2"
-        Me.FooterLabel2.TabIndex = 11
-        Me.FooterLabel2.Text = "characters"
+        Me.CharactersLabel.AutoSize = True
+        Me.CharactersLabel.Location = New System.Drawing.Point(226, 162)
+        Me.CharactersLabel.Name = "CharactersLabel"
+        Me.CharactersLabel.TabIndex = 11
+        Me.CharactersLabel.Text = "characters"
         '
-        'StartButton
+        'GeneratePassphraseButton
         '
-        Me.StartButton.Location = New System.Drawing.Point(320, 156)
-        Me.StartButton.Name = "StartButton"
-        Me.StartButton.Size = New System.Drawing.Size(140, 25)
-        Me.StartButton.TabIndex = 12
-        Me.StartButton.Text = "&Generate"
+        Me.GeneratePassphraseButton.Location = New System.Drawing.Point(320, 156)
+        Me.GeneratePassphraseButton.Name = "GeneratePassphraseButton"
+        Me.GeneratePassphraseButton.Size = New System.Drawing.Size(140, 25)
+        Me.GeneratePassphraseButton.TabIndex = 12
+        Me.GeneratePassphraseButton.Text = "&Generate"
         '
-        'OptionsGroup
+        'KeyGroup
         '
-        Me.OptionsGroup.Controls.Add(Me.HeaderLabel)
-        Me.OptionsGroup.Controls.Add(Me.AlgorithmCombo)
-        Me.OptionsGroup.Controls.Add(Me.HintLabel2)
-        Me.OptionsGroup.Controls.Add(Me.EncodingCombo)
-        Me.OptionsGroup.Controls.Add(Me.SourceLabel)
-        Me.OptionsGroup.Controls.Add(Me.FormatCombo)
-        Me.OptionsGroup.Controls.Add(Me.HintLabel)
-        Me.OptionsGroup.Controls.Add(Me.LargeSizeOption)
-        Me.OptionsGroup.Controls.Add(Me.SmallSizeOption)
-        Me.OptionsGroup.Controls.Add(Me.StartDatePicker)
-        Me.OptionsGroup.Location = New System.Drawing.Point(8, 216)
-        Me.OptionsGroup.Name = "OptionsGroup"
-        Me.OptionsGroup.Size = New System.Drawing.Size(736, 200)
-        Me.OptionsGroup.TabIndex = 1
-        Me.OptionsGroup.TabStop = False
-        Me.OptionsGroup.Text = "Key"
+        Me.KeyGroup.Controls.Add(Me.KeyTypeLabel)
+        Me.KeyGroup.Controls.Add(Me.KeyTypeCombo)
+        Me.KeyGroup.Controls.Add(Me.KeySizeLabel)
+        Me.KeyGroup.Controls.Add(Me.KeySizeCombo)
+        Me.KeyGroup.Controls.Add(Me.CurveLabel)
+        Me.KeyGroup.Controls.Add(Me.CurveCombo)
+        Me.KeyGroup.Controls.Add(Me.ExpirationLabel)
+        Me.KeyGroup.Controls.Add(Me.NeverExpiresOption)
+        Me.KeyGroup.Controls.Add(Me.ExpiresOption)
+        Me.KeyGroup.Controls.Add(Me.ExpirationDatePicker)
+        Me.KeyGroup.Location = New System.Drawing.Point(8, 216)
+        Me.KeyGroup.Name = "KeyGroup"
+        Me.KeyGroup.Size = New System.Drawing.Size(736, 200)
+        Me.KeyGroup.TabIndex = 1
+        Me.KeyGroup.TabStop = False
+        Me.KeyGroup.Text = "Key"
         '
-        'HeaderLabel
+        'KeyTypeLabel
         '
-        Me.HeaderLabel.AutoSize = True
-        Me.HeaderLabel.Location = New System.Drawing.Point(16, 30)
-        Me.HeaderLabel.Name = "HeaderLabel"
-        Me.HeaderLabel.TabIndex = 0
-        Me.HeaderLabel.Text = "Key type:"
+        Me.KeyTypeLabel.AutoSize = True
+        Me.KeyTypeLabel.Location = New System.Drawing.Point(16, 30)
+        Me.KeyTypeLabel.Name = "KeyTypeLabel"
+        Me.KeyTypeLabel.TabIndex = 0
+        Me.KeyTypeLabel.Text = "Key type:"
         '
-        'AlgorithmCombo
+        'KeyTypeCombo
         '
-        Me.AlgorithmCombo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.AlgorithmCombo.Items.AddRange([Enum].GetNames(GetType(DidiSoft.Pgp.KeyAlgorithm)))
-        Me.AlgorithmCombo.Location = New System.Drawing.Point(160, 27)
-        Me.AlgorithmCombo.Name = "AlgorithmCombo"
-        Me.AlgorithmCombo.Size = New System.Drawing.Size(200, 21)
-        Me.AlgorithmCombo.TabIndex = 1
+        Me.KeyTypeCombo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.KeyTypeCombo.Items.AddRange([Enum].GetNames(GetType(DidiSoft.Pgp.KeyAlgorithm)))
+        Me.KeyTypeCombo.Location = New System.Drawing.Point(160, 27)
+        Me.KeyTypeCombo.Name = "KeyTypeCombo"
+        Me.KeyTypeCombo.Size = New System.Drawing.Size(200, 21)
+        Me.KeyTypeCombo.TabIndex = 1
         '
-        'HintLabel2
+        'KeySizeLabel
         '
-        Me.HintLabel2.AutoSize = True
-        Me.HintLabel2.Location = New System.Drawing.Point(16, 62)
-        Me.HintLabel2.Name = "HintLabel2"
-        Me.HintLabel2.TabIndex = 2
-        Me.HintLabel2.Text = "Key size:"
+        Me.KeySizeLabel.AutoSize = True
+        Me.KeySizeLabel.Location = New System.Drawing.Point(16, 62)
+        Me.KeySizeLabel.Name = "KeySizeLabel"
+        Me.KeySizeLabel.TabIndex = 2
+        Me.KeySizeLabel.Text = "Key size:"
         '
-        'EncodingCombo
+        'KeySizeCombo
         '
-        Me.EncodingCombo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.EncodingCombo.Items.AddRange(New Object() {"1024", "2048", "3072", "4096"})
-        Me.EncodingCombo.Location = New System.Drawing.Point(160, 59)
-        Me.EncodingCombo.Name = "EncodingCombo"
-        Me.EncodingCombo.Size = New System.Drawing.Size(200, 21)
-        Me.EncodingCombo.TabIndex = 3
+        Me.KeySizeCombo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.KeySizeCombo.Items.AddRange(New Object() {"1024", "2048", "3072", "4096"})
+        Me.KeySizeCombo.Location = New System.Drawing.Point(160, 59)
+        Me.KeySizeCombo.Name = "KeySizeCombo"
+        Me.KeySizeCombo.Size = New System.Drawing.Size(200, 21)
+        Me.KeySizeCombo.TabIndex = 3
         '
-        'SourceLabel
+        'CurveLabel
         '
-        Me.SourceLabel.AutoSize = True
-        Me.SourceLabel.Location = New System.Drawing.Point(16, 94)
-        Me.SourceLabel.Name = "SourceLabel"
-        Me.SourceLabel.TabIndex = 4
-        Me.SourceLabel.Text = "Curve:"
+        Me.CurveLabel.AutoSize = True
+        Me.CurveLabel.Location = New System.Drawing.Point(16, 94)
+        Me.CurveLabel.Name = "CurveLabel"
+        Me.CurveLabel.TabIndex = 4
+        Me.CurveLabel.Text = "Curve:"
         '
-        'FormatCombo
+        'CurveCombo
         '
-        Me.FormatCombo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.FormatCombo.Items.AddRange([Enum].GetNames(GetType(DidiSoft.Pgp.EcCurve)))
-        Me.FormatCombo.Location = New System.Drawing.Point(160, 91)
-        Me.FormatCombo.Name = "FormatCombo"
-        Me.FormatCombo.Size = New System.Drawing.Size(200, 21)
-        Me.FormatCombo.TabIndex = 5
+        Me.CurveCombo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.CurveCombo.Items.AddRange([Enum].GetNames(GetType(DidiSoft.Pgp.EcCurve)))
+        Me.CurveCombo.Location = New System.Drawing.Point(160, 91)
+        Me.CurveCombo.Name = "CurveCombo"
+        Me.CurveCombo.Size = New System.Drawing.Size(200, 21)
+        Me.CurveCombo.TabIndex = 5
         '
-        'HintLabel
+        'ExpirationLabel
         '
-        Me.HintLabel.AutoSize = True
-        Me.HintLabel.Location = New System.Drawing.Point(16, 130)
-        Me.HintLabel.Name = "HintLabel"
-        Me.HintLabel.TabIndex = 6
-        Me.HintLabel.Text = "Expiration:"
+        Me.ExpirationLabel.AutoSize = True
+        Me.ExpirationLabel.Location = New System.Drawing.Point(16, 130)
+        Me.ExpirationLabel.Name = "ExpirationLabel"
+        Me.ExpirationLabel.TabIndex = 6
+        Me.ExpirationLabel.Text = "Expiration:"
         '
-        'LargeSizeOption
+        'NeverExpiresOption
         '
-        Me.LargeSizeOption.AutoSize = True
-        Me.LargeSizeOption.Checked = True
-        Me.LargeSizeOption.Location = New System.Drawing.Point(160, 128)
-        Me.LargeSizeOption.Name = "LargeSizeOption"
-        Me.LargeSizeOption.TabIndex = 7
-        Me.LargeSizeOption.TabStop = True
-        Me.LargeSizeOption.Text = "Never"
-        Me.LargeSizeOption.UseVisualStyleBackColor = True
+        Me.NeverExpiresOption.AutoSize = True
+        Me.NeverExpiresOption.Checked = True
+        Me.NeverExpiresOption.Location = New System.Drawing.Point(160, 128)
+        Me.NeverExpiresOption.Name = "NeverExpiresOption"
+        Me.NeverExpiresOption.TabIndex = 7
+        Me.NeverExpiresOption.TabStop = True
+        Me.NeverExpiresOption.Text = "Never"
+        Me.NeverExpiresOption.UseVisualStyleBackColor = True
         '
-        'SmallSizeOption
+        'ExpiresOption
         '
-        Me.SmallSizeOption.AutoSize = True
-        Me.SmallSizeOption.Location = New System.Drawing.Point(160, 158)
-        Me.SmallSizeOption.Name = "SmallSizeOption"
-        Me.SmallSizeOption.TabIndex = 8
-        Me.SmallSizeOption.Text = "Expires on:"
-        Me.SmallSizeOption.UseVisualStyleBackColor = True
+        Me.ExpiresOption.AutoSize = True
+        Me.ExpiresOption.Location = New System.Drawing.Point(160, 158)
+        Me.ExpiresOption.Name = "ExpiresOption"
+        Me.ExpiresOption.TabIndex = 8
+        Me.ExpiresOption.Text = "Expires on:"
+        Me.ExpiresOption.UseVisualStyleBackColor = True
         '
-        'StartDatePicker
+        'ExpirationDatePicker
         '
-        Me.StartDatePicker.Location = New System.Drawing.Point(260, 156)
-        Me.StartDatePicker.Name = "StartDatePicker"
-        Me.StartDatePicker.Size = New System.Drawing.Size(240, 20)
-        Me.StartDatePicker.TabIndex = 9
+        Me.ExpirationDatePicker.Location = New System.Drawing.Point(260, 156)
+        Me.ExpirationDatePicker.Name = "ExpirationDatePicker"
+        Me.ExpirationDatePicker.Size = New System.Drawing.Size(240, 20)
+        Me.ExpirationDatePicker.TabIndex = 9
         '
         'AdvancedTab
         '
-        Me.AdvancedTab.Controls.Add(Me.DescriptionLabel)
-        Me.AdvancedTab.Controls.Add(Me.ErrorLabel)
-        Me.AdvancedTab.Controls.Add(Me.CaptionLabel)
-        Me.AdvancedTab.Controls.Add(Me.FooterLabel)
-        Me.AdvancedTab.Controls.AddRange(New System.Windows.Forms.Control() {Me.AutoSaveCheck, Me.ConfirmDeleteCheck, Me.Bzip2CheckBox, Me.NoneCheckBox, Me.AllowDragDropCheck, Me.ShowStatusBarCheck, Me.ShowToolbarCheck, Me.ConfirmExitCheck, Me.ReopenLastFileCheck, Me.RememberWindowCheck, Me.CompactModeCheck, Me.CheckSpellingCheck, Me.ShowLineEndingsCheck, Me.ShowTooltipsCheck, Me.AutoUpdateCheck, Me.ShowHiddenFilesCheck, Me.WordWrapCheck, Me.LineNumbersCheck, Me.EnableSoundCheck, Me.HighlightSyntaxCheck, Me.BackupOnSaveCheck, Me.TrimWhitespaceCheck})
+        Me.AdvancedTab.Controls.Add(Me.PreferredAlgorithmsLabel)
+        Me.AdvancedTab.Controls.Add(Me.CompressionLabel)
+        Me.AdvancedTab.Controls.Add(Me.HashLabel)
+        Me.AdvancedTab.Controls.Add(Me.CipherLabel)
+        Me.AdvancedTab.Controls.AddRange(New System.Windows.Forms.Control() {Me.ZipCheck, Me.ZlibCheck, Me.Bzip2Check, Me.UncompressedCheck, Me.Md5Check, Me.Md2Check, Me.Ripemd160Check, Me.Sha1Check, Me.Sha224Check, Me.Sha256Check, Me.Sha384Check, Me.Sha512Check, Me.Cast5Check, Me.Aes128Check, Me.Aes192Check, Me.Aes256Check, Me.BlowfishCheck, Me.TwofishCheck, Me.TripleDesCheck, Me.SaferCheck, Me.DesCheck, Me.IdeaCheck})
         Me.AdvancedTab.BackColor = System.Drawing.Color.Black
         Me.AdvancedTab.Location = New System.Drawing.Point(4, 22)
         Me.AdvancedTab.Name = "AdvancedTab"
@@ -360,273 +360,273 @@ Partial Public Class KeyGenerationForm
         Me.AdvancedTab.TabIndex = 1
         Me.AdvancedTab.Text = "Advanced"
         '
-        'DescriptionLabel
+        'PreferredAlgorithmsLabel
         '
-        Me.DescriptionLabel.AutoSize = True
-        Me.DescriptionLabel.Location = New System.Drawing.Point(8, 8)
-        Me.DescriptionLabel.Name = "DescriptionLabel"
-        Me.DescriptionLabel.TabIndex = 0
-        Me.DescriptionLabel.Text = "Preferred algorithms of the new key:"
+        Me.PreferredAlgorithmsLabel.AutoSize = True
+        Me.PreferredAlgorithmsLabel.Location = New System.Drawing.Point(8, 8)
+        Me.PreferredAlgorithmsLabel.Name = "PreferredAlgorithmsLabel"
+        Me.PreferredAlgorithmsLabel.TabIndex = 0
+        Me.PreferredAlgorithmsLabel.Text = "Preferred algorithms of the new key:"
         '
-        'ErrorLabel
+        'CompressionLabel
         '
-        Me.ErrorLabel.AutoSize = True
-        Me.ErrorLabel.Location = New System.Drawing.Point(8, 40)
-        Me.ErrorLabel.Name = "ErrorLabel"
-        Me.ErrorLabel.TabIndex = 1
-        Me.ErrorLabel.Text = "Compression"
+        Me.CompressionLabel.AutoSize = True
+        Me.CompressionLabel.Location = New System.Drawing.Point(8, 40)
+        Me.CompressionLabel.Name = "CompressionLabel"
+        Me.CompressionLabel.TabIndex = 1
+        Me.CompressionLabel.Text = "Compression"
         '
-        'CaptionLabel
+        'HashLabel
         '
-        Me.CaptionLabel.AutoSize = True
-        Me.CaptionLabel.Location = New System.Drawing.Point(200, 40)
-        Me.CaptionLabel.Name = "CaptionLabel"
-        Me.CaptionLabel.TabIndex = 2
-        Me.CaptionLabel.Text = "Hash"
+        Me.HashLabel.AutoSize = True
+        Me.HashLabel.Location = New System.Drawing.Point(200, 40)
+        Me.HashLabel.Name = "HashLabel"
+        Me.HashLabel.TabIndex = 2
+        Me.HashLabel.Text = "Hash"
         '
-        'FooterLabel
+        'CipherLabel
         '
-        Me.FooterLabel.AutoSize = True
-        Me.FooterLabel.Location = New System.Drawing.Point(392, 40)
-        Me.FooterLabel.Name = "FooterLabel"
-        Me.FooterLabel.TabIndex = 3
-        Me.FooterLabel.Text = "Cipher"
+        Me.CipherLabel.AutoSize = True
+        Me.CipherLabel.Location = New System.Drawing.Point(392, 40)
+        Me.CipherLabel.Name = "CipherLabel"
+        Me.CipherLabel.TabIndex = 3
+        Me.CipherLabel.Text = "Cipher"
         '
-        'AutoSaveCheck
+        'ZipCheck
         '
-        Me.AutoSaveCheck.AutoSize = True
-        Me.AutoSaveCheck.Location = New System.Drawing.Point(8, 64)
-        Me.AutoSaveCheck.Name = "AutoSaveCheck"
-        Me.AutoSaveCheck.TabIndex = 4
-        Me.AutoSaveCheck.Text = "ZIP"
-        Me.AutoSaveCheck.UseVisualStyleBackColor = True
+        Me.ZipCheck.AutoSize = True
+        Me.ZipCheck.Location = New System.Drawing.Point(8, 64)
+        Me.ZipCheck.Name = "ZipCheck"
+        Me.ZipCheck.TabIndex = 4
+        Me.ZipCheck.Text = "ZIP"
+        Me.ZipCheck.UseVisualStyleBackColor = True
         '
-        'ConfirmDeleteCheck
+        'ZlibCheck
         '
-        Me.ConfirmDeleteCheck.AutoSize = True
-        Me.ConfirmDeleteCheck.Location = New System.Drawing.Point(8, 88)
-        Me.ConfirmDeleteCheck.Name = "ConfirmDeleteCheck"
-        Me.ConfirmDeleteCheck.TabIndex = 5
-        Me.ConfirmDeleteCheck.Text = "ZLIB"
-        Me.ConfirmDeleteCheck.UseVisualStyleBackColor = True
+        Me.ZlibCheck.AutoSize = True
+        Me.ZlibCheck.Location = New System.Drawing.Point(8, 88)
+        Me.ZlibCheck.Name = "ZlibCheck"
+        Me.ZlibCheck.TabIndex = 5
+        Me.ZlibCheck.Text = "ZLIB"
+        Me.ZlibCheck.UseVisualStyleBackColor = True
         '
-        'Bzip2CheckBox
+        'Bzip2Check
         '
-        Me.Bzip2CheckBox.AutoSize = True
-        Me.Bzip2CheckBox.Location = New System.Drawing.Point(8, 112)
-        Me.Bzip2CheckBox.Name = "Bzip2CheckBox"
-        Me.Bzip2CheckBox.TabIndex = 6
-        Me.Bzip2CheckBox.Text = "BZIP2"
-        Me.Bzip2CheckBox.UseVisualStyleBackColor = True
+        Me.Bzip2Check.AutoSize = True
+        Me.Bzip2Check.Location = New System.Drawing.Point(8, 112)
+        Me.Bzip2Check.Name = "Bzip2Check"
+        Me.Bzip2Check.TabIndex = 6
+        Me.Bzip2Check.Text = "BZIP2"
+        Me.Bzip2Check.UseVisualStyleBackColor = True
         '
-        'NoneCheckBox
+        'UncompressedCheck
         '
-        Me.NoneCheckBox.AutoSize = True
-        Me.NoneCheckBox.Location = New System.Drawing.Point(8, 136)
-        Me.NoneCheckBox.Name = "NoneCheckBox"
-        Me.NoneCheckBox.TabIndex = 7
-        Me.NoneCheckBox.Text = "Uncompressed"
-        Me.NoneCheckBox.UseVisualStyleBackColor = True
+        Me.UncompressedCheck.AutoSize = True
+        Me.UncompressedCheck.Location = New System.Drawing.Point(8, 136)
+        Me.UncompressedCheck.Name = "UncompressedCheck"
+        Me.UncompressedCheck.TabIndex = 7
+        Me.UncompressedCheck.Text = "Uncompressed"
+        Me.UncompressedCheck.UseVisualStyleBackColor = True
         '
-        'AllowDragDropCheck
+        'Md5Check
         '
-        Me.AllowDragDropCheck.AutoSize = True
-        Me.AllowDragDropCheck.Location = New System.Drawing.Point(200, 64)
-        Me.AllowDragDropCheck.Name = "AllowDragDropCheck"
-        Me.AllowDragDropCheck.TabIndex = 8
-        Me.AllowDragDropCheck.Text = "MD5"
-        Me.AllowDragDropCheck.UseVisualStyleBackColor = True
+        Me.Md5Check.AutoSize = True
+        Me.Md5Check.Location = New System.Drawing.Point(200, 64)
+        Me.Md5Check.Name = "Md5Check"
+        Me.Md5Check.TabIndex = 8
+        Me.Md5Check.Text = "MD5"
+        Me.Md5Check.UseVisualStyleBackColor = True
         '
-        'ShowStatusBarCheck
+        'Md2Check
         '
-        Me.ShowStatusBarCheck.AutoSize = True
-        Me.ShowStatusBarCheck.Location = New System.Drawing.Point(200, 88)
-        Me.ShowStatusBarCheck.Name = "ShowStatusBarCheck"
-        Me.ShowStatusBarCheck.TabIndex = 9
-        Me.ShowStatusBarCheck.Text = "MD2"
-        Me.ShowStatusBarCheck.UseVisualStyleBackColor = True
+        Me.Md2Check.AutoSize = True
+        Me.Md2Check.Location = New System.Drawing.Point(200, 88)
+        Me.Md2Check.Name = "Md2Check"
+        Me.Md2Check.TabIndex = 9
+        Me.Md2Check.Text = "MD2"
+        Me.Md2Check.UseVisualStyleBackColor = True
         '
-        'ShowToolbarCheck
+        'Ripemd160Check
         '
-        Me.ShowToolbarCheck.AutoSize = True
-        Me.ShowToolbarCheck.Location = New System.Drawing.Point(200, 112)
-        Me.ShowToolbarCheck.Name = "ShowToolbarCheck"
-        Me.ShowToolbarCheck.TabIndex = 10
-        Me.ShowToolbarCheck.Text = "RIPEMD-160"
-        Me.ShowToolbarCheck.UseVisualStyleBackColor = True
+        Me.Ripemd160Check.AutoSize = True
+        Me.Ripemd160Check.Location = New System.Drawing.Point(200, 112)
+        Me.Ripemd160Check.Name = "Ripemd160Check"
+        Me.Ripemd160Check.TabIndex = 10
+        Me.Ripemd160Check.Text = "RIPEMD-160"
+        Me.Ripemd160Check.UseVisualStyleBackColor = True
         '
-        'ConfirmExitCheck
+        'Sha1Check
         '
-        Me.ConfirmExitCheck.AutoSize = True
-        Me.ConfirmExitCheck.Location = New System.Drawing.Point(200, 136)
-        Me.ConfirmExitCheck.Name = "ConfirmExitCheck"
-        Me.ConfirmExitCheck.TabIndex = 11
-        Me.ConfirmExitCheck.Text = "SHA-1"
-        Me.ConfirmExitCheck.UseVisualStyleBackColor = True
+        Me.Sha1Check.AutoSize = True
+        Me.Sha1Check.Location = New System.Drawing.Point(200, 136)
+        Me.Sha1Check.Name = "Sha1Check"
+        Me.Sha1Check.TabIndex = 11
+        Me.Sha1Check.Text = "SHA-1"
+        Me.Sha1Check.UseVisualStyleBackColor = True
         '
-        'ReopenLastFileCheck
+        'Sha224Check
         '
-        Me.ReopenLastFileCheck.AutoSize = True
-        Me.ReopenLastFileCheck.Location = New System.Drawing.Point(200, 160)
-        Me.ReopenLastFileCheck.Name = "ReopenLastFileCheck"
-        Me.ReopenLastFileCheck.TabIndex = 12
-        Me.ReopenLastFileCheck.Text = "SHA-224"
-        Me.ReopenLastFileCheck.UseVisualStyleBackColor = True
+        Me.Sha224Check.AutoSize = True
+        Me.Sha224Check.Location = New System.Drawing.Point(200, 160)
+        Me.Sha224Check.Name = "Sha224Check"
+        Me.Sha224Check.TabIndex = 12
+        Me.Sha224Check.Text = "SHA-224"
+        Me.Sha224Check.UseVisualStyleBackColor = True
         '
-        'RememberWindowCheck
+        'Sha256Check
         '
-        Me.RememberWindowCheck.AutoSize = True
-        Me.RememberWindowCheck.Location = New System.Drawing.Point(200, 184)
-        Me.RememberWindowCheck.Name = "RememberWindowCheck"
-        Me.RememberWindowCheck.TabIndex = 13
-        Me.RememberWindowCheck.Text = "SHA-256"
-        Me.RememberWindowCheck.UseVisualStyleBackColor = True
+        Me.Sha256Check.AutoSize = True
+        Me.Sha256Check.Location = New System.Drawing.Point(200, 184)
+        Me.Sha256Check.Name = "Sha256Check"
+        Me.Sha256Check.TabIndex = 13
+        Me.Sha256Check.Text = "SHA-256"
+        Me.Sha256Check.UseVisualStyleBackColor = True
         '
-        'CompactModeCheck
+        'Sha384Check
         '
-        Me.CompactModeCheck.AutoSize = True
-        Me.CompactModeCheck.Location = New System.Drawing.Point(200, 208)
-        Me.CompactModeCheck.Name = "CompactModeCheck"
-        Me.CompactModeCheck.TabIndex = 14
-        Me.CompactModeCheck.Text = "SHA-384"
-        Me.CompactModeCheck.UseVisualStyleBackColor = True
+        Me.Sha384Check.AutoSize = True
+        Me.Sha384Check.Location = New System.Drawing.Point(200, 208)
+        Me.Sha384Check.Name = "Sha384Check"
+        Me.Sha384Check.TabIndex = 14
+        Me.Sha384Check.Text = "SHA-384"
+        Me.Sha384Check.UseVisualStyleBackColor = True
         '
-        'CheckSpellingCheck
+        'Sha512Check
         '
-        Me.CheckSpellingCheck.AutoSize = True
-        Me.CheckSpellingCheck.Location = New System.Drawing.Point(200, 232)
-        Me.CheckSpellingCheck.Name = "CheckSpellingCheck"
-        Me.CheckSpellingCheck.TabIndex = 15
-        Me.CheckSpellingCheck.Text = "SHA-512"
-        Me.CheckSpellingCheck.UseVisualStyleBackColor = True
+        Me.Sha512Check.AutoSize = True
+        Me.Sha512Check.Location = New System.Drawing.Point(200, 232)
+        Me.Sha512Check.Name = "Sha512Check"
+        Me.Sha512Check.TabIndex = 15
+        Me.Sha512Check.Text = "SHA-512"
+        Me.Sha512Check.UseVisualStyleBackColor = True
         '
-        'ShowLineEndingsCheck
+        'Cast5Check
         '
-        Me.ShowLineEndingsCheck.AutoSize = True
-        Me.ShowLineEndingsCheck.Location = New System.Drawing.Point(392, 64)
-        Me.ShowLineEndingsCheck.Name = "ShowLineEndingsCheck"
-        Me.ShowLineEndingsCheck.TabIndex = 16
-        Me.ShowLineEndingsCheck.Text = "CAST5"
-        Me.ShowLineEndingsCheck.UseVisualStyleBackColor = True
+        Me.Cast5Check.AutoSize = True
+        Me.Cast5Check.Location = New System.Drawing.Point(392, 64)
+        Me.Cast5Check.Name = "Cast5Check"
+        Me.Cast5Check.TabIndex = 16
+        Me.Cast5Check.Text = "CAST5"
+        Me.Cast5Check.UseVisualStyleBackColor = True
         '
-        'ShowTooltipsCheck
+        'Aes128Check
         '
-        Me.ShowTooltipsCheck.AutoSize = True
-        Me.ShowTooltipsCheck.Location = New System.Drawing.Point(392, 88)
-        Me.ShowTooltipsCheck.Name = "ShowTooltipsCheck"
-        Me.ShowTooltipsCheck.TabIndex = 17
-        Me.ShowTooltipsCheck.Text = "AES-128"
-        Me.ShowTooltipsCheck.UseVisualStyleBackColor = True
+        Me.Aes128Check.AutoSize = True
+        Me.Aes128Check.Location = New System.Drawing.Point(392, 88)
+        Me.Aes128Check.Name = "Aes128Check"
+        Me.Aes128Check.TabIndex = 17
+        Me.Aes128Check.Text = "AES-128"
+        Me.Aes128Check.UseVisualStyleBackColor = True
         '
-        'AutoUpdateCheck
+        'Aes192Check
         '
-        Me.AutoUpdateCheck.AutoSize = True
-        Me.AutoUpdateCheck.Location = New System.Drawing.Point(392, 112)
-        Me.AutoUpdateCheck.Name = "AutoUpdateCheck"
-        Me.AutoUpdateCheck.TabIndex = 18
-        Me.AutoUpdateCheck.Text = "AES-192"
-        Me.AutoUpdateCheck.UseVisualStyleBackColor = True
+        Me.Aes192Check.AutoSize = True
+        Me.Aes192Check.Location = New System.Drawing.Point(392, 112)
+        Me.Aes192Check.Name = "Aes192Check"
+        Me.Aes192Check.TabIndex = 18
+        Me.Aes192Check.Text = "AES-192"
+        Me.Aes192Check.UseVisualStyleBackColor = True
         '
-        'ShowHiddenFilesCheck
+        'Aes256Check
         '
-        Me.ShowHiddenFilesCheck.AutoSize = True
-        Me.ShowHiddenFilesCheck.Location = New System.Drawing.Point(392, 136)
-        Me.ShowHiddenFilesCheck.Name = "ShowHiddenFilesCheck"
-        Me.ShowHiddenFilesCheck.TabIndex = 19
-        Me.ShowHiddenFilesCheck.Text = "AES-256"
-        Me.ShowHiddenFilesCheck.UseVisualStyleBackColor = True
+        Me.Aes256Check.AutoSize = True
+        Me.Aes256Check.Location = New System.Drawing.Point(392, 136)
+        Me.Aes256Check.Name = "Aes256Check"
+        Me.Aes256Check.TabIndex = 19
+        Me.Aes256Check.Text = "AES-256"
+        Me.Aes256Check.UseVisualStyleBackColor = True
         '
-        'WordWrapCheck
+        'BlowfishCheck
         '
-        Me.WordWrapCheck.AutoSize = True
-        Me.WordWrapCheck.Location = New System.Drawing.Point(392, 160)
-        Me.WordWrapCheck.Name = "WordWrapCheck"
-        Me.WordWrapCheck.TabIndex = 20
-        Me.WordWrapCheck.Text = "Blowfish"
-        Me.WordWrapCheck.UseVisualStyleBackColor = True
+        Me.BlowfishCheck.AutoSize = True
+        Me.BlowfishCheck.Location = New System.Drawing.Point(392, 160)
+        Me.BlowfishCheck.Name = "BlowfishCheck"
+        Me.BlowfishCheck.TabIndex = 20
+        Me.BlowfishCheck.Text = "Blowfish"
+        Me.BlowfishCheck.UseVisualStyleBackColor = True
         '
-        'LineNumbersCheck
+        'TwofishCheck
         '
-        Me.LineNumbersCheck.AutoSize = True
-        Me.LineNumbersCheck.Location = New System.Drawing.Point(392, 184)
-        Me.LineNumbersCheck.Name = "LineNumbersCheck"
-        Me.LineNumbersCheck.TabIndex = 21
-        Me.LineNumbersCheck.Text = "Twofish"
-        Me.LineNumbersCheck.UseVisualStyleBackColor = True
+        Me.TwofishCheck.AutoSize = True
+        Me.TwofishCheck.Location = New System.Drawing.Point(392, 184)
+        Me.TwofishCheck.Name = "TwofishCheck"
+        Me.TwofishCheck.TabIndex = 21
+        Me.TwofishCheck.Text = "Twofish"
+        Me.TwofishCheck.UseVisualStyleBackColor = True
         '
-        'EnableSoundCheck
+        'TripleDesCheck
         '
-        Me.EnableSoundCheck.AutoSize = True
-        Me.EnableSoundCheck.Location = New System.Drawing.Point(392, 208)
-        Me.EnableSoundCheck.Name = "EnableSoundCheck"
-        Me.EnableSoundCheck.TabIndex = 22
-        Me.EnableSoundCheck.Text = "Triple DES"
-        Me.EnableSoundCheck.UseVisualStyleBackColor = True
+        Me.TripleDesCheck.AutoSize = True
+        Me.TripleDesCheck.Location = New System.Drawing.Point(392, 208)
+        Me.TripleDesCheck.Name = "TripleDesCheck"
+        Me.TripleDesCheck.TabIndex = 22
+        Me.TripleDesCheck.Text = "Triple DES"
+        Me.TripleDesCheck.UseVisualStyleBackColor = True
         '
-        'HighlightSyntaxCheck
+        'SaferCheck
         '
-        Me.HighlightSyntaxCheck.AutoSize = True
-        Me.HighlightSyntaxCheck.Location = New System.Drawing.Point(392, 232)
-        Me.HighlightSyntaxCheck.Name = "HighlightSyntaxCheck"
-        Me.HighlightSyntaxCheck.TabIndex = 23
-        Me.HighlightSyntaxCheck.Text = "SAFER"
-        Me.HighlightSyntaxCheck.UseVisualStyleBackColor = True
+        Me.SaferCheck.AutoSize = True
+        Me.SaferCheck.Location = New System.Drawing.Point(392, 232)
+        Me.SaferCheck.Name = "SaferCheck"
+        Me.SaferCheck.TabIndex = 23
+        Me.SaferCheck.Text = "SAFER"
+        Me.SaferCheck.UseVisualStyleBackColor = True
         '
-        'BackupOnSaveCheck
+        'DesCheck
         '
-        Me.BackupOnSaveCheck.AutoSize = True
-        Me.BackupOnSaveCheck.Location = New System.Drawing.Point(392, 256)
-        Me.BackupOnSaveCheck.Name = "BackupOnSaveCheck"
-        Me.BackupOnSaveCheck.TabIndex = 24
-        Me.BackupOnSaveCheck.Text = "DES"
-        Me.BackupOnSaveCheck.UseVisualStyleBackColor = True
+        Me.DesCheck.AutoSize = True
+        Me.DesCheck.Location = New System.Drawing.Point(392, 256)
+        Me.DesCheck.Name = "DesCheck"
+        Me.DesCheck.TabIndex = 24
+        Me.DesCheck.Text = "DES"
+        Me.DesCheck.UseVisualStyleBackColor = True
         '
-        'TrimWhitespaceCheck
+        'IdeaCheck
         '
-        Me.TrimWhitespaceCheck.AutoSize = True
-        Me.TrimWhitespaceCheck.Location = New System.Drawing.Point(392, 280)
-        Me.TrimWhitespaceCheck.Name = "TrimWhitespaceCheck"
-        Me.TrimWhitespaceCheck.TabIndex = 25
-        Me.TrimWhitespaceCheck.Text = "IDEA"
-        Me.TrimWhitespaceCheck.UseVisualStyleBackColor = True
+        Me.IdeaCheck.AutoSize = True
+        Me.IdeaCheck.Location = New System.Drawing.Point(392, 280)
+        Me.IdeaCheck.Name = "IdeaCheck"
+        Me.IdeaCheck.TabIndex = 25
+        Me.IdeaCheck.Text = "IDEA"
+        Me.IdeaCheck.UseVisualStyleBackColor = True
         '
-        'StatusLabel
+        'ProgressLabel
         '
-        Me.StatusLabel.AutoSize = True
-        Me.StatusLabel.Location = New System.Drawing.Point(12, 515)
-        Me.StatusLabel.Name = "StatusLabel"
-        Me.StatusLabel.TabIndex = 2
-        Me.StatusLabel.Text = "Progress:"
+        Me.ProgressLabel.AutoSize = True
+        Me.ProgressLabel.Location = New System.Drawing.Point(12, 515)
+        Me.ProgressLabel.Name = "ProgressLabel"
+        Me.ProgressLabel.TabIndex = 2
+        Me.ProgressLabel.Text = "Progress:"
         '
-        'ImportProgress
+        'GenerationProgress
         '
-        Me.ImportProgress.Location = New System.Drawing.Point(80, 510)
-        Me.ImportProgress.Name = "ImportProgress"
-        Me.ImportProgress.Size = New System.Drawing.Size(540, 23)
-        Me.ImportProgress.TabIndex = 3
+        Me.GenerationProgress.Location = New System.Drawing.Point(80, 510)
+        Me.GenerationProgress.Name = "GenerationProgress"
+        Me.GenerationProgress.Size = New System.Drawing.Size(540, 23)
+        Me.GenerationProgress.TabIndex = 3
         '
-        'BrowseButton
+        'CreateKeyButton
         '
-        Me.BrowseButton.Location = New System.Drawing.Point(640, 508)
-        Me.BrowseButton.Name = "BrowseButton"
-        Me.BrowseButton.Size = New System.Drawing.Size(132, 27)
-        Me.BrowseButton.TabIndex = 4
-        Me.BrowseButton.Text = "&Create key"
+        Me.CreateKeyButton.Location = New System.Drawing.Point(640, 508)
+        Me.CreateKeyButton.Name = "CreateKeyButton"
+        Me.CreateKeyButton.Size = New System.Drawing.Size(132, 27)
+        Me.CreateKeyButton.TabIndex = 4
+        Me.CreateKeyButton.Text = "&Create key"
         '
         'KeyGenerationForm
         '
         Me.ClientSize = New System.Drawing.Size(784, 561)
         Me.Controls.Add(Me.TitleLabel)
         Me.Controls.Add(Me.MainTabs)
-        Me.Controls.Add(Me.StatusLabel)
-        Me.Controls.Add(Me.ImportProgress)
-        Me.Controls.Add(Me.BrowseButton)
+        Me.Controls.Add(Me.ProgressLabel)
+        Me.Controls.Add(Me.GenerationProgress)
+        Me.Controls.Add(Me.CreateKeyButton)
         Me.MainTabs.ResumeLayout(False)
         Me.GeneralTab.ResumeLayout(False)
-        Me.FilterGroup.ResumeLayout(False)
-        Me.FilterGroup.PerformLayout()
-        Me.OptionsGroup.ResumeLayout(False)
-        Me.OptionsGroup.PerformLayout()
+        Me.UserIdGroup.ResumeLayout(False)
+        Me.UserIdGroup.PerformLayout()
+        Me.KeyGroup.ResumeLayout(False)
+        Me.KeyGroup.PerformLayout()
         Me.AdvancedTab.ResumeLayout(False)
         Me.AdvancedTab.PerformLayout()
         Me.ResumeLayout(False)

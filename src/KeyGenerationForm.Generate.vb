@@ -3,7 +3,7 @@ Imports System.IO
 Partial Class KeyGenerationForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub GenerateButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BrowseButton.Click
+    Private Sub CreateKeyButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CreateKeyButton.Click
         Dim promptDialog As KeyPromptDialog
         Dim keyStoreReady As Boolean
         Dim password As String, userId As String
@@ -43,30 +43,30 @@ Partial Class KeyGenerationForm
             End If
 
             Try
-                password = PasswordBox.Text
+                password = PassphraseBox.Text
                 passwordLength = Len(password)
 
                 ' The empty check comes first so an empty passphrase gets its own message rather
                 ' than the too-short one.
-                If PasswordBox.Text = String.Empty Then
-                    BrowseButton.Enabled = CBool(ResourceTable.ReadInt32(6112))
+                If PassphraseBox.Text = String.Empty Then
+                    CreateKeyButton.Enabled = CBool(ResourceTable.ReadInt32(6112))
                     Dim res As MsgBoxResult = MsgBox(StringTable.ReadString(7162), CType(ResourceTable.ReadInt32(6116), MsgBoxStyle), StringTable.ReadString(7213))
-                    PasswordBox.Focus()
+                    PassphraseBox.Focus()
                     Return
                 End If
                 If passwordLength < ResourceTable.ReadInt32(6120) Then
                     Dim res As MsgBoxResult = MsgBox(StringTable.ReadString(7242), CType(ResourceTable.ReadInt32(6124), MsgBoxStyle))
-                    BrowseButton.Enabled = CBool(ResourceTable.ReadInt32(6128))
-                    PasswordBox.Focus()
+                    CreateKeyButton.Enabled = CBool(ResourceTable.ReadInt32(6128))
+                    PassphraseBox.Focus()
                     Return
                 End If
-                BrowseButton.Enabled = CBool(ResourceTable.ReadInt32(6132))
-                If InputBox.Text = "" Or _
-                    KeyBox.Text = "" Then
+                CreateKeyButton.Enabled = CBool(ResourceTable.ReadInt32(6132))
+                If UserNameBox.Text = "" Or _
+                    EmailBox.Text = "" Then
                     MsgBox(StringTable.ReadString(7311), CType(ResourceTable.ReadInt32(6152), MsgBoxStyle))
                     Return
                 Else
-                    BrowseButton.Enabled = CBool(ResourceTable.ReadInt32(6156))
+                    CreateKeyButton.Enabled = CBool(ResourceTable.ReadInt32(6156))
                 End If
 
                 ' The key store is opened only after the passphrase, name and e-mail checks pass,
@@ -76,44 +76,44 @@ Partial Class KeyGenerationForm
                 keyStoreReady = CBool(ResourceTable.ReadInt32(6160))
                 _keyStore.AutoSave = CBool(ResourceTable.ReadInt32(6164))
 
-                keySize = CInt(EncodingCombo.SelectedItem.ToString())
+                keySize = CInt(KeySizeCombo.SelectedItem.ToString())
 
-                userName = Trim(InputBox.Text)
-                userEmail = Trim(KeyBox.Text)
+                userName = Trim(UserNameBox.Text)
+                userEmail = Trim(EmailBox.Text)
 
                 ' The pattern check runs on the encoded e-mail, the same value that goes into the
                 ' user ID.
                 If Not Helpers.IsMatchPattern(userEmail) Then
                     Dim res As MsgBoxResult = MsgBox(StringTable.ReadString(7423), CType(ResourceTable.ReadInt32(6168), MsgBoxStyle), StringTable.ReadString(7591))
-                    KeyBox.Focus()
-                    BrowseButton.Enabled = CBool(ResourceTable.ReadInt32(6172))
+                    EmailBox.Focus()
+                    CreateKeyButton.Enabled = CBool(ResourceTable.ReadInt32(6172))
                     Return
                 Else
                     MsgBox(StringTable.ReadString(7634), CType(ResourceTable.ReadInt32(6176), MsgBoxStyle), StringTable.ReadString(7814))
                 End If
 
-                PollTimer.Start()
+                ProgressTimer.Start()
                 ' The user ID is the name, then a separator, then the e-mail, then a closing
                 ' string; the key store receives it in this form.
                 userId = userName & StringTable.ReadString(7841) & userEmail & StringTable.ReadString(7846)
 
                 ' SelectedIndex is cast straight to KeyAlgorithm, so the combo items must stay in
                 ' the same order as that enum.
-                selectedAlgorithm = AlgorithmCombo.SelectedIndex
-                keyPassword = PasswordBox.Text
+                selectedAlgorithm = KeyTypeCombo.SelectedIndex
+                keyPassword = PassphraseBox.Text
 
                 'check what selected on CompressionCm
                 compressionList = New System.Collections.ArrayList()
-                If AutoSaveCheck.Checked Then
+                If ZipCheck.Checked Then
                     compressionList.Add(CType(ResourceTable.ReadInt32(6180), DidiSoft.Pgp.CompressionAlgorithm))
                 End If
-                If ConfirmDeleteCheck.Checked Then
+                If ZlibCheck.Checked Then
                     compressionList.Add(CType(ResourceTable.ReadInt32(6184), DidiSoft.Pgp.CompressionAlgorithm))
                 End If
-                If Bzip2CheckBox.Checked Then
+                If Bzip2Check.Checked Then
                     compressionList.Add(CType(ResourceTable.ReadInt32(6188), DidiSoft.Pgp.CompressionAlgorithm))
                 End If
-                If NoneCheckBox.Checked Then
+                If UncompressedCheck.Checked Then
                     compressionList.Add(CType(ResourceTable.ReadInt32(6192), DidiSoft.Pgp.CompressionAlgorithm))
                 End If
 
@@ -127,30 +127,30 @@ Partial Class KeyGenerationForm
 
                 'check what selected on HashCm
                 hashList = New System.Collections.ArrayList()
-                If AllowDragDropCheck.Checked Then
+                If Md5Check.Checked Then
                     hashList.Add(CType(ResourceTable.ReadInt32(6220), DidiSoft.Pgp.HashAlgorithm))
                 End If
-                If ShowStatusBarCheck.Checked Then
+                If Md2Check.Checked Then
                     hashList.Add(CType(ResourceTable.ReadInt32(6224), DidiSoft.Pgp.HashAlgorithm))
                 End If
-                If ShowToolbarCheck.Checked Then
+                If Ripemd160Check.Checked Then
                     hashList.Add(CType(ResourceTable.ReadInt32(6228), DidiSoft.Pgp.HashAlgorithm))
                 End If
-                If ConfirmExitCheck.Checked Then
+                If Sha1Check.Checked Then
                     hashList.Add(CType(ResourceTable.ReadInt32(6232), DidiSoft.Pgp.HashAlgorithm))
                 End If
 
-                If ReopenLastFileCheck.Checked Then
+                If Sha224Check.Checked Then
                     hashList.Add(CType(ResourceTable.ReadInt32(6236), DidiSoft.Pgp.HashAlgorithm))
                 End If
-                If RememberWindowCheck.Checked Then
+                If Sha256Check.Checked Then
                     hashList.Add(CType(ResourceTable.ReadInt32(6240), DidiSoft.Pgp.HashAlgorithm))
                 End If
-                If CompactModeCheck.Checked Then
+                If Sha384Check.Checked Then
                     hashList.Add(CType(ResourceTable.ReadInt32(6244), DidiSoft.Pgp.HashAlgorithm))
                 End If
 
-                If CheckSpellingCheck.Checked Then
+                If Sha512Check.Checked Then
                     hashList.Add(CType(ResourceTable.ReadInt32(6248), DidiSoft.Pgp.HashAlgorithm))
                 End If
 
@@ -167,43 +167,43 @@ Partial Class KeyGenerationForm
 
                 ' Ciphers are added in checkbox order, so this order is the order of the array
                 ' passed to key generation.
-                If ShowLineEndingsCheck.Checked Then
+                If Cast5Check.Checked Then
                     cipherList.Add(CType(ResourceTable.ReadInt32(6276), DidiSoft.Pgp.CypherAlgorithm))
 
                 End If
-                If ShowTooltipsCheck.Checked Then
+                If Aes128Check.Checked Then
                     cipherList.Add(CType(ResourceTable.ReadInt32(6280), DidiSoft.Pgp.CypherAlgorithm))
                 End If
 
-                If AutoUpdateCheck.Checked Then
+                If Aes192Check.Checked Then
                     cipherList.Add(CType(ResourceTable.ReadInt32(6284), DidiSoft.Pgp.CypherAlgorithm))
                 End If
 
-                If ShowHiddenFilesCheck.Checked Then
+                If Aes256Check.Checked Then
                     cipherList.Add(CType(ResourceTable.ReadInt32(6288), DidiSoft.Pgp.CypherAlgorithm))
                 End If
 
-                If WordWrapCheck.Checked Then
+                If BlowfishCheck.Checked Then
                     cipherList.Add(CType(ResourceTable.ReadInt32(6292), DidiSoft.Pgp.CypherAlgorithm))
                 End If
 
-                If LineNumbersCheck.Checked Then
+                If TwofishCheck.Checked Then
                     cipherList.Add(CType(ResourceTable.ReadInt32(6296), DidiSoft.Pgp.CypherAlgorithm))
                 End If
 
-                If EnableSoundCheck.Checked Then
+                If TripleDesCheck.Checked Then
                     cipherList.Add(CType(ResourceTable.ReadInt32(6300), DidiSoft.Pgp.CypherAlgorithm))
                 End If
 
-                If HighlightSyntaxCheck.Checked Then
+                If SaferCheck.Checked Then
                     cipherList.Add(CType(ResourceTable.ReadInt32(6304), DidiSoft.Pgp.CypherAlgorithm))
                 End If
 
-                If BackupOnSaveCheck.Checked Then
+                If DesCheck.Checked Then
                     cipherList.Add(CType(ResourceTable.ReadInt32(6308), DidiSoft.Pgp.CypherAlgorithm))
                 End If
 
-                If TrimWhitespaceCheck.Checked Then
+                If IdeaCheck.Checked Then
                     cipherList.Add(CType(ResourceTable.ReadInt32(6312), DidiSoft.Pgp.CypherAlgorithm))
                 End If
                 ' This throws a plain Exception, which none of the inner Catch blocks match. It
@@ -219,13 +219,13 @@ Partial Class KeyGenerationForm
 
                 ' Only this branch passes expirationDate; the other branch creates keys with no
                 ' expiry.
-                If SmallSizeOption.Checked Then
-                    expirationDate = StartDatePicker.Value
+                If ExpiresOption.Checked Then
+                    expirationDate = ExpirationDatePicker.Value
 
                     If selectedAlgorithm.Equals(CType(ResourceTable.ReadInt32(6340), DidiSoft.Pgp.KeyAlgorithm)) Then
-                        ' The combo index becomes an EcCurve, so FormatCombo's item order must
+                        ' The combo index becomes an EcCurve, so CurveCombo's item order must
                         ' match that enum whenever an ECC key is chosen.
-                        expiringCurve = FormatCombo.SelectedIndex
+                        expiringCurve = CurveCombo.SelectedIndex
                         _keyStore.GenerateEccKeyPair(expiringCurve, userId, keyPassword, GetSelectedAlgorithms(), hashes, ciphers, expirationDate)
 
                     Else
@@ -235,7 +235,7 @@ Partial Class KeyGenerationForm
                 Else
 
                     If selectedAlgorithm.Equals(CType(ResourceTable.ReadInt32(6344), DidiSoft.Pgp.KeyAlgorithm)) Then
-                        curve = FormatCombo.SelectedIndex
+                        curve = CurveCombo.SelectedIndex
                         _keyStore.GenerateEccKeyPair(curve, userId, keyPassword, GetSelectedAlgorithms(), hashes, ciphers)
 
                     Else
@@ -246,7 +246,7 @@ Partial Class KeyGenerationForm
                 End If
 
                 ' Reached only when key generation returned without an exception.
-                BrowseButton.Enabled = CBool(ResourceTable.ReadInt32(6348))
+                CreateKeyButton.Enabled = CBool(ResourceTable.ReadInt32(6348))
                 StrengthLabel.Text = ""
 
             Catch exp0 As System.IO.IOException

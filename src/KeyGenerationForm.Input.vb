@@ -6,14 +6,14 @@ Imports Microsoft.VisualBasic.CompilerServices
 Partial Public Class KeyGenerationForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub OnInputKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles InputBox.KeyDown
+    Private Sub OnUserNameKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles UserNameBox.KeyDown
         Try
             ' KeyDown fires before the key reaches the box, so this tests the input text as it was
             ' before this keystroke.
-            If Operators.CompareString(InputBox.Text, "", ResourceTable.ReadInt32(6476) <> 0) = ResourceTable.ReadInt32(6480) Then
-                KeyBox.Enabled = ResourceTable.ReadInt32(6484) <> 0
+            If Operators.CompareString(UserNameBox.Text, "", ResourceTable.ReadInt32(6476) <> 0) = ResourceTable.ReadInt32(6480) Then
+                EmailBox.Enabled = ResourceTable.ReadInt32(6484) <> 0
             Else
-                KeyBox.Enabled = ResourceTable.ReadInt32(6488) <> 0
+                EmailBox.Enabled = ResourceTable.ReadInt32(6488) <> 0
             End If
         Catch ex As Exception
             ErrorReporter.Report(ex, Me, sender, e)
@@ -24,21 +24,21 @@ Partial Public Class KeyGenerationForm
     End Sub
     Private Sub OnInputLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            KeyBox.Enabled = ResourceTable.ReadInt32(6492) <> 0
+            EmailBox.Enabled = ResourceTable.ReadInt32(6492) <> 0
         Catch ex As Exception
             ErrorReporter.Report(ex, Me, sender, e)
             Throw
         End Try
     End Sub
-    Private Sub OnPasswordKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles KeyBox.KeyDown
+    Private Sub OnEmailKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles EmailBox.KeyDown
         Try
-            ' Only the else branch touches StartButton, so the first branch leaves it in whatever
+            ' Only the else branch touches GeneratePassphraseButton, so the first branch leaves it in whatever
             ' state it already had.
-            If Operators.CompareString(KeyBox.Text, "", ResourceTable.ReadInt32(6496) <> 0) = ResourceTable.ReadInt32(6500) Then
-                PasswordBox.Enabled = ResourceTable.ReadInt32(6504) <> 0
+            If Operators.CompareString(EmailBox.Text, "", ResourceTable.ReadInt32(6496) <> 0) = ResourceTable.ReadInt32(6500) Then
+                PassphraseBox.Enabled = ResourceTable.ReadInt32(6504) <> 0
             Else
-                PasswordBox.Enabled = ResourceTable.ReadInt32(6508) <> 0
-                StartButton.Enabled = ResourceTable.ReadInt32(6512) <> 0
+                PassphraseBox.Enabled = ResourceTable.ReadInt32(6508) <> 0
+                GeneratePassphraseButton.Enabled = ResourceTable.ReadInt32(6512) <> 0
             End If
         Catch ex As Exception
             ErrorReporter.Report(ex, Me, sender, e)
@@ -48,13 +48,13 @@ Partial Public Class KeyGenerationForm
     Private Sub OnSubmitClick(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
             ' A matching key text ends the click here, with no prompt and no change to
-            ' PasswordBox.
-            If Helpers.IsMatchPattern(KeyBox.Text) Then
+            ' PassphraseBox.
+            If Helpers.IsMatchPattern(EmailBox.Text) Then
                 Return
             End If
             Dim answer As MsgBoxResult = MsgBox(StringTable.ReadString(8132), CType(ResourceTable.ReadInt32(6516), MsgBoxStyle), StringTable.ReadString(8203))
-            PasswordBox.Enabled = ResourceTable.ReadInt32(6520) <> 0
-            KeyBox.Clear()
+            PassphraseBox.Enabled = ResourceTable.ReadInt32(6520) <> 0
+            EmailBox.Clear()
         Catch ex As Exception
             ErrorReporter.Report(ex, Me, sender, e)
             Throw
@@ -62,33 +62,33 @@ Partial Public Class KeyGenerationForm
     End Sub
     Private Sub OnPasswordChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
-            PasswordBox.Enabled = ResourceTable.ReadInt32(6524) <> 0
+            PassphraseBox.Enabled = ResourceTable.ReadInt32(6524) <> 0
         Catch ex As Exception
             ErrorReporter.Report(ex, Me, sender, e)
             Throw
         End Try
     End Sub
-    Private Sub OnModeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles AlgorithmCombo.SelectedIndexChanged
+    Private Sub OnKeyTypeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles KeyTypeCombo.SelectedIndexChanged
         Try
             ' Or evaluates both sides, so DeltaResolver is called twice on every change.
-            If AlgorithmCombo.SelectedIndex = ResourceTable.ReadInt32(6528) Or AlgorithmCombo.SelectedIndex = ResourceTable.ReadInt32(6532) Then
-                EncodingCombo.Enabled = ResourceTable.ReadInt32(6536) <> 0
-                FormatCombo.Enabled = ResourceTable.ReadInt32(6540) <> 0
+            If KeyTypeCombo.SelectedIndex = ResourceTable.ReadInt32(6528) Or KeyTypeCombo.SelectedIndex = ResourceTable.ReadInt32(6532) Then
+                KeySizeCombo.Enabled = ResourceTable.ReadInt32(6536) <> 0
+                CurveCombo.Enabled = ResourceTable.ReadInt32(6540) <> 0
             Else
-                FormatCombo.Enabled = ResourceTable.ReadInt32(6544) <> 0
-                EncodingCombo.Enabled = ResourceTable.ReadInt32(6548) <> 0
+                CurveCombo.Enabled = ResourceTable.ReadInt32(6544) <> 0
+                KeySizeCombo.Enabled = ResourceTable.ReadInt32(6548) <> 0
             End If
         Catch ex As Exception
             ErrorReporter.Report(ex, Me, sender, e)
             Throw
         End Try
     End Sub
-    Private Sub OnPasswordLengthChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PasswordBox.TextChanged
+    Private Sub OnPassphraseTextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PassphraseBox.TextChanged
         Try
-            ' This only ever enables BrowseButton once the length passes the threshold; shortening
+            ' This only ever enables CreateKeyButton once the length passes the threshold; shortening
             ' the text never disables it here.
-            If Len(PasswordBox.Text) > ResourceTable.ReadInt32(6552) Then
-                BrowseButton.Enabled = ResourceTable.ReadInt32(6556) <> 0
+            If Len(PassphraseBox.Text) > ResourceTable.ReadInt32(6552) Then
+                CreateKeyButton.Enabled = ResourceTable.ReadInt32(6556) <> 0
             End If
         Catch ex As Exception
             ErrorReporter.Report(ex, Me, sender, e)
@@ -113,21 +113,21 @@ Partial Public Class KeyGenerationForm
         End Try
     End Function
 
-    Private Sub OnLoadClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles StartButton.Click
+    Private Sub OnGeneratePassphraseClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GeneratePassphraseButton.Click
         Dim lengthText As String, err As Exception
         Try
             Try
-                ' Too short a value stops here, before PasswordBox is cleared or refilled.
-                If Len(DelayBox.Text) <= ResourceTable.ReadInt32(6576) Then
+                ' Too short a value stops here, before PassphraseBox is cleared or refilled.
+                If Len(PassphraseLengthBox.Text) <= ResourceTable.ReadInt32(6576) Then
                     MsgBox(StringTable.ReadString(8236), CType(ResourceTable.ReadInt32(6580), MsgBoxStyle), StringTable.ReadString(8335))
-                    DelayBox.Clear()
+                    PassphraseLengthBox.Clear()
                     Return
                 End If
-                lengthText = DelayBox.Text
-                PasswordBox.Enabled = ResourceTable.ReadInt32(6584) <> 0
-                PasswordBox.Clear()
-                PasswordBox.Text = GenerateRandomString(CInt(lengthText)).ToString()
-                PasswordBox.Focus()
+                lengthText = PassphraseLengthBox.Text
+                PassphraseBox.Enabled = ResourceTable.ReadInt32(6584) <> 0
+                PassphraseBox.Clear()
+                PassphraseBox.Text = GenerateRandomString(CInt(lengthText)).ToString()
+                PassphraseBox.Focus()
                 UpdateStrength()
             Catch err
                 Dim answer As MsgBoxResult = MsgBox(err.Message, CType(ResourceTable.ReadInt32(6588), MsgBoxStyle), Nothing)
@@ -162,7 +162,7 @@ Partial Public Class KeyGenerationForm
         End Try
     End Function
 
-    Private Sub OnRefreshKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles PasswordBox.KeyDown
+    Private Sub OnPassphraseKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles PassphraseBox.KeyDown
         Try
             ' Running on KeyDown, this rates the text as it was before the pressed key.
             UpdateStrength()
@@ -178,7 +178,7 @@ Partial Public Class KeyGenerationForm
         ' checks alone.
         Dim password As String, strength As Integer
         Try
-            password = PasswordBox.Text
+            password = PassphraseBox.Text
             If Len(password) > ResourceTable.ReadInt32(6608) Then
                 strength += ResourceTable.ReadInt32(6612)
             End If
@@ -232,7 +232,7 @@ Partial Public Class KeyGenerationForm
 #End Region 'End Identify Strong Password
 
 
-    Private Sub OnDigitKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DelayBox.KeyPress
+    Private Sub OnDigitKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles PassphraseLengthBox.KeyPress
         Try
             ' Keys equal to the table value skip this, which leaves Handled as it was; for the
             ' rest, Handled set to True drops the character before it reaches the box.

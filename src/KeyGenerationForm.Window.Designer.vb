@@ -1,29 +1,29 @@
 Partial Public Class KeyGenerationForm
     Inherits System.Windows.Forms.Form
 
-    Private WithEvents HeaderLabel As System.Windows.Forms.Label
-    Private WithEvents FooterLabel2 As System.Windows.Forms.Label
-    Friend WithEvents OptionsGroup As System.Windows.Forms.GroupBox
-    Friend WithEvents SourceLabel As System.Windows.Forms.Label
-    Public WithEvents FormatCombo As System.Windows.Forms.ComboBox
-    Public WithEvents EncodingCombo As System.Windows.Forms.ComboBox
-    Private WithEvents HintLabel2 As System.Windows.Forms.Label
-    Public WithEvents ImportProgress As System.Windows.Forms.ProgressBar
-    Public WithEvents InputBox As System.Windows.Forms.TextBox
-    Friend WithEvents CountLabel As System.Windows.Forms.Label
-    Friend WithEvents ArchiveCheck As System.Windows.Forms.CheckBox
-    Private WithEvents PathLabel As System.Windows.Forms.Label
-    Private WithEvents SizeLabel As System.Windows.Forms.Label
-    Public WithEvents PasswordBox As System.Windows.Forms.TextBox
-    Friend WithEvents FilterGroup As System.Windows.Forms.GroupBox
-    Friend WithEvents PollTimer As System.Windows.Forms.Timer
-    Friend WithEvents BrowseButton As System.Windows.Forms.Button
-    Friend WithEvents ElapsedLabel As System.Windows.Forms.Label
-    Friend WithEvents RateLabel As System.Windows.Forms.Label
-    Friend WithEvents DelayBox As System.Windows.Forms.TextBox
-    Friend WithEvents StartButton As System.Windows.Forms.Button
+    Private WithEvents KeyTypeLabel As System.Windows.Forms.Label
+    Private WithEvents CharactersLabel As System.Windows.Forms.Label
+    Friend WithEvents KeyGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents CurveLabel As System.Windows.Forms.Label
+    Public WithEvents CurveCombo As System.Windows.Forms.ComboBox
+    Public WithEvents KeySizeCombo As System.Windows.Forms.ComboBox
+    Private WithEvents KeySizeLabel As System.Windows.Forms.Label
+    Public WithEvents GenerationProgress As System.Windows.Forms.ProgressBar
+    Public WithEvents UserNameBox As System.Windows.Forms.TextBox
+    Friend WithEvents UserNameLabel As System.Windows.Forms.Label
+    Friend WithEvents HidePassphraseCheck As System.Windows.Forms.CheckBox
+    Private WithEvents EmailLabel As System.Windows.Forms.Label
+    Private WithEvents PassphraseLabel As System.Windows.Forms.Label
+    Public WithEvents PassphraseBox As System.Windows.Forms.TextBox
+    Friend WithEvents UserIdGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents ProgressTimer As System.Windows.Forms.Timer
+    Friend WithEvents CreateKeyButton As System.Windows.Forms.Button
+    Friend WithEvents RandomPassphraseLabel As System.Windows.Forms.Label
+    Friend WithEvents StrengthCaptionLabel As System.Windows.Forms.Label
+    Friend WithEvents PassphraseLengthBox As System.Windows.Forms.TextBox
+    Friend WithEvents GeneratePassphraseButton As System.Windows.Forms.Button
     Friend WithEvents StrengthLabel As System.Windows.Forms.Label
-    Public WithEvents KeyBox As System.Windows.Forms.TextBox
+    Public WithEvents EmailBox As System.Windows.Forms.TextBox
     Friend WithEvents HelpTips As System.Windows.Forms.ToolTip
 
     Public Sub InitializeComponent()

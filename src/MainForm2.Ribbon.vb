@@ -131,16 +131,16 @@ Partial Public Class MainForm2
 
         ' Each ticked box adds one algorithm, and the order of these checks is the order of the
         ' returned array.
-        If Helpers.DefaultKeyGenerationForm.AutoSaveCheck.Checked Then
+        If Helpers.DefaultKeyGenerationForm.ZipCheck.Checked Then
             temp.Add(CType(ResourceTable.ReadInt32(11784), CompressionAlgorithm))
         End If
-        If Helpers.DefaultKeyGenerationForm.ConfirmDeleteCheck.Checked Then
+        If Helpers.DefaultKeyGenerationForm.ZlibCheck.Checked Then
             temp.Add(CType(ResourceTable.ReadInt32(11788), CompressionAlgorithm))
         End If
-        If Helpers.DefaultKeyGenerationForm.Bzip2CheckBox.Checked Then
+        If Helpers.DefaultKeyGenerationForm.Bzip2Check.Checked Then
             temp.Add(CType(ResourceTable.ReadInt32(11792), CompressionAlgorithm))
         End If
-        If Helpers.DefaultKeyGenerationForm.NoneCheckBox.Checked Then
+        If Helpers.DefaultKeyGenerationForm.UncompressedCheck.Checked Then
             temp.Add(CType(ResourceTable.ReadInt32(11796), CompressionAlgorithm))
         End If
         'translate the arraylist to array
