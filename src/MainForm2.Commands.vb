@@ -9,7 +9,7 @@ Partial Public Class MainForm2
     ''' <summary>
     ''' Handlers without the closing loop open their form next to any child forms already open.
     ''' </summary>
-    Private Sub OpenSearchForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuButton.Click
+    Private Sub OpenKeyListForm2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyListForm2Button.Click
 
         Dim childForm As Form = New KeyListForm2()
         childForm.MdiParent = Me
@@ -18,7 +18,7 @@ Partial Public Class MainForm2
     End Sub
 
 
-    Private Sub OpenOptionsForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NinthButton.Click
+    Private Sub OpenKeyManagerForm2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyManagerForm2Button.Click
 
         Dim childForm As Form = New KeyManagerForm2()
         childForm.MdiParent = Me
@@ -27,7 +27,7 @@ Partial Public Class MainForm2
     End Sub
 
 
-    Private Sub OpenAboutForm2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TertiaryButton.Click
+    Private Sub OpenPgpMainForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PgpMainButton.Click
 
         Dim childForm As Form = New PgpMainForm()
         childForm.MdiParent = Me
@@ -36,7 +36,7 @@ Partial Public Class MainForm2
     End Sub
 
 
-    Private Sub CloseChildrenAndOpenMainForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuinaryButton.Click
+    Private Sub CloseChildrenAndOpenKeyListForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyListButton.Click
 
         ' The loop reads Me.ActiveMdiChild again on every pass and stops only when it
         ' returns Nothing. Each Close call must therefore change what the next read
@@ -51,13 +51,13 @@ Partial Public Class MainForm2
         childForm.MdiParent = Me
         childForm.Show()
         ' Unlike the other close-and-open handlers, this one also sets
-        ' MenuButton.Enabled, with a flag taken from ResourceTable entry 11824.
-        MenuButton.Enabled = ResourceTable.ReadInt32(11824) <> 0
+        ' KeyListForm2Button.Enabled, with a flag taken from ResourceTable entry 11824.
+        KeyListForm2Button.Enabled = ResourceTable.ReadInt32(11824) <> 0
 
     End Sub
 
 
-    Private Sub CloseChildrenAndOpenReportForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuaternaryButton2.Click
+    Private Sub CloseChildrenAndOpenPgpForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PgpButton.Click
 
         While Me.ActiveMdiChild IsNot Nothing
             Me.ActiveMdiChild.Close()
@@ -69,7 +69,7 @@ Partial Public Class MainForm2
     End Sub
 
 
-    Private Sub CloseChildrenAndOpenLogForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SenaryButton.Click
+    Private Sub CloseChildrenAndOpenPgpToolForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PgpToolButton.Click
 
         While Me.ActiveMdiChild IsNot Nothing
             Me.ActiveMdiChild.Close()
@@ -81,7 +81,7 @@ Partial Public Class MainForm2
     End Sub
 
 
-    Private Sub CloseChildrenAndOpenSettingsForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrimaryButton2.Click
+    Private Sub CloseChildrenAndOpenPgpEncryptForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PgpEncryptButton.Click
 
         While Me.ActiveMdiChild IsNot Nothing
             Me.ActiveMdiChild.Close()
@@ -93,7 +93,7 @@ Partial Public Class MainForm2
     End Sub
 
 
-    Private Sub CloseChildrenAndOpenHelpForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondaryButton2.Click
+    Private Sub CloseChildrenAndOpenEncryptionForm2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EncryptionForm2Button.Click
 
         While Me.ActiveMdiChild IsNot Nothing
             Me.ActiveMdiChild.Close()
@@ -105,7 +105,7 @@ Partial Public Class MainForm2
     End Sub
 
 
-    Private Sub CloseChildrenAndOpenUsersForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TertiaryButton2.Click
+    Private Sub CloseChildrenAndOpenEncryptionForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EncryptionButton.Click
 
         While Me.ActiveMdiChild IsNot Nothing
             Me.ActiveMdiChild.Close()
@@ -117,7 +117,7 @@ Partial Public Class MainForm2
     End Sub
 
 
-    Private Sub CloseChildrenAndOpenExportForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeptenaryButton.Click
+    Private Sub CloseChildrenAndOpenPgpFileForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PgpFileButton.Click
 
         While Me.ActiveMdiChild IsNot Nothing
             Me.ActiveMdiChild.Close()
@@ -136,7 +136,7 @@ Partial Public Class MainForm2
     End Sub
 
 
-    Private Sub CloseChildrenAndOpenImportForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OctonaryButton.Click
+    Private Sub CloseChildrenAndOpenBackupForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackupButton.Click
 
         While Me.ActiveMdiChild IsNot Nothing
             Me.ActiveMdiChild.Close()
@@ -148,7 +148,7 @@ Partial Public Class MainForm2
     End Sub
 
 
-    Private Sub StartExternalProgram(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TwelfthButton.Click
+    Private Sub StartExternalProgram(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExternalProgramButton.Click
 
         Dim objStartInfo As ProcessStartInfo
 
@@ -170,7 +170,7 @@ Partial Public Class MainForm2
     End Sub
 
 
-    Private Sub CloseChildrenAndOpenPrintForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NonaryButton.Click
+    Private Sub CloseChildrenAndOpenComputerInfoForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComputerInfoButton.Click
 
         While Me.ActiveMdiChild IsNot Nothing
             Me.ActiveMdiChild.Close()
@@ -182,7 +182,7 @@ Partial Public Class MainForm2
     End Sub
 
 
-    Private Sub CloseChildrenAndOpenBackupForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThirteenthButton.Click
+    Private Sub CloseChildrenAndOpenDeactivationForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeactivationButton.Click
 
         While Me.ActiveMdiChild IsNot Nothing
             Me.ActiveMdiChild.Close()
@@ -237,14 +237,14 @@ Partial Public Class MainForm2
     End Sub
 
 
-    Private Sub ShutdownApplication(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrayMenuItem2.Click
+    Private Sub ShutdownApplication(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitTrayMenuItem.Click
 
         Application.Exit()
 
     End Sub
 
 
-    Private Sub RestoreFromTray(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrayMenuItem1.Click
+    Private Sub RestoreFromTray(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RestoreTrayMenuItem.Click
 
         Try
             Me.Visible = ResourceTable.ReadInt32(11876) <> 0
@@ -257,7 +257,7 @@ Partial Public Class MainForm2
     End Sub
 
 
-    Private Sub OpenWelcomeForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenFileListerForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         Dim childForm As Form = New FileListerForm()
         childForm.MdiParent = Me

@@ -50,31 +50,31 @@ Partial Class MainForm2
             Me.RefreshTimer = New System.Windows.Forms.Timer(Me._components)
             Me.TrayIcon = New System.Windows.Forms.NotifyIcon(Me._components)
             Me.TrayContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
-            Me.TrayMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-            Me.TrayMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
-            Me.QuinaryButton = New System.Windows.Forms.RibbonButton()
-            Me.FifthButton = New System.Windows.Forms.RibbonButton()
-            Me.SixthButton = New System.Windows.Forms.RibbonButton()
-            Me.SeventhButton = New System.Windows.Forms.RibbonButton()
-            Me.EighthButton = New System.Windows.Forms.RibbonButton()
-            Me.NinthButton = New System.Windows.Forms.RibbonButton()
-            Me.MenuButton = New System.Windows.Forms.RibbonButton()
-            Me.OctonaryButton = New System.Windows.Forms.RibbonButton()
-            Me.PrimaryButton = New System.Windows.Forms.RibbonButton()
-            Me.PrimaryButton2 = New System.Windows.Forms.RibbonButton()
-            Me.SecondaryButton2 = New System.Windows.Forms.RibbonButton()
-            Me.TertiaryButton2 = New System.Windows.Forms.RibbonButton()
-            Me.SeptenaryButton = New System.Windows.Forms.RibbonButton()
+            Me.RestoreTrayMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+            Me.ExitTrayMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+            Me.KeyListButton = New System.Windows.Forms.RibbonButton()
+            Me.KeyImportButton = New System.Windows.Forms.RibbonButton()
+            Me.PgpKeyExportButton = New System.Windows.Forms.RibbonButton()
+            Me.KeyExportButton = New System.Windows.Forms.RibbonButton()
+            Me.ExportKeysButton = New System.Windows.Forms.RibbonButton()
+            Me.KeyManagerForm2Button = New System.Windows.Forms.RibbonButton()
+            Me.KeyListForm2Button = New System.Windows.Forms.RibbonButton()
+            Me.BackupButton = New System.Windows.Forms.RibbonButton()
+            Me.KeyGenerationButton = New System.Windows.Forms.RibbonButton()
+            Me.PgpEncryptButton = New System.Windows.Forms.RibbonButton()
+            Me.EncryptionForm2Button = New System.Windows.Forms.RibbonButton()
+            Me.EncryptionButton = New System.Windows.Forms.RibbonButton()
+            Me.PgpFileButton = New System.Windows.Forms.RibbonButton()
             Me.TenthButton = New System.Windows.Forms.RibbonButton()
             Me.EleventhButton = New System.Windows.Forms.RibbonButton()
-            Me.SecondaryButton = New System.Windows.Forms.RibbonButton()
-            Me.TertiaryButton = New System.Windows.Forms.RibbonButton()
-            Me.QuaternaryButton2 = New System.Windows.Forms.RibbonButton()
-            Me.SenaryButton = New System.Windows.Forms.RibbonButton()
-            Me.QuaternaryButton = New System.Windows.Forms.RibbonButton()
-            Me.NonaryButton = New System.Windows.Forms.RibbonButton()
-            Me.TwelfthButton = New System.Windows.Forms.RibbonButton()
-            Me.ThirteenthButton = New System.Windows.Forms.RibbonButton()
+            Me.PgpEncryptForm2Button = New System.Windows.Forms.RibbonButton()
+            Me.PgpMainButton = New System.Windows.Forms.RibbonButton()
+            Me.PgpButton = New System.Windows.Forms.RibbonButton()
+            Me.PgpToolButton = New System.Windows.Forms.RibbonButton()
+            Me.ChangePrivateKeyPassphraseButton = New System.Windows.Forms.RibbonButton()
+            Me.ComputerInfoButton = New System.Windows.Forms.RibbonButton()
+            Me.ExternalProgramButton = New System.Windows.Forms.RibbonButton()
+            Me.DeactivationButton = New System.Windows.Forms.RibbonButton()
             Me.FourteenthButton = New System.Windows.Forms.RibbonButton()
             Me.ContextMenu.SuspendLayout()
             Me.TrayContextMenu.SuspendLayout()
@@ -140,34 +140,34 @@ Partial Class MainForm2
             '
             'TertiaryPanel2
             '
-            Me.TertiaryPanel2.Items.Add(Me.QuinaryButton)
+            Me.TertiaryPanel2.Items.Add(Me.KeyListButton)
             Me.TertiaryPanel2.Text = StringTable.ReadString(17452)
             '
             'EighthPanel
             '
-            Me.EighthPanel.Items.Add(Me.FifthButton)
+            Me.EighthPanel.Items.Add(Me.KeyImportButton)
             Me.EighthPanel.Text = StringTable.ReadString(17471)
             '
             'NinthPanel
             '
-            Me.NinthPanel.Items.Add(Me.SixthButton)
-            Me.NinthPanel.Items.Add(Me.SeventhButton)
-            Me.NinthPanel.Items.Add(Me.EighthButton)
+            Me.NinthPanel.Items.Add(Me.PgpKeyExportButton)
+            Me.NinthPanel.Items.Add(Me.KeyExportButton)
+            Me.NinthPanel.Items.Add(Me.ExportKeysButton)
             Me.NinthPanel.Text = StringTable.ReadString(17484)
             '
             'TenthPanel
             '
-            Me.TenthPanel.Items.Add(Me.NinthButton)
+            Me.TenthPanel.Items.Add(Me.KeyManagerForm2Button)
             Me.TenthPanel.Text = StringTable.ReadString(17497)
             '
             'EleventhPanel
             '
-            Me.EleventhPanel.Items.Add(Me.MenuButton)
+            Me.EleventhPanel.Items.Add(Me.KeyListForm2Button)
             Me.EleventhPanel.Text = StringTable.ReadString(17508)
             '
             'ContextPanel
             '
-            Me.ContextPanel.Items.Add(Me.OctonaryButton)
+            Me.ContextPanel.Items.Add(Me.BackupButton)
             Me.ContextPanel.Text = StringTable.ReadString(17525)
             '
             'PrimaryTab
@@ -177,7 +177,7 @@ Partial Class MainForm2
             '
             'TertiaryPanel
             '
-            Me.TertiaryPanel.Items.Add(Me.PrimaryButton)
+            Me.TertiaryPanel.Items.Add(Me.KeyGenerationButton)
             Me.TertiaryPanel.Text = StringTable.ReadString(17575)
             '
             'SecondaryTab
@@ -192,22 +192,22 @@ Partial Class MainForm2
             '
             'FourthPanel
             '
-            Me.FourthPanel.Items.Add(Me.PrimaryButton2)
+            Me.FourthPanel.Items.Add(Me.PgpEncryptButton)
             Me.FourthPanel.Text = StringTable.ReadString(13863)
             '
             'FifthPanel
             '
-            Me.FifthPanel.Items.Add(Me.SecondaryButton2)
+            Me.FifthPanel.Items.Add(Me.EncryptionForm2Button)
             Me.FifthPanel.Text = StringTable.ReadString(10448)
             '
             'SixthPanel
             '
-            Me.SixthPanel.Items.Add(Me.TertiaryButton2)
+            Me.SixthPanel.Items.Add(Me.EncryptionButton)
             Me.SixthPanel.Text = StringTable.ReadString(17617)
             '
             'MainPanel
             '
-            Me.MainPanel.Items.Add(Me.SeptenaryButton)
+            Me.MainPanel.Items.Add(Me.PgpFileButton)
             Me.MainPanel.Text = StringTable.ReadString(17656)
             '
             'TwelfthPanel
@@ -230,22 +230,22 @@ Partial Class MainForm2
             '
             'PrimaryPanel
             '
-            Me.PrimaryPanel.Items.Add(Me.SecondaryButton)
+            Me.PrimaryPanel.Items.Add(Me.PgpEncryptForm2Button)
             Me.PrimaryPanel.Text = StringTable.ReadString(17790)
             '
             'SecondaryPanel2
             '
-            Me.SecondaryPanel2.Items.Add(Me.TertiaryButton)
+            Me.SecondaryPanel2.Items.Add(Me.PgpMainButton)
             Me.SecondaryPanel2.Text = StringTable.ReadString(17825)
             '
             'SeventhPanel
             '
-            Me.SeventhPanel.Items.Add(Me.QuaternaryButton2)
+            Me.SeventhPanel.Items.Add(Me.PgpButton)
             Me.SeventhPanel.Text = StringTable.ReadString(17860)
             '
             'QuaternaryPanel
             '
-            Me.QuaternaryPanel.Items.Add(Me.SenaryButton)
+            Me.QuaternaryPanel.Items.Add(Me.PgpToolButton)
             Me.QuaternaryPanel.Text = StringTable.ReadString(17889)
             '
             'MainTab
@@ -255,7 +255,7 @@ Partial Class MainForm2
             '
             'SecondaryPanel
             '
-            Me.SecondaryPanel.Items.Add(Me.QuaternaryButton)
+            Me.SecondaryPanel.Items.Add(Me.ChangePrivateKeyPassphraseButton)
             Me.SecondaryPanel.Text = StringTable.ReadString(17961)
             '
             'SecondaryTab2
@@ -268,17 +268,17 @@ Partial Class MainForm2
             '
             'QuinaryPanel
             '
-            Me.QuinaryPanel.Items.Add(Me.NonaryButton)
+            Me.QuinaryPanel.Items.Add(Me.ComputerInfoButton)
             Me.QuinaryPanel.Text = StringTable.ReadString(18025)
             '
             'SenaryPanel
             '
-            Me.SenaryPanel.Items.Add(Me.TwelfthButton)
+            Me.SenaryPanel.Items.Add(Me.ExternalProgramButton)
             Me.SenaryPanel.Text = StringTable.ReadString(18050)
             '
             'FourteenthPanel
             '
-            Me.FourteenthPanel.Items.Add(Me.ThirteenthButton)
+            Me.FourteenthPanel.Items.Add(Me.DeactivationButton)
             Me.FourteenthPanel.Text = StringTable.ReadString(18069)
             '
             'FifteenthPanel
@@ -314,91 +314,91 @@ Partial Class MainForm2
             'TrayContextMenu
             '
             n = New System.Windows.Forms.ToolStripItem(ResourceTable.ReadInt32(11332) - 1) {}
-            n(ResourceTable.ReadInt32(11336)) = Me.TrayMenuItem1
-            n(ResourceTable.ReadInt32(11340)) = Me.TrayMenuItem2
+            n(ResourceTable.ReadInt32(11336)) = Me.RestoreTrayMenuItem
+            n(ResourceTable.ReadInt32(11340)) = Me.ExitTrayMenuItem
             Me.TrayContextMenu.Items.AddRange(n)
             Me.TrayContextMenu.Name = StringTable.ReadString(18239)
             Me.TrayContextMenu.Size = New System.Drawing.Size(ResourceTable.ReadInt32(11344), ResourceTable.ReadInt32(11348))
             '
-            'TrayMenuItem1
+            'RestoreTrayMenuItem
             '
-            Me.TrayMenuItem1.Name = StringTable.ReadString(18286)
-            Me.TrayMenuItem1.Size = New System.Drawing.Size(ResourceTable.ReadInt32(11352), ResourceTable.ReadInt32(11356))
-            Me.TrayMenuItem1.Text = StringTable.ReadString(18329)
+            Me.RestoreTrayMenuItem.Name = StringTable.ReadString(18286)
+            Me.RestoreTrayMenuItem.Size = New System.Drawing.Size(ResourceTable.ReadInt32(11352), ResourceTable.ReadInt32(11356))
+            Me.RestoreTrayMenuItem.Text = StringTable.ReadString(18329)
             '
-            'TrayMenuItem2
+            'ExitTrayMenuItem
             '
-            Me.TrayMenuItem2.Name = StringTable.ReadString(18338)
-            Me.TrayMenuItem2.Size = New System.Drawing.Size(ResourceTable.ReadInt32(11360), ResourceTable.ReadInt32(11364))
-            Me.TrayMenuItem2.Text = StringTable.ReadString(17230)
+            Me.ExitTrayMenuItem.Name = StringTable.ReadString(18338)
+            Me.ExitTrayMenuItem.Size = New System.Drawing.Size(ResourceTable.ReadInt32(11360), ResourceTable.ReadInt32(11364))
+            Me.ExitTrayMenuItem.Text = StringTable.ReadString(17230)
             '
-            'QuinaryButton
+            'KeyListButton
             '
-            Me.QuinaryButton.Image = CType(resources.GetObject(StringTable.ReadString(18383)), System.Drawing.Image)
-            Me.QuinaryButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(18440)), System.Drawing.Image)
-            Me.QuinaryButton.Text = ""
+            Me.KeyListButton.Image = CType(resources.GetObject(StringTable.ReadString(18383)), System.Drawing.Image)
+            Me.KeyListButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(18440)), System.Drawing.Image)
+            Me.KeyListButton.Text = ""
             '
-            'FifthButton
+            'KeyImportButton
             '
-            Me.FifthButton.Image = CType(resources.GetObject(StringTable.ReadString(18507)), System.Drawing.Image)
-            Me.FifthButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(18556)), System.Drawing.Image)
+            Me.KeyImportButton.Image = CType(resources.GetObject(StringTable.ReadString(18507)), System.Drawing.Image)
+            Me.KeyImportButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(18556)), System.Drawing.Image)
             '
-            'SixthButton
+            'PgpKeyExportButton
             '
-            Me.SixthButton.Image = CType(resources.GetObject(StringTable.ReadString(18615)), System.Drawing.Image)
-            Me.SixthButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(18670)), System.Drawing.Image)
+            Me.PgpKeyExportButton.Image = CType(resources.GetObject(StringTable.ReadString(18615)), System.Drawing.Image)
+            Me.PgpKeyExportButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(18670)), System.Drawing.Image)
             '
-            'SeventhButton
+            'KeyExportButton
             '
-            Me.SeventhButton.Image = CType(resources.GetObject(StringTable.ReadString(18735)), System.Drawing.Image)
-            Me.SeventhButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(18796)), System.Drawing.Image)
+            Me.KeyExportButton.Image = CType(resources.GetObject(StringTable.ReadString(18735)), System.Drawing.Image)
+            Me.KeyExportButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(18796)), System.Drawing.Image)
             '
-            'EighthButton
+            'ExportKeysButton
             '
-            Me.EighthButton.Image = CType(resources.GetObject(StringTable.ReadString(18867)), System.Drawing.Image)
-            Me.EighthButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(18924)), System.Drawing.Image)
+            Me.ExportKeysButton.Image = CType(resources.GetObject(StringTable.ReadString(18867)), System.Drawing.Image)
+            Me.ExportKeysButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(18924)), System.Drawing.Image)
             '
-            'NinthButton
+            'KeyManagerForm2Button
             '
-            Me.NinthButton.Image = CType(resources.GetObject(StringTable.ReadString(18991)), System.Drawing.Image)
-            Me.NinthButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(19040)), System.Drawing.Image)
-            Me.NinthButton.Text = StringTable.ReadString(19099)
+            Me.KeyManagerForm2Button.Image = CType(resources.GetObject(StringTable.ReadString(18991)), System.Drawing.Image)
+            Me.KeyManagerForm2Button.SmallImage = CType(resources.GetObject(StringTable.ReadString(19040)), System.Drawing.Image)
+            Me.KeyManagerForm2Button.Text = StringTable.ReadString(19099)
             '
-            'MenuButton
+            'KeyListForm2Button
             '
-            Me.MenuButton.Image = CType(resources.GetObject(StringTable.ReadString(19112)), System.Drawing.Image)
-            Me.MenuButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(19167)), System.Drawing.Image)
-            Me.MenuButton.Text = ""
+            Me.KeyListForm2Button.Image = CType(resources.GetObject(StringTable.ReadString(19112)), System.Drawing.Image)
+            Me.KeyListForm2Button.SmallImage = CType(resources.GetObject(StringTable.ReadString(19167)), System.Drawing.Image)
+            Me.KeyListForm2Button.Text = ""
             '
-            'OctonaryButton
+            'BackupButton
             '
-            Me.OctonaryButton.Image = CType(resources.GetObject(StringTable.ReadString(19232)), System.Drawing.Image)
-            Me.OctonaryButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(19281)), System.Drawing.Image)
+            Me.BackupButton.Image = CType(resources.GetObject(StringTable.ReadString(19232)), System.Drawing.Image)
+            Me.BackupButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(19281)), System.Drawing.Image)
             '
-            'PrimaryButton
+            'KeyGenerationButton
             '
-            Me.PrimaryButton.Image = CType(resources.GetObject(StringTable.ReadString(19340)), System.Drawing.Image)
-            Me.PrimaryButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(19389)), System.Drawing.Image)
+            Me.KeyGenerationButton.Image = CType(resources.GetObject(StringTable.ReadString(19340)), System.Drawing.Image)
+            Me.KeyGenerationButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(19389)), System.Drawing.Image)
             '
-            'PrimaryButton2
+            'PgpEncryptButton
             '
-            Me.PrimaryButton2.Image = CType(resources.GetObject(StringTable.ReadString(19448)), System.Drawing.Image)
-            Me.PrimaryButton2.SmallImage = CType(resources.GetObject(StringTable.ReadString(19513)), System.Drawing.Image)
+            Me.PgpEncryptButton.Image = CType(resources.GetObject(StringTable.ReadString(19448)), System.Drawing.Image)
+            Me.PgpEncryptButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(19513)), System.Drawing.Image)
             '
-            'SecondaryButton2
+            'EncryptionForm2Button
             '
-            Me.SecondaryButton2.Image = CType(resources.GetObject(StringTable.ReadString(19588)), System.Drawing.Image)
-            Me.SecondaryButton2.SmallImage = CType(resources.GetObject(StringTable.ReadString(19653)), System.Drawing.Image)
+            Me.EncryptionForm2Button.Image = CType(resources.GetObject(StringTable.ReadString(19588)), System.Drawing.Image)
+            Me.EncryptionForm2Button.SmallImage = CType(resources.GetObject(StringTable.ReadString(19653)), System.Drawing.Image)
             '
-            'TertiaryButton2
+            'EncryptionButton
             '
-            Me.TertiaryButton2.Image = CType(resources.GetObject(StringTable.ReadString(19728)), System.Drawing.Image)
-            Me.TertiaryButton2.SmallImage = CType(resources.GetObject(StringTable.ReadString(19795)), System.Drawing.Image)
+            Me.EncryptionButton.Image = CType(resources.GetObject(StringTable.ReadString(19728)), System.Drawing.Image)
+            Me.EncryptionButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(19795)), System.Drawing.Image)
             '
-            'SeptenaryButton
+            'PgpFileButton
             '
-            Me.SeptenaryButton.Image = CType(resources.GetObject(StringTable.ReadString(19872)), System.Drawing.Image)
-            Me.SeptenaryButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(19943)), System.Drawing.Image)
+            Me.PgpFileButton.Image = CType(resources.GetObject(StringTable.ReadString(19872)), System.Drawing.Image)
+            Me.PgpFileButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(19943)), System.Drawing.Image)
             '
             'TenthButton
             '
@@ -410,50 +410,50 @@ Partial Class MainForm2
             Me.EleventhButton.Image = CType(resources.GetObject(StringTable.ReadString(20156)), System.Drawing.Image)
             Me.EleventhButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(20201)), System.Drawing.Image)
             '
-            'SecondaryButton
+            'PgpEncryptForm2Button
             '
-            Me.SecondaryButton.Image = CType(resources.GetObject(StringTable.ReadString(20256)), System.Drawing.Image)
-            Me.SecondaryButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(20295)), System.Drawing.Image)
-            Me.SecondaryButton.Text = StringTable.ReadString(13848)
+            Me.PgpEncryptForm2Button.Image = CType(resources.GetObject(StringTable.ReadString(20256)), System.Drawing.Image)
+            Me.PgpEncryptForm2Button.SmallImage = CType(resources.GetObject(StringTable.ReadString(20295)), System.Drawing.Image)
+            Me.PgpEncryptForm2Button.Text = StringTable.ReadString(13848)
             '
-            'TertiaryButton
+            'PgpMainButton
             '
-            Me.TertiaryButton.Image = CType(resources.GetObject(StringTable.ReadString(20344)), System.Drawing.Image)
-            Me.TertiaryButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(20383)), System.Drawing.Image)
-            Me.TertiaryButton.Text = ""
+            Me.PgpMainButton.Image = CType(resources.GetObject(StringTable.ReadString(20344)), System.Drawing.Image)
+            Me.PgpMainButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(20383)), System.Drawing.Image)
+            Me.PgpMainButton.Text = ""
             '
-            'QuaternaryButton2
+            'PgpButton
             '
-            Me.QuaternaryButton2.Image = CType(resources.GetObject(StringTable.ReadString(20432)), System.Drawing.Image)
-            Me.QuaternaryButton2.SmallImage = CType(resources.GetObject(StringTable.ReadString(20473)), System.Drawing.Image)
-            Me.QuaternaryButton2.Text = ""
+            Me.PgpButton.Image = CType(resources.GetObject(StringTable.ReadString(20432)), System.Drawing.Image)
+            Me.PgpButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(20473)), System.Drawing.Image)
+            Me.PgpButton.Text = ""
             '
-            'SenaryButton
+            'PgpToolButton
             '
-            Me.SenaryButton.Image = CType(resources.GetObject(StringTable.ReadString(20524)), System.Drawing.Image)
-            Me.SenaryButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(20585)), System.Drawing.Image)
+            Me.PgpToolButton.Image = CType(resources.GetObject(StringTable.ReadString(20524)), System.Drawing.Image)
+            Me.PgpToolButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(20585)), System.Drawing.Image)
             '
-            'QuaternaryButton
+            'ChangePrivateKeyPassphraseButton
             '
-            Me.QuaternaryButton.Image = CType(resources.GetObject(StringTable.ReadString(20656)), System.Drawing.Image)
-            Me.QuaternaryButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(20695)), System.Drawing.Image)
-            Me.QuaternaryButton.Text = ""
-            Me.QuaternaryButton.ToolTip = StringTable.ReadString(20744)
+            Me.ChangePrivateKeyPassphraseButton.Image = CType(resources.GetObject(StringTable.ReadString(20656)), System.Drawing.Image)
+            Me.ChangePrivateKeyPassphraseButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(20695)), System.Drawing.Image)
+            Me.ChangePrivateKeyPassphraseButton.Text = ""
+            Me.ChangePrivateKeyPassphraseButton.ToolTip = StringTable.ReadString(20744)
             '
-            'NonaryButton
+            'ComputerInfoButton
             '
-            Me.NonaryButton.Image = CType(resources.GetObject(StringTable.ReadString(20803)), System.Drawing.Image)
-            Me.NonaryButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(20862)), System.Drawing.Image)
+            Me.ComputerInfoButton.Image = CType(resources.GetObject(StringTable.ReadString(20803)), System.Drawing.Image)
+            Me.ComputerInfoButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(20862)), System.Drawing.Image)
             '
-            'TwelfthButton
+            'ExternalProgramButton
             '
-            Me.TwelfthButton.Image = CType(resources.GetObject(StringTable.ReadString(20931)), System.Drawing.Image)
-            Me.TwelfthButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(20984)), System.Drawing.Image)
+            Me.ExternalProgramButton.Image = CType(resources.GetObject(StringTable.ReadString(20931)), System.Drawing.Image)
+            Me.ExternalProgramButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(20984)), System.Drawing.Image)
             '
-            'ThirteenthButton
+            'DeactivationButton
             '
-            Me.ThirteenthButton.Image = CType(resources.GetObject(StringTable.ReadString(21047)), System.Drawing.Image)
-            Me.ThirteenthButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(21126)), System.Drawing.Image)
+            Me.DeactivationButton.Image = CType(resources.GetObject(StringTable.ReadString(21047)), System.Drawing.Image)
+            Me.DeactivationButton.SmallImage = CType(resources.GetObject(StringTable.ReadString(21126)), System.Drawing.Image)
             '
             'FourteenthButton
             '

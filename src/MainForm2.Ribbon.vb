@@ -101,7 +101,7 @@ Partial Public Class MainForm2
         End Try
     End Sub
 
-    Private Sub OpenDecryptForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles SecondaryButton.Click
+    Private Sub OpenPgpEncryptForm2(ByVal sender As Object, ByVal e As System.EventArgs) Handles PgpEncryptForm2Button.Click
         ' There is no check for an open window here, so each click opens another one.
         Dim frm As New PgpEncryptForm2
         frm.MdiParent = Me
@@ -112,7 +112,7 @@ Partial Public Class MainForm2
         CompressionComboBox.Enabled = ResourceTable.ReadInt32(11772) <> 0
     End Sub
 
-    Private Sub OpenKeyManagerForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrimaryButton.Click
+    Private Sub OpenKeyGenerationForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles KeyGenerationButton.Click
         ' Same single-window rule as the ribbon handler, but no window state is set afterwards.
         For Each child As Form In Me.MdiChildren
             If child.GetType() = GetType(KeyGenerationForm) Then
@@ -154,31 +154,31 @@ Partial Public Class MainForm2
         Return result
     End Function
 
-    Private Sub OpenSignForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles QuaternaryButton.Click
+    Private Sub OpenChangePrivateKeyPassphraseForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChangePrivateKeyPassphraseButton.Click
         Dim frm As New ChangePrivateKeyPassphraseForm
         frm.MdiParent = Me
         frm.Show()
     End Sub
 
-    Private Sub OpenVerifyForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles FifthButton.Click
+    Private Sub OpenKeyImportForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles KeyImportButton.Click
         Dim frm As New KeyImportForm
         frm.MdiParent = Me
         frm.Show()
     End Sub
 
-    Private Sub OpenImportKeyForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles SixthButton.Click
+    Private Sub OpenPgpKeyExportForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles PgpKeyExportButton.Click
         Dim frm As New PgpKeyExportForm
         frm.MdiParent = Me
         frm.Show()
     End Sub
 
-    Private Sub OpenExportKeyForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles SeventhButton.Click
+    Private Sub OpenKeyExportForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles KeyExportButton.Click
         Dim frm As New KeyExportForm
         frm.MdiParent = Me
         frm.Show()
     End Sub
 
-    Private Sub OpenAboutForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles EighthButton.Click
+    Private Sub OpenExportKeysForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExportKeysButton.Click
         Dim frm As New ExportKeysForm
         frm.MdiParent = Me
         frm.Show()
