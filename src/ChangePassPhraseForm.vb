@@ -33,14 +33,14 @@ Public Class ChangePassPhraseForm
                 Exit Sub
             End If
 
-            Dim iI2 As MsgBoxResult = MsgBox("PassPhrase not changed.", MsgBoxStyle.Critical, "Keystore PassPhrase")
+            MsgBox("PassPhrase not changed.", MsgBoxStyle.Critical, "Keystore PassPhrase")
 
         Catch ex As AggregateException
             MessageBox.Show(ex.Message, "Error")
         Catch ex As IO.IOException
-            Dim dr As DialogResult = MessageBox.Show(ex.Message, "Error")
+            MessageBox.Show(ex.Message, "Error")
         Catch ex As WrongPasswordException
-            Dim iI As MsgBoxResult = MsgBox("The current password you provided for the keystore """ & cKeystoreFilename & """ is incorrect.", MsgBoxStyle.Critical, "Keystore PassPhrase")
+            MsgBox("The current password you provided for the keystore """ & cKeystoreFilename & """ is incorrect.", MsgBoxStyle.Critical, "Keystore PassPhrase")
         End Try
     End Sub
 

@@ -71,7 +71,7 @@ Partial Public Class ChangePrivateKeyPassphraseForm
     End Sub
 
     Private Sub ButtonGetId_Click(sender As Object, e As System.EventArgs) Handles ButtonGetId.Click
-        Dim result As System.Windows.Forms.DialogResult = Helpers.DefaultKeyManagerForm.ShowDialog()
+        Helpers.DefaultKeyManagerForm.ShowDialog()
     End Sub
 
     Private Sub CheckBoxShowKeyStore_CheckedChanged(sender As Object, e As System.EventArgs) Handles CheckBoxShowKeyStore.CheckedChanged

@@ -109,7 +109,7 @@ Public Class ComputerInfoForm
             End If
 
         Catch ex As Exception
-            Dim result As MsgBoxResult = MsgBox("", MsgBoxStyle.Critical, "")
+            MsgBox("", MsgBoxStyle.Critical, "")
 
         End Try
 
@@ -119,7 +119,7 @@ Public Class ComputerInfoForm
     Private Sub CopyCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyCheckBox.CheckedChanged
         If CopyCheckBox.Checked Then
             Clipboard.SetText(ServiceCodeTextBox.Text)
-            Dim result As MsgBoxResult = MsgBox("", MsgBoxStyle.Information)
+            MsgBox("", MsgBoxStyle.Information)
         End If
     End Sub
 

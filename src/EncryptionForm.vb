@@ -94,7 +94,7 @@ Public Class EncryptionForm
                     If System.IO.File.Exists(Trim(Me.txtEncryptedOutputFile.Text)) Then
                         MsgBox("Encrypt and sign operation completed successfully. The result file is a valid signed PGP file and the signature is OK", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Encrypt and sign operation result.")
                     Else
-                        Dim result As MsgBoxResult = MsgBox("Encrypt and sign operation failed. The result file is NOT a valid PGP file. Maybe the original data file is protected or missing.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Encrypt and sign operation result.")
+                        MsgBox("Encrypt and sign operation failed. The result file is NOT a valid PGP file. Maybe the original data file is protected or missing.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Encrypt and sign operation result.")
                     End If
                 End If
             End If
@@ -109,13 +109,13 @@ Public Class EncryptionForm
 
         Catch ex As PGPException
             pgpError = ex
-            Dim resultOutput As MsgBoxResult = MsgBox(pgpError.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "Encrypt and sign error")
+            MsgBox(pgpError.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "Encrypt and sign error")
         End Try
 
     End Sub
 
     Private Sub GetIdButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetIdButton.Click
-        Dim result As DialogResult = Helpers.DefaultKeyManagerForm.ShowDialog()
+        Helpers.DefaultKeyManagerForm.ShowDialog()
         Me.StartHereLabel.Visible = False
         Me.RecipientKeyIdTextBox.Enabled = True
         Me.StartupTimer.Stop()

@@ -46,7 +46,7 @@ Partial Public Class EncryptionForm2
 
     Private Sub ShowHelpScreen(ByVal sender As Object, ByVal e As System.EventArgs)
 
-        Dim resDialog As DialogResult = Helpers.DefaultKeyManagerForm.ShowDialog()
+        Helpers.DefaultKeyManagerForm.ShowDialog()
         Me.StartHereLabel.Visible = False
         Me.KeyStorePassword.Enabled = True
 
@@ -166,7 +166,7 @@ Partial Public Class EncryptionForm2
         Catch ex As DidiSoft.Pgp.Exceptions.WrongPasswordException
             'We got this exception when the password that we specified to decrypt the private key
             ' is wrong.
-            Dim result As MsgBoxResult = MsgBox("Encryption failed!" & ChrW(13) & ChrW(13) & "Please set file correctly", MsgBoxStyle.OkOnly, "File Encryption Failure")
+            MsgBox("Encryption failed!" & ChrW(13) & ChrW(13) & "Please set file correctly", MsgBoxStyle.OkOnly, "File Encryption Failure")
             Beep()
 
         Catch ex As DidiSoft.Pgp.PGPException

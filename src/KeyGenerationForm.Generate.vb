@@ -256,7 +256,7 @@ Partial Class KeyGenerationForm
 
             Catch exp0 As DidiSoft.Pgp.Exceptions.WrongPasswordException
                 passwordError = exp0
-                Dim res As MsgBoxResult = MsgBox(passwordError.Message, CType(ResourceTable.ReadInt32(6356), MsgBoxStyle))
+                MsgBox(passwordError.Message, CType(ResourceTable.ReadInt32(6356), MsgBoxStyle))
                 Exit Sub
 
             Catch exp0 As DidiSoft.Pgp.PGPException

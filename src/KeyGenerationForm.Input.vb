@@ -52,7 +52,7 @@ Partial Public Class KeyGenerationForm
             If Helpers.IsMatchPattern(EmailBox.Text) Then
                 Return
             End If
-            Dim answer As MsgBoxResult = MsgBox(StringTable.ReadString(8132), CType(ResourceTable.ReadInt32(6516), MsgBoxStyle), StringTable.ReadString(8203))
+            MsgBox(StringTable.ReadString(8132), CType(ResourceTable.ReadInt32(6516), MsgBoxStyle), StringTable.ReadString(8203))
             PassphraseBox.Enabled = ResourceTable.ReadInt32(6520) <> 0
             EmailBox.Clear()
         Catch ex As Exception
@@ -126,11 +126,11 @@ Partial Public Class KeyGenerationForm
                 lengthText = PassphraseLengthBox.Text
                 PassphraseBox.Enabled = ResourceTable.ReadInt32(6584) <> 0
                 PassphraseBox.Clear()
-                PassphraseBox.Text = GenerateRandomString(CInt(lengthText)).ToString()
+                PassphraseBox.Text = GenerateRandomString(CInt(lengthText))
                 PassphraseBox.Focus()
                 UpdateStrength()
             Catch err
-                Dim answer As MsgBoxResult = MsgBox(err.Message, CType(ResourceTable.ReadInt32(6588), MsgBoxStyle), Nothing)
+                MsgBox(err.Message, CType(ResourceTable.ReadInt32(6588), MsgBoxStyle), Nothing)
             End Try
         Catch ex As Exception
             ErrorReporter.ReportHandler(ex, Me, sender, e, lengthText, err)
@@ -237,7 +237,7 @@ Partial Public Class KeyGenerationForm
             ' Keys equal to the table value skip this, which leaves Handled as it was; for the
             ' rest, Handled set to True drops the character before it reaches the box.
             If AscW(e.KeyChar) <> ResourceTable.ReadInt32(6652) Then
-                e.Handled = If(Char.IsDigit(ChrW(AscW(e.KeyChar))) Or Operators.CompareString(ChrW(AscW(e.KeyChar)).ToString(), StringTable.ReadString(3819), ResourceTable.ReadInt32(6656) <> 0) = ResourceTable.ReadInt32(6660), 1, 0) = ResourceTable.ReadInt32(6664)
+                e.Handled = If(Char.IsDigit(e.KeyChar) Or Operators.CompareString(e.KeyChar.ToString(), StringTable.ReadString(3819), ResourceTable.ReadInt32(6656) <> 0) = ResourceTable.ReadInt32(6660), 1, 0) = ResourceTable.ReadInt32(6664)
             End If
         Catch ex As Exception
             ErrorReporter.Report(ex, Me, sender, e)

@@ -64,7 +64,7 @@ Public Class KeyListForm2
             ' The first column holds the decimal key ID written by CStr in LoadKeyPairs, so it
             ' must stay first and numeric for CLng to read it back.
             frmKeyProperties.SetKeyId(CLng(KeyList.Items(KeyList.SelectedIndices(0)).Text))
-            Dim result As DialogResult = frmKeyProperties.ShowDialog()
+            frmKeyProperties.ShowDialog()
             frmKeyProperties.Dispose()
         Else
             MessageBox.Show("You must select a key first.")

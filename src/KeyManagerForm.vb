@@ -34,7 +34,7 @@ Public Class KeyManagerForm
         Else
             ' Trim drops the trailing Chr(13) separator.
             Clipboard.SetText(selKeys.Trim)
-            Dim result As MsgBoxResult = MsgBox("" & selKeys.Trim & "", MsgBoxStyle.OkOnly, "")
+            MsgBox("" & selKeys.Trim & "", MsgBoxStyle.OkOnly, "")
             Me.Focus()
         End If
     End Sub
@@ -51,7 +51,7 @@ Public Class KeyManagerForm
             Dim s As Boolean = Me.listKeys.Focus()
         Else
             Clipboard.SetText(selKeys.Trim)
-            Dim result As MsgBoxResult = MsgBox("" & selKeys.Trim & "", MsgBoxStyle.OkOnly, "")
+            MsgBox("" & selKeys.Trim & "", MsgBoxStyle.OkOnly, "")
             Me.Focus()
         End If
 

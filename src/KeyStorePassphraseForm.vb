@@ -36,7 +36,7 @@ Public Class KeyStorePassphraseForm
         Catch ex As System.IO.IOException
             Dim iReply As MsgBoxResult = MsgBox(My.Resources.c52e66e4a855d429eb43c2fd089a8128d, MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, My.Resources.ccea182f43bf9985ab649882738ebe8cf)
         Catch ex2 As WrongPasswordException
-            Dim iReply As MsgBoxResult = MsgBox(My.Resources.c40da33a9a9a44d4091c6be7511de37e7, MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, My.Resources.c586afca09094aa6b13299122c1d9deae)
+            MsgBox(My.Resources.c40da33a9a9a44d4091c6be7511de37e7, MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, My.Resources.c586afca09094aa6b13299122c1d9deae)
             End
         End Try
 
@@ -79,7 +79,7 @@ Public Class KeyStorePassphraseForm
                 End
             End If
         Catch ex As Exception
-            Dim iReply As MsgBoxResult = MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 

@@ -57,7 +57,7 @@ Public Class MainForm
             End If
 
         Catch ex As Exception
-            Dim iResult As MsgBoxResult = MsgBox(ex.Message, MsgBoxStyle.YesNo)
+            MsgBox(ex.Message, MsgBoxStyle.YesNo)
         End Try
     End Sub
 
@@ -94,14 +94,14 @@ Public Class MainForm
                 FilePath = ofd.FileName
                 FileHash = FillByteArray(FilePath)
             Else
-                Dim msgResult As DialogResult = MessageBox.Show("Error: No file selected")
+                MessageBox.Show("Error: No file selected")
             End If
         End If
         ' When the dialog is cancelled, FilePath keeps its previous value and that value is still
         ' shown.
         sThePath = FilePath
         Console.WriteLine(sThePath)
-        Dim iResult As MsgBoxResult = MsgBox("The file path = " & sThePath, MsgBoxStyle.Information, "")
+        MsgBox("The file path = " & sThePath, MsgBoxStyle.Information, "")
 
     End Sub
 
@@ -125,7 +125,7 @@ Public Class MainForm
             If (CompareFileHash(CheckFileHash, FileHash) = True) Then
                 MessageBox.Show("Nothing has changed")
             Else
-                Dim msgFileChange As DialogResult = MessageBox.Show(String.Concat("File has changed, backup original data! OLD_", FilePath, ", NEW_"))
+                MessageBox.Show(String.Concat("File has changed, backup original data! OLD_", FilePath, ", NEW_"))
             End If
 
         Else
@@ -195,7 +195,7 @@ Public Class MainForm
             If Not String.IsNullOrEmpty(ofd.FileName) Then
                 OverWipeTextBox.Text = ofd.FileName
             Else
-                Dim msgResult As DialogResult = MessageBox.Show("Error: No file selected")
+                MessageBox.Show("Error: No file selected")
             End If
         End If
 
@@ -213,7 +213,7 @@ Public Class MainForm
         If Not System.IO.File.Exists(OverWipeTextBox.Text) Then
             Dim iResult As MsgBoxResult = MsgBox("Nothing Has Been Done. Successful", MsgBoxStyle.OkOnly + MsgBoxStyle.Information)
         Else
-            Dim iResult As MsgBoxResult = MsgBox("Failure", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation)
+            MsgBox("Failure", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation)
         End If
 
     End Sub
@@ -283,13 +283,13 @@ Public Class MainForm
                     Dim saved As Boolean = dateFile.Save()
                 End If
             ElseIf Date.Compare(CDate(dateFile.ValidUntil), today) < 0 Then
-                Dim iResult As MsgBoxResult = MsgBox("The stored date has passed: " & dateFile.ValidUntil, MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "")
+                MsgBox("The stored date has passed: " & dateFile.ValidUntil, MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, "")
                 If stateFile.State <> 0 Then
                     Dim iResult2 As MsgBoxResult = MsgBox("The stored date has been reached.", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "Date Test")
                     dateFile.ValidUntil = CStr(today.AddDays(30))
                     Dim saved As Boolean = dateFile.Save()
                 Else
-                    Dim iResult2 As MsgBoxResult = MsgBox("The stored date will be renewed.", MsgBoxStyle.OkOnly + MsgBoxStyle.Information)
+                    MsgBox("The stored date will be renewed.", MsgBoxStyle.OkOnly + MsgBoxStyle.Information)
                     dateFile.ValidUntil = CStr(today.AddDays(30))
                     Dim saved As Boolean = dateFile.Save()
                 End If
@@ -319,7 +319,7 @@ Public Class MainForm
         If "b524d44358d4c07a258a963d3b8bb830" = Hash Then
             Dim iResult As MsgBoxResult = MsgBox("The hashes are identical")
         Else
-            Dim iResult As MsgBoxResult = MsgBox("The hashes do not match")
+            MsgBox("The hashes do not match")
         End If
 
     End Sub
@@ -358,7 +358,7 @@ Public Class MainForm
         ' Create a directory in the given path.
         ' Note: This code will work only if permission
         ' to create the folder is granted to you.
-        Dim newFolder As DirectoryInfo = Directory.CreateDirectory(newPath)
+        Directory.CreateDirectory(newPath)
         CodeAccessPermission.RevertAssert()
         perm = Nothing
 
@@ -382,7 +382,7 @@ Public Class MainForm
         If Not (Hash = expectedHash) Then
             Dim iResult As MsgBoxResult = MsgBox("The file has been changed")
         Else
-            Dim iResult As MsgBoxResult = MsgBox("The file is unchanged")
+            MsgBox("The file is unchanged")
         End If
     End Sub
 

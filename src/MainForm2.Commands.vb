@@ -159,7 +159,7 @@ Partial Public Class MainForm2
             objStartInfo = New ProcessStartInfo()
             objStartInfo.FileName = StringTable.ReadString(23519)
             objStartInfo.WindowStyle = CType(ResourceTable.ReadInt32(11828), ProcessWindowStyle)
-            Dim P As Process = Process.Start(objStartInfo)
+            Process.Start(objStartInfo)
 
         Else
             ' When the check fails, a message is shown and no process is started.
@@ -231,7 +231,7 @@ Partial Public Class MainForm2
             Me.WindowState = CType(ResourceTable.ReadInt32(11864), FormWindowState)
             TrayIcon.Visible = ResourceTable.ReadInt32(11868) <> 0
         Catch ex As System.Exception
-            Dim answer As MsgBoxResult = MsgBox(ex.Message, CType(ResourceTable.ReadInt32(11872), MsgBoxStyle), Nothing)
+            MsgBox(ex.Message, CType(ResourceTable.ReadInt32(11872), MsgBoxStyle), Nothing)
         End Try
 
     End Sub
@@ -251,7 +251,7 @@ Partial Public Class MainForm2
             Me.WindowState = CType(ResourceTable.ReadInt32(11880), FormWindowState)
             TrayIcon.Visible = ResourceTable.ReadInt32(11884) <> 0
         Catch ex As System.Exception
-            Dim answer As MsgBoxResult = MsgBox(ex.Message, CType(ResourceTable.ReadInt32(11888), MsgBoxStyle), Nothing)
+            MsgBox(ex.Message, CType(ResourceTable.ReadInt32(11888), MsgBoxStyle), Nothing)
         End Try
 
     End Sub
@@ -276,9 +276,9 @@ Partial Public Class MainForm2
             ' The folder is opened only when File.Exists accepts the path. Otherwise the
             ' message from entry 23688 is shown and nothing is started.
             If File.Exists(folderPath) Then
-                Dim P As Process = Process.Start(folderPath, StringTable.ReadString(23677))
+                Process.Start(folderPath, StringTable.ReadString(23677))
             Else
-                Dim answer As DialogResult = MessageBox.Show(StringTable.ReadString(23688), "", CType(ResourceTable.ReadInt32(11896), MessageBoxButtons))
+                MessageBox.Show(StringTable.ReadString(23688), "", CType(ResourceTable.ReadInt32(11896), MessageBoxButtons))
             End If
         Catch ex As System.Exception
             MessageBox.Show(ex.Message, "", CType(ResourceTable.ReadInt32(11900), MessageBoxButtons))

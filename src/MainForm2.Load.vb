@@ -91,7 +91,7 @@ Partial Public Class MainForm2
                 
                 If Not Directory.Exists(dataFolder) Then
                     
-                    Dim createdFolder As System.IO.DirectoryInfo = Directory.CreateDirectory(dataFolder)
+                    Directory.CreateDirectory(dataFolder)
                 End If
                 
                 passphraseForm = New KeyStorePassphraseForm()
@@ -132,7 +132,7 @@ Partial Public Class MainForm2
                         _keyStore = New DidiSoft.Pgp.KeyStore(Path.Combine(Helpers.DataFolder, StringTable.ReadString(7394)), Helpers.KeyStorePasswordHash)
                     Else
                         
-                        Dim failResult As Microsoft.VisualBasic.MsgBoxResult = MsgBox(StringTable.ReadString(22709), CType(ResourceTable.ReadInt32(11456), Microsoft.VisualBasic.MsgBoxStyle), StringTable.ReadString(11851))
+                        MsgBox(StringTable.ReadString(22709), CType(ResourceTable.ReadInt32(11456), Microsoft.VisualBasic.MsgBoxStyle), StringTable.ReadString(11851))
                         
                         Environment.Exit(ResourceTable.ReadInt32(11460))
                     End If
@@ -196,13 +196,13 @@ Partial Public Class MainForm2
                 
                 ioError = ioCaught
                 
-                Dim ioResult As Microsoft.VisualBasic.MsgBoxResult = MsgBox(StringTable.ReadString(23360), CType(ResourceTable.ReadInt32(11496), Microsoft.VisualBasic.MsgBoxStyle), StringTable.ReadString(23423))
+                MsgBox(StringTable.ReadString(23360), CType(ResourceTable.ReadInt32(11496), Microsoft.VisualBasic.MsgBoxStyle), StringTable.ReadString(23423))
                 
             Catch passwordCaught As DidiSoft.Pgp.Exceptions.WrongPasswordException
                 
                 passwordError = passwordCaught
                 
-                Dim passwordResult As Microsoft.VisualBasic.MsgBoxResult = MsgBox(StringTable.ReadString(23434), CType(ResourceTable.ReadInt32(11500), Microsoft.VisualBasic.MsgBoxStyle), StringTable.ReadString(7213))
+                MsgBox(StringTable.ReadString(23434), CType(ResourceTable.ReadInt32(11500), Microsoft.VisualBasic.MsgBoxStyle), StringTable.ReadString(7213))
                 
                 Application.Exit()
                 

@@ -1,4 +1,3 @@
-Imports BouncyCastle.CryptoExt
 Imports DidiSoft.Pgp
 Imports System.Management
 Imports System.Drawing.Printing

@@ -160,7 +160,7 @@ Public Class PgpEncryptForm
     End Sub
 
     Private Sub GetIdButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetIdButton.Click
-        Dim result As DialogResult = Helpers.DefaultKeyManagerForm.ShowDialog()
+        Helpers.DefaultKeyManagerForm.ShowDialog()
         IdTextBox.Enabled = ResourceTable.ReadInt32(9888) <> 0
         StepOneLabel.Visible = ResourceTable.ReadInt32(9892) <> 0
         StartHereLabel.Visible = ResourceTable.ReadInt32(9896) <> 0

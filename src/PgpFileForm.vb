@@ -62,7 +62,7 @@ Public Class PgpFileForm
                 Exit Sub
             End If
         Catch ex As System.Exception
-            Dim r As DialogResult = MessageBox.Show(ex.ToString, "Error")
+            MessageBox.Show(ex.ToString, "Error")
             Application.Exit()
         End Try
 
@@ -117,14 +117,14 @@ Public Class PgpFileForm
                 MsgBox("The secret key password is wrong.", MsgBoxStyle.Critical, "Key Error")
                 Application.Exit()
             Catch p As NonPGPDataException
-                Dim confirm As MsgBoxResult = MsgBox("The selected file does not contain PGP data.", MsgBoxStyle.Critical, "Invalid Data")
+                MsgBox("The selected file does not contain PGP data.", MsgBoxStyle.Critical, "Invalid Data")
                 Application.Exit()
             End Try
         End If
     End Sub
 
     Private Sub OnPromptCancelled(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim ret As DialogResult = Helpers.DefaultKeyManagerForm.ShowDialog()
+        Helpers.DefaultKeyManagerForm.ShowDialog()
     End Sub
 
     Private Sub txtDataToEncFile_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDataToEncFile.TextChanged

@@ -135,7 +135,7 @@ Public Partial Class PgpForm
         End If
     End Sub
     Private Sub btnGetID_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetIdButton.Click
-        Dim dlgResult As Windows.Forms.DialogResult = Helpers.DefaultKeyManagerForm.ShowDialog()
+        Helpers.DefaultKeyManagerForm.ShowDialog()
     End Sub
     Private Sub RecipientKeyText_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles RecipientKeyText.Leave
         If RecipientKeyText.Text = "" Then

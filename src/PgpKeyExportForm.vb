@@ -36,7 +36,7 @@ Public Class PgpKeyExportForm
                 DisplayTextBox.SelectAll()
                 If DisplayTextBox.Text <> "" Then
                     Clipboard.SetText(DisplayTextBox.Text)
-                    Dim copiedResult As MsgBoxResult = MsgBox(StringTable.ReadString(35317) & KeyIdTextBox.Text & StringTable.ReadString(35364), MsgBoxStyle.Question Or MsgBoxStyle.YesNo, StringTable.ReadString(35435))
+                    MsgBox(StringTable.ReadString(35317) & KeyIdTextBox.Text & StringTable.ReadString(35364), MsgBoxStyle.Question Or MsgBoxStyle.YesNo, StringTable.ReadString(35435))
                 Else
                     MsgBox(StringTable.ReadString(35454), MsgBoxStyle.Information, "")
                 End If
@@ -47,13 +47,13 @@ Public Class PgpKeyExportForm
                 End If
                 ks.ExportPublicKey(Trim(ExportToTextBox.Text), Trim(KeyIdTextBox.Text), isArmor)
                 If IO.File.Exists(Trim(ExportToTextBox.Text)) Then
-                    Dim doneResult As MsgBoxResult = MsgBox(StringTable.ReadString(35553), MsgBoxStyle.Information, StringTable.ReadString(35606))
+                    MsgBox(StringTable.ReadString(35553), MsgBoxStyle.Information, StringTable.ReadString(35606))
                 Else
-                    Dim failedResult As MsgBoxResult = MsgBox(StringTable.ReadString(35633), MsgBoxStyle.Exclamation, StringTable.ReadString(35748))
+                    MsgBox(StringTable.ReadString(35633), MsgBoxStyle.Exclamation, StringTable.ReadString(35748))
                 End If
             End If
         Catch ex As WrongPasswordException
-            Dim wrongResult As MsgBoxResult = MsgBox(StringTable.ReadString(34731), MsgBoxStyle.Critical, StringTable.ReadString(33378))
+            MsgBox(StringTable.ReadString(34731), MsgBoxStyle.Critical, StringTable.ReadString(33378))
             Beep()
         Catch ex As AggregateException
             MessageBox.Show(ex.Message)
@@ -62,7 +62,7 @@ Public Class PgpKeyExportForm
             Dim rs As DialogResult = MessageBox.Show(ex.Message)
             Beep()
         Catch ex As PGPException
-            Dim rs As DialogResult = MessageBox.Show(ex.Message)
+            MessageBox.Show(ex.Message)
             Beep()
         End Try
     End Sub
@@ -78,7 +78,7 @@ Public Class PgpKeyExportForm
     End Sub
 
     Private Sub GetIdButton_Click(sender As Object, e As EventArgs) Handles GetIdButton.Click
-        Dim result As DialogResult = Helpers.DefaultKeyManagerForm.ShowDialog()
+        Helpers.DefaultKeyManagerForm.ShowDialog()
     End Sub
 
     Private Sub KeyIdTextBox_MouseClick(sender As Object, e As MouseEventArgs) Handles KeyIdTextBox.MouseClick
@@ -104,7 +104,7 @@ Public Class PgpKeyExportForm
     Private Sub LoadButton_Click(sender As Object, e As EventArgs) Handles LoadButton.Click
         Helpers.BrowseSaveFileFiltered(ExportToTextBox, ExportFileDialog)
         If ExportToTextBox.Text = "" Then
-            Dim m As MsgBoxResult = MsgBox(StringTable.ReadString(34871), MsgBoxStyle.Information, StringTable.ReadString(34940))
+            MsgBox(StringTable.ReadString(34871), MsgBoxStyle.Information, StringTable.ReadString(34940))
             Exit Sub
         End If
         ExportKeysButton.Enabled = True

@@ -56,7 +56,7 @@ Public Class PgpMainForm
     End Sub
 
     Private Sub ShowStreamHelper(ByVal sender As Object, ByVal e As EventArgs)
-        Dim result As DialogResult = Helpers.DefaultKeyManagerForm.ShowDialog()
+        Helpers.DefaultKeyManagerForm.ShowDialog()
     End Sub
 
     Private Sub DecryptButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DecryptButton.Click

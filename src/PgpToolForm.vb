@@ -89,7 +89,7 @@ Public Class PgpToolForm
         passwordDialog.Message = passwordDialog.Message & Helpers.ConfirmMessage
         passwordDialog.ShowPrompt()
         If passwordDialog.Result <> DialogResult.OK Then
-            Dim cancelResult As MsgBoxResult = MsgBox("The operation was cancelled.", MsgBoxStyle.Information, "Decrypt String")
+            MsgBox("The operation was cancelled.", MsgBoxStyle.Information, "Decrypt String")
         Else
             Try
                 Dim encryptedString As String = _txtEncryptedString.Text
@@ -108,14 +108,14 @@ Public Class PgpToolForm
                     MsgBox("The string was decrypted and the signature is valid.", MsgBoxStyle.Information)
                     _txtPlanString.Enabled = True
                 Else
-                    Dim invalidResult As MsgBoxResult = MsgBox("The string was decrypted but the signature could not be verified.", MsgBoxStyle.Exclamation)
+                    MsgBox("The string was decrypted but the signature could not be verified.", MsgBoxStyle.Exclamation)
                 End If
             Catch ex As IOException
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
             Catch ex As WrongPrivateKeyException
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
             Catch ex As WrongPasswordException
-                Dim passwordResult As MsgBoxResult = MsgBox(ex.Message, MsgBoxStyle.Critical, "Wrong Password")
+                MsgBox(ex.Message, MsgBoxStyle.Critical, "Wrong Password")
             End Try
         End If
     End Sub
@@ -145,7 +145,7 @@ Public Class PgpToolForm
     End Sub
 
     Private Sub btnGetID_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _btnGetID.Click
-        Dim result As DialogResult = Helpers.DefaultKeyManagerForm.ShowDialog()
+        Helpers.DefaultKeyManagerForm.ShowDialog()
     End Sub
 
     Private Sub txtStringSigningESPassword_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtStringSigningESPassword.Leave
