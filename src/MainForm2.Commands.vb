@@ -203,7 +203,7 @@ Partial Public Class MainForm2
     End Sub
 
 
-    Private Sub ToggleTrayMode(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
+    Private Sub MinimizeToTray(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
 
         Try
             ' The form and tray icon change only when the CInt of Me.WindowState
@@ -221,10 +221,10 @@ Partial Public Class MainForm2
 
 
     ''' <summary>
-    ''' MinimizeToTray and RestoreFromTray run the same three steps in the same order, each with its
+    ''' RestoreFromTrayIcon and RestoreFromTray run the same three steps in the same order, each with its
     ''' own ResourceTable entries. Keep each pair of entries consistent when editing either handler.
     ''' </summary>
-    Private Sub MinimizeToTray(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TrayIcon.MouseDoubleClick
+    Private Sub RestoreFromTrayIcon(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TrayIcon.MouseDoubleClick
 
         Try
             Me.Visible = ResourceTable.ReadInt32(11860) <> 0
