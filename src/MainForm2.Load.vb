@@ -187,7 +187,7 @@ Partial Public Class MainForm2
                 
                 ' The header text always starts with the table string followed by displayName,
                 ' whether or not a short name was found.
-                headerBytes = New UTF8Encoding((ResourceTable.ReadInt32(11488) <> 0)).GetBytes(String.Concat(StringTable.ReadString(23305), displayName))
+                headerBytes = New UTF8Encoding(ResourceTable.ReadInt32(11488) <> 0).GetBytes(String.Concat(StringTable.ReadString(23305), displayName))
                 
                 output.Write(headerBytes, ResourceTable.ReadInt32(11492), headerBytes.Length)
                 
